@@ -1,0 +1,1027 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart16()
+        Me.Label372.Size = New System.Drawing.Size(73, 14)
+        Me.Label372.TabIndex = 27
+        Me.Label372.Text = "AUX"
+        Me.Label372.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label543.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label543.Location = New System.Drawing.Point(46, 128)
+        Me.Label543.Name = "Label543"
+        Me.Label543.Size = New System.Drawing.Size(28, 8)
+        Me.Label543.TabIndex = 123
+        Me.Label544.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label544.Location = New System.Drawing.Point(46, 103)
+        Me.Label544.Name = "Label544"
+        Me.Label544.Size = New System.Drawing.Size(28, 8)
+        Me.Label544.TabIndex = 122
+        Me.Label545.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label545.Location = New System.Drawing.Point(46, 78)
+        Me.Label545.Name = "Label545"
+        Me.Label545.Size = New System.Drawing.Size(28, 8)
+        Me.Label545.TabIndex = 121
+        Me.Label546.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label546.Location = New System.Drawing.Point(46, 53)
+        Me.Label546.Name = "Label546"
+        Me.Label546.Size = New System.Drawing.Size(28, 8)
+        Me.Label546.TabIndex = 120
+        Me.Label547.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label547.Location = New System.Drawing.Point(46, 165)
+        Me.Label547.Name = "Label547"
+        Me.Label547.Size = New System.Drawing.Size(28, 8)
+        Me.Label547.TabIndex = 119
+        Me.Label548.AutoSize = True
+        Me.Label548.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label548.Location = New System.Drawing.Point(21, 160)
+        Me.Label548.Name = "Label548"
+        Me.Label548.Size = New System.Drawing.Size(28, 17)
+        Me.Label548.TabIndex = 118
+        Me.Label548.Text = "SIG"
+        Me.Label549.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label549.Location = New System.Drawing.Point(46, 140)
+        Me.Label549.Name = "Label549"
+        Me.Label549.Size = New System.Drawing.Size(28, 8)
+        Me.Label549.TabIndex = 117
+        Me.Label550.AutoSize = True
+        Me.Label550.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label550.Location = New System.Drawing.Point(6, 134)
+        Me.Label550.Name = "Label550"
+        Me.Label550.Size = New System.Drawing.Size(43, 17)
+        Me.Label550.TabIndex = 116
+        Me.Label550.Text = "-24dB"
+        Me.Label551.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label551.Location = New System.Drawing.Point(46, 115)
+        Me.Label551.Name = "Label551"
+        Me.Label551.Size = New System.Drawing.Size(28, 8)
+        Me.Label551.TabIndex = 115
+        Me.Label552.AutoSize = True
+        Me.Label552.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label552.Location = New System.Drawing.Point(6, 110)
+        Me.Label552.Name = "Label552"
+        Me.Label552.Size = New System.Drawing.Size(43, 17)
+        Me.Label552.TabIndex = 114
+        Me.Label552.Text = "-12dB"
+        Me.Label553.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label553.Location = New System.Drawing.Point(46, 90)
+        Me.Label553.Name = "Label553"
+        Me.Label553.Size = New System.Drawing.Size(28, 8)
+        Me.Label553.TabIndex = 113
+        Me.Label554.AutoSize = True
+        Me.Label554.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label554.Location = New System.Drawing.Point(13, 85)
+        Me.Label554.Name = "Label554"
+        Me.Label554.Size = New System.Drawing.Size(36, 17)
+        Me.Label554.TabIndex = 112
+        Me.Label554.Text = "-6dB"
+        Me.Label555.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label555.Location = New System.Drawing.Point(46, 65)
+        Me.Label555.Name = "Label555"
+        Me.Label555.Size = New System.Drawing.Size(28, 8)
+        Me.Label555.TabIndex = 111
+        Me.Label556.AutoSize = True
+        Me.Label556.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label556.Location = New System.Drawing.Point(13, 60)
+        Me.Label556.Name = "Label556"
+        Me.Label556.Size = New System.Drawing.Size(36, 17)
+        Me.Label556.TabIndex = 110
+        Me.Label556.Text = "-3dB"
+        Me.Label557.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label557.Location = New System.Drawing.Point(46, 40)
+        Me.Label557.Name = "Label557"
+        Me.Label557.Size = New System.Drawing.Size(28, 8)
+        Me.Label557.TabIndex = 109
+        Me.Label558.AutoSize = True
+        Me.Label558.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label558.Location = New System.Drawing.Point(14, 35)
+        Me.Label558.Name = "Label558"
+        Me.Label558.Size = New System.Drawing.Size(35, 17)
+        Me.Label558.TabIndex = 108
+        Me.Label558.Text = "CLIP"
+        Me.Label3.BackColor = System.Drawing.Color.Black
+        Me.Label3.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.Red
+        Me.Label3.Location = New System.Drawing.Point(16, 14)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(58, 14)
+        Me.Label3.TabIndex = 90
+        Me.Label3.Text = "AUX"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label3.Visible = False
+        Me.PictureBox22.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.PictureBox22.Location = New System.Drawing.Point(12, 38)
+        Me.PictureBox22.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.PictureBox22.Name = "PictureBox22"
+        Me.PictureBox22.Size = New System.Drawing.Size(68, 144)
+        Me.PictureBox22.TabIndex = 86
+        Me.PictureBox22.TabStop = False
+        Me.PictureBox22.Visible = False
+        Me.GroupBox33.Controls.Add(Me.NumericUpDown136)
+        Me.GroupBox33.Controls.Add(Me.Label292)
+        Me.GroupBox33.Controls.Add(Me.NumericUpDown137)
+        Me.GroupBox33.Controls.Add(Me.Label293)
+        Me.GroupBox33.Controls.Add(Me.NumericUpDown138)
+        Me.GroupBox33.Controls.Add(Me.Label294)
+        Me.GroupBox33.Controls.Add(Me.Label295)
+        Me.GroupBox33.Location = New System.Drawing.Point(744, 357)
+        Me.GroupBox33.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox33.Name = "GroupBox33"
+        Me.GroupBox33.Padding = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox33.Size = New System.Drawing.Size(109, 180)
+        Me.GroupBox33.TabIndex = 67
+        Me.GroupBox33.TabStop = False
+        Me.GroupBox33.Visible = False
+        Me.NumericUpDown136.DecimalPlaces = 1
+        Me.NumericUpDown136.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown136.Location = New System.Drawing.Point(18, 146)
+        Me.NumericUpDown136.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown136.Maximum = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.NumericUpDown136.Minimum = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown136.Name = "NumericUpDown136"
+        Me.NumericUpDown136.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown136.TabIndex = 67
+        Me.NumericUpDown136.Tag = ""
+        Me.NumericUpDown136.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown136.Value = New Decimal(New Integer() {12, 0, 0, 65536})
+        Me.Label292.AutoSize = True
+        Me.Label292.Location = New System.Drawing.Point(22, 128)
+        Me.Label292.Name = "Label292"
+        Me.Label292.Size = New System.Drawing.Size(71, 12)
+        Me.Label292.TabIndex = 66
+        Me.Label292.Text = "释放时间(s)"
+        Me.NumericUpDown137.DecimalPlaces = 1
+        Me.NumericUpDown137.Location = New System.Drawing.Point(18, 98)
+        Me.NumericUpDown137.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown137.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown137.Name = "NumericUpDown137"
+        Me.NumericUpDown137.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown137.TabIndex = 65
+        Me.NumericUpDown137.Tag = ""
+        Me.NumericUpDown137.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown137.Value = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.Label293.AutoSize = True
+        Me.Label293.Location = New System.Drawing.Point(22, 80)
+        Me.Label293.Name = "Label293"
+        Me.Label293.Size = New System.Drawing.Size(77, 12)
+        Me.Label293.TabIndex = 64
+        Me.Label293.Text = "启动时间(ms)"
+        Me.NumericUpDown138.Location = New System.Drawing.Point(18, 50)
+        Me.NumericUpDown138.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown138.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown138.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown138.Name = "NumericUpDown138"
+        Me.NumericUpDown138.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown138.TabIndex = 63
+        Me.NumericUpDown138.Tag = ""
+        Me.NumericUpDown138.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown138.Value = New Decimal(New Integer() {15, 0, 0, 0})
+        Me.Label294.AutoSize = True
+        Me.Label294.Location = New System.Drawing.Point(22, 33)
+        Me.Label294.Name = "Label294"
+        Me.Label294.Size = New System.Drawing.Size(71, 12)
+        Me.Label294.TabIndex = 62
+        Me.Label294.Text = "门限值(dBu)"
+        Me.Label295.BackColor = System.Drawing.SystemColors.Highlight
+        Me.Label295.ForeColor = System.Drawing.Color.White
+        Me.Label295.Location = New System.Drawing.Point(16, 0)
+        Me.Label295.Name = "Label295"
+        Me.Label295.Size = New System.Drawing.Size(77, 20)
+        Me.Label295.TabIndex = 28
+        Me.Label295.Text = "限幅器"
+        Me.Label295.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.GroupBox34.Controls.Add(Me.Button117)
+        Me.GroupBox34.Controls.Add(Me.Panel43)
+        Me.GroupBox34.Controls.Add(Me.Button118)
+        Me.GroupBox34.Controls.Add(Me.Label316)
+        Me.GroupBox34.Controls.Add(Me.Label317)
+        Me.GroupBox34.Controls.Add(Me.Label318)
+        Me.GroupBox34.Location = New System.Drawing.Point(281, 357)
+        Me.GroupBox34.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox34.Name = "GroupBox34"
+        Me.GroupBox34.Padding = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox34.Size = New System.Drawing.Size(462, 180)
+        Me.GroupBox34.TabIndex = 66
+        Me.GroupBox34.TabStop = False
+        Me.GroupBox34.Visible = False
+        Me.Button117.BackColor = System.Drawing.SystemColors.Highlight
+        Me.Button117.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button117.Location = New System.Drawing.Point(241, 152)
+        Me.Button117.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button117.Name = "Button117"
+        Me.Button117.Size = New System.Drawing.Size(113, 23)
+        Me.Button117.TabIndex = 22
+        Me.Button117.Text = "全部均衡平直"
+        Me.Button117.UseVisualStyleBackColor = False
+        Me.Panel43.AutoScroll = True
+        Me.Panel43.BackColor = System.Drawing.Color.Transparent
+        Me.Panel43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel43.Controls.Add(Me.Label296)
+        Me.Panel43.Controls.Add(Me.CheckBox91)
+        Me.Panel43.Controls.Add(Me.CheckBox92)
+        Me.Panel43.Controls.Add(Me.CheckBox93)
+        Me.Panel43.Controls.Add(Me.CheckBox94)
+        Me.Panel43.Controls.Add(Me.CheckBox95)
+        Me.Panel43.Controls.Add(Me.CheckBox96)
+        Me.Panel43.Controls.Add(Me.CheckBox97)
+        Me.Panel43.Controls.Add(Me.CheckBox98)
+        Me.Panel43.Controls.Add(Me.CheckBox99)
+        Me.Panel43.Controls.Add(Me.CheckBox100)
+        Me.Panel43.Controls.Add(Me.TextBox12)
+        Me.Panel43.Controls.Add(Me.TextBox64)
+        Me.Panel43.Controls.Add(Me.CheckBox101)
+        Me.Panel43.Controls.Add(Me.CheckBox102)
+        Me.Panel43.Controls.Add(Me.CheckBox103)
+        Me.Panel43.Controls.Add(Me.CheckBox104)
+        Me.Panel43.Controls.Add(Me.CheckBox105)
+        Me.Panel43.Controls.Add(Me.CheckBox106)
+        Me.Panel43.Controls.Add(Me.CheckBox107)
+        Me.Panel43.Controls.Add(Me.CheckBox108)
+        Me.Panel43.Controls.Add(Me.CheckBox109)
+        Me.Panel43.Controls.Add(Me.CheckBox110)
+        Me.Panel43.Controls.Add(Me.Label297)
+        Me.Panel43.Controls.Add(Me.Label298)
+        Me.Panel43.Controls.Add(Me.Label299)
+        Me.Panel43.Controls.Add(Me.Label300)
+        Me.Panel43.Controls.Add(Me.Label301)
+        Me.Panel43.Controls.Add(Me.Label302)
+        Me.Panel43.Controls.Add(Me.Label303)
+        Me.Panel43.Controls.Add(Me.Label304)
+        Me.Panel43.Controls.Add(Me.Label305)
+        Me.Panel43.Controls.Add(Me.Label306)
+        Me.Panel43.Controls.Add(Me.Label307)
+        Me.Panel43.Controls.Add(Me.TextBox65)
+        Me.Panel43.Controls.Add(Me.NumericUpDown139)
+        Me.Panel43.Controls.Add(Me.NumericUpDown140)
+        Me.Panel43.Controls.Add(Me.NumericUpDown141)
+        Me.Panel43.Controls.Add(Me.Label308)
+        Me.Panel43.Controls.Add(Me.TextBox66)
+        Me.Panel43.Controls.Add(Me.NumericUpDown142)
+        Me.Panel43.Controls.Add(Me.NumericUpDown143)
+        Me.Panel43.Controls.Add(Me.NumericUpDown144)
+        Me.Panel43.Controls.Add(Me.Label309)
+        Me.Panel43.Controls.Add(Me.TextBox67)
+        Me.Panel43.Controls.Add(Me.NumericUpDown145)
+        Me.Panel43.Controls.Add(Me.NumericUpDown146)
+        Me.Panel43.Controls.Add(Me.NumericUpDown147)
+        Me.Panel43.Controls.Add(Me.Label310)
+        Me.Panel43.Controls.Add(Me.NumericUpDown148)
+        Me.Panel43.Controls.Add(Me.TextBox68)
+        Me.Panel43.Controls.Add(Me.Label311)
+        Me.Panel43.Controls.Add(Me.NumericUpDown149)
+        Me.Panel43.Controls.Add(Me.NumericUpDown150)
+        Me.Panel43.Controls.Add(Me.NumericUpDown151)
+        Me.Panel43.Controls.Add(Me.NumericUpDown152)
+        Me.Panel43.Controls.Add(Me.Label312)
+        Me.Panel43.Controls.Add(Me.TextBox69)
+        Me.Panel43.Controls.Add(Me.NumericUpDown153)
+        Me.Panel43.Controls.Add(Me.NumericUpDown154)
+        Me.Panel43.Controls.Add(Me.NumericUpDown155)
+        Me.Panel43.Controls.Add(Me.Label313)
+        Me.Panel43.Controls.Add(Me.TextBox70)
+        Me.Panel43.Controls.Add(Me.NumericUpDown156)
+        Me.Panel43.Controls.Add(Me.NumericUpDown157)
+        Me.Panel43.Controls.Add(Me.NumericUpDown158)
+        Me.Panel43.Controls.Add(Me.Label314)
+        Me.Panel43.Controls.Add(Me.TextBox71)
+        Me.Panel43.Controls.Add(Me.NumericUpDown159)
+        Me.Panel43.Controls.Add(Me.NumericUpDown160)
+        Me.Panel43.Controls.Add(Me.NumericUpDown161)
+        Me.Panel43.Controls.Add(Me.Label315)
+        Me.Panel43.Controls.Add(Me.NumericUpDown162)
+        Me.Panel43.Controls.Add(Me.TextBox72)
+        Me.Panel43.Controls.Add(Me.NumericUpDown163)
+        Me.Panel43.Controls.Add(Me.NumericUpDown164)
+        Me.Panel43.Controls.Add(Me.NumericUpDown165)
+        Me.Panel43.Controls.Add(Me.NumericUpDown166)
+        Me.Panel43.Controls.Add(Me.NumericUpDown167)
+        Me.Panel43.Controls.Add(Me.NumericUpDown168)
+        Me.Panel43.Location = New System.Drawing.Point(39, 29)
+        Me.Panel43.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Panel43.Name = "Panel43"
+        Me.Panel43.Size = New System.Drawing.Size(387, 110)
+        Me.Panel43.TabIndex = 20
+        Me.Label296.BackColor = System.Drawing.Color.White
+        Me.Label296.Location = New System.Drawing.Point(256, 6)
+        Me.Label296.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label296.Name = "Label296"
+        Me.Label296.Size = New System.Drawing.Size(17, 11)
+        Me.Label296.TabIndex = 23
+        Me.Label296.Text = "dB"
+        Me.Label296.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CheckBox91.AutoSize = True
+        Me.CheckBox91.Location = New System.Drawing.Point(305, 197)
+        Me.CheckBox91.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox91.Name = "CheckBox91"
+        Me.CheckBox91.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox91.TabIndex = 108
+        Me.CheckBox91.Text = "平直"
+        Me.CheckBox91.UseVisualStyleBackColor = True
+        Me.CheckBox92.AutoSize = True
+        Me.CheckBox92.Location = New System.Drawing.Point(305, 177)
+        Me.CheckBox92.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox92.Name = "CheckBox92"
+        Me.CheckBox92.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox92.TabIndex = 107
+        Me.CheckBox92.Text = "平直"
+        Me.CheckBox92.UseVisualStyleBackColor = True
+        Me.CheckBox93.AutoSize = True
+        Me.CheckBox93.Location = New System.Drawing.Point(305, 156)
+        Me.CheckBox93.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox93.Name = "CheckBox93"
+        Me.CheckBox93.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox93.TabIndex = 106
+        Me.CheckBox93.Text = "平直"
+        Me.CheckBox93.UseVisualStyleBackColor = True
+        Me.CheckBox94.AutoSize = True
+        Me.CheckBox94.Location = New System.Drawing.Point(305, 134)
+        Me.CheckBox94.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox94.Name = "CheckBox94"
+        Me.CheckBox94.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox94.TabIndex = 105
+        Me.CheckBox94.Text = "平直"
+        Me.CheckBox94.UseVisualStyleBackColor = True
+        Me.CheckBox95.AutoSize = True
+        Me.CheckBox95.Location = New System.Drawing.Point(305, 114)
+        Me.CheckBox95.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox95.Name = "CheckBox95"
+        Me.CheckBox95.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox95.TabIndex = 104
+        Me.CheckBox95.Text = "平直"
+        Me.CheckBox95.UseVisualStyleBackColor = True
+        Me.CheckBox96.AutoSize = True
+        Me.CheckBox96.Location = New System.Drawing.Point(305, 92)
+        Me.CheckBox96.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox96.Name = "CheckBox96"
+        Me.CheckBox96.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox96.TabIndex = 103
+        Me.CheckBox96.Text = "平直"
+        Me.CheckBox96.UseVisualStyleBackColor = True
+        Me.CheckBox97.AutoSize = True
+        Me.CheckBox97.Location = New System.Drawing.Point(305, 71)
+        Me.CheckBox97.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox97.Name = "CheckBox97"
+        Me.CheckBox97.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox97.TabIndex = 102
+        Me.CheckBox97.Text = "平直"
+        Me.CheckBox97.UseVisualStyleBackColor = True
+        Me.CheckBox98.AutoSize = True
+        Me.CheckBox98.Location = New System.Drawing.Point(305, 50)
+        Me.CheckBox98.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox98.Name = "CheckBox98"
+        Me.CheckBox98.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox98.TabIndex = 101
+        Me.CheckBox98.Text = "平直"
+        Me.CheckBox98.UseVisualStyleBackColor = True
+        Me.CheckBox99.AutoSize = True
+        Me.CheckBox99.Location = New System.Drawing.Point(305, 28)
+        Me.CheckBox99.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox99.Name = "CheckBox99"
+        Me.CheckBox99.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox99.TabIndex = 100
+        Me.CheckBox99.Text = "平直"
+        Me.CheckBox99.UseVisualStyleBackColor = True
+        Me.CheckBox100.AutoSize = True
+        Me.CheckBox100.Location = New System.Drawing.Point(305, 8)
+        Me.CheckBox100.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox100.Name = "CheckBox100"
+        Me.CheckBox100.Size = New System.Drawing.Size(48, 16)
+        Me.CheckBox100.TabIndex = 99
+        Me.CheckBox100.Text = "平直"
+        Me.CheckBox100.UseVisualStyleBackColor = True
+        Me.TextBox12.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox12.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox12.Location = New System.Drawing.Point(219, 110)
+        Me.TextBox12.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox12.MaxLength = 5
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox12.TabIndex = 47
+        Me.TextBox12.Text = "+0.0"
+        Me.TextBox12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TextBox64.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox64.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox64.Location = New System.Drawing.Point(219, 6)
+        Me.TextBox64.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox64.MaxLength = 5
+        Me.TextBox64.Name = "TextBox64"
+        Me.TextBox64.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox64.TabIndex = 21
+        Me.TextBox64.Text = "+0.0"
+        Me.TextBox64.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CheckBox101.AutoSize = True
+        Me.CheckBox101.Checked = True
+        Me.CheckBox101.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox101.Location = New System.Drawing.Point(37, 197)
+        Me.CheckBox101.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox101.Name = "CheckBox101"
+        Me.CheckBox101.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox101.TabIndex = 98
+        Me.CheckBox101.UseVisualStyleBackColor = True
+        Me.CheckBox102.AutoSize = True
+        Me.CheckBox102.Checked = True
+        Me.CheckBox102.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox102.Location = New System.Drawing.Point(37, 177)
+        Me.CheckBox102.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox102.Name = "CheckBox102"
+        Me.CheckBox102.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox102.TabIndex = 97
+        Me.CheckBox102.UseVisualStyleBackColor = True
+        Me.CheckBox103.AutoSize = True
+        Me.CheckBox103.Checked = True
+        Me.CheckBox103.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox103.Location = New System.Drawing.Point(37, 156)
+        Me.CheckBox103.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox103.Name = "CheckBox103"
+        Me.CheckBox103.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox103.TabIndex = 96
+        Me.CheckBox103.UseVisualStyleBackColor = True
+        Me.CheckBox104.AutoSize = True
+        Me.CheckBox104.Checked = True
+        Me.CheckBox104.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox104.Location = New System.Drawing.Point(37, 134)
+        Me.CheckBox104.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox104.Name = "CheckBox104"
+        Me.CheckBox104.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox104.TabIndex = 95
+        Me.CheckBox104.UseVisualStyleBackColor = True
+        Me.CheckBox105.AutoSize = True
+        Me.CheckBox105.Checked = True
+        Me.CheckBox105.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox105.Location = New System.Drawing.Point(37, 114)
+        Me.CheckBox105.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox105.Name = "CheckBox105"
+        Me.CheckBox105.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox105.TabIndex = 94
+        Me.CheckBox105.UseVisualStyleBackColor = True
+        Me.CheckBox106.AutoSize = True
+        Me.CheckBox106.Checked = True
+        Me.CheckBox106.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox106.Location = New System.Drawing.Point(37, 92)
+        Me.CheckBox106.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox106.Name = "CheckBox106"
+        Me.CheckBox106.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox106.TabIndex = 93
+        Me.CheckBox106.UseVisualStyleBackColor = True
+        Me.CheckBox107.AutoSize = True
+        Me.CheckBox107.Checked = True
+        Me.CheckBox107.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox107.Location = New System.Drawing.Point(37, 71)
+        Me.CheckBox107.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox107.Name = "CheckBox107"
+        Me.CheckBox107.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox107.TabIndex = 92
+        Me.CheckBox107.UseVisualStyleBackColor = True
+        Me.CheckBox108.AutoSize = True
+        Me.CheckBox108.Checked = True
+        Me.CheckBox108.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox108.Location = New System.Drawing.Point(37, 50)
+        Me.CheckBox108.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox108.Name = "CheckBox108"
+        Me.CheckBox108.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox108.TabIndex = 91
+        Me.CheckBox108.UseVisualStyleBackColor = True
+        Me.CheckBox109.AutoSize = True
+        Me.CheckBox109.Checked = True
+        Me.CheckBox109.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox109.Location = New System.Drawing.Point(37, 28)
+        Me.CheckBox109.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox109.Name = "CheckBox109"
+        Me.CheckBox109.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox109.TabIndex = 90
+        Me.CheckBox109.UseVisualStyleBackColor = True
+        Me.CheckBox110.AutoSize = True
+        Me.CheckBox110.Checked = True
+        Me.CheckBox110.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox110.Location = New System.Drawing.Point(37, 8)
+        Me.CheckBox110.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CheckBox110.Name = "CheckBox110"
+        Me.CheckBox110.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox110.TabIndex = 89
+        Me.CheckBox110.UseVisualStyleBackColor = True
+        Me.Label297.BackColor = System.Drawing.Color.Yellow
+        Me.Label297.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label297.Location = New System.Drawing.Point(9, 194)
+        Me.Label297.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label297.Name = "Label297"
+        Me.Label297.Size = New System.Drawing.Size(25, 16)
+        Me.Label297.TabIndex = 78
+        Me.Label297.Text = "10"
+        Me.Label297.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label298.BackColor = System.Drawing.Color.Yellow
+        Me.Label298.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label298.Location = New System.Drawing.Point(9, 175)
+        Me.Label298.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label298.Name = "Label298"
+        Me.Label298.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label298.Size = New System.Drawing.Size(25, 16)
+        Me.Label298.TabIndex = 77
+        Me.Label298.Text = "9"
+        Me.Label298.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label299.BackColor = System.Drawing.Color.Yellow
+        Me.Label299.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label299.Location = New System.Drawing.Point(9, 154)
+        Me.Label299.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label299.Name = "Label299"
+        Me.Label299.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label299.Size = New System.Drawing.Size(25, 16)
+        Me.Label299.TabIndex = 76
+        Me.Label299.Text = "8"
+        Me.Label299.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label300.BackColor = System.Drawing.Color.Yellow
+        Me.Label300.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label300.Location = New System.Drawing.Point(9, 133)
+        Me.Label300.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label300.Name = "Label300"
+        Me.Label300.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label300.Size = New System.Drawing.Size(25, 16)
+        Me.Label300.TabIndex = 75
+        Me.Label300.Text = "7"
+        Me.Label300.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label301.BackColor = System.Drawing.Color.Yellow
+        Me.Label301.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label301.Location = New System.Drawing.Point(9, 112)
+        Me.Label301.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label301.Name = "Label301"
+        Me.Label301.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label301.Size = New System.Drawing.Size(25, 16)
+        Me.Label301.TabIndex = 74
+        Me.Label301.Text = "6"
+        Me.Label301.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label302.BackColor = System.Drawing.Color.Yellow
+        Me.Label302.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label302.Location = New System.Drawing.Point(9, 90)
+        Me.Label302.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label302.Name = "Label302"
+        Me.Label302.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label302.Size = New System.Drawing.Size(25, 16)
+        Me.Label302.TabIndex = 73
+        Me.Label302.Text = "5"
+        Me.Label302.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label303.BackColor = System.Drawing.Color.Yellow
+        Me.Label303.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label303.Location = New System.Drawing.Point(9, 69)
+        Me.Label303.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label303.Name = "Label303"
+        Me.Label303.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label303.Size = New System.Drawing.Size(25, 16)
+        Me.Label303.TabIndex = 72
+        Me.Label303.Text = "4"
+        Me.Label303.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label304.BackColor = System.Drawing.Color.Yellow
+        Me.Label304.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label304.Location = New System.Drawing.Point(9, 48)
+        Me.Label304.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label304.Name = "Label304"
+        Me.Label304.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label304.Size = New System.Drawing.Size(25, 16)
+        Me.Label304.TabIndex = 71
+        Me.Label304.Text = "3"
+        Me.Label304.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label305.BackColor = System.Drawing.Color.Yellow
+        Me.Label305.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label305.Location = New System.Drawing.Point(9, 26)
+        Me.Label305.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label305.Name = "Label305"
+        Me.Label305.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label305.Size = New System.Drawing.Size(25, 16)
+        Me.Label305.TabIndex = 70
+        Me.Label305.Text = "2"
+        Me.Label305.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label306.BackColor = System.Drawing.Color.Yellow
+        Me.Label306.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label306.Location = New System.Drawing.Point(9, 6)
+        Me.Label306.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label306.Name = "Label306"
+        Me.Label306.Padding = New System.Windows.Forms.Padding(1, 0, 0, 0)
+        Me.Label306.Size = New System.Drawing.Size(25, 16)
+        Me.Label306.TabIndex = 69
+        Me.Label306.Text = "1"
+        Me.Label306.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label307.BackColor = System.Drawing.Color.White
+        Me.Label307.Location = New System.Drawing.Point(256, 194)
+        Me.Label307.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label307.Name = "Label307"
+        Me.Label307.Size = New System.Drawing.Size(17, 11)
+        Me.Label307.TabIndex = 68
+        Me.Label307.Text = "dB"
+        Me.Label307.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox65.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox65.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox65.Location = New System.Drawing.Point(219, 194)
+        Me.TextBox65.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox65.MaxLength = 5
+        Me.TextBox65.Name = "TextBox65"
+        Me.TextBox65.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox65.TabIndex = 67
+        Me.TextBox65.Text = "+0.0"
+        Me.TextBox65.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown139.DecimalPlaces = 1
+        Me.NumericUpDown139.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown139.Location = New System.Drawing.Point(217, 193)
+        Me.NumericUpDown139.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown139.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown139.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown139.Name = "NumericUpDown139"
+        Me.NumericUpDown139.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown139.TabIndex = 66
+        Me.NumericUpDown139.Tag = ""
+        Me.NumericUpDown139.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown140.DecimalPlaces = 1
+        Me.NumericUpDown140.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown140.Location = New System.Drawing.Point(139, 193)
+        Me.NumericUpDown140.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown140.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown140.Name = "NumericUpDown140"
+        Me.NumericUpDown140.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown140.TabIndex = 65
+        Me.NumericUpDown140.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown140.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        Me.NumericUpDown141.DecimalPlaces = 1
+        Me.NumericUpDown141.Location = New System.Drawing.Point(58, 193)
+        Me.NumericUpDown141.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown141.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown141.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown141.Name = "NumericUpDown141"
+        Me.NumericUpDown141.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown141.TabIndex = 64
+        Me.NumericUpDown141.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown141.Value = New Decimal(New Integer() {11500, 0, 0, 0})
+        Me.Label308.BackColor = System.Drawing.Color.White
+        Me.Label308.Location = New System.Drawing.Point(256, 174)
+        Me.Label308.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label308.Name = "Label308"
+        Me.Label308.Size = New System.Drawing.Size(17, 11)
+        Me.Label308.TabIndex = 63
+        Me.Label308.Text = "dB"
+        Me.Label308.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox66.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox66.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox66.Location = New System.Drawing.Point(219, 174)
+        Me.TextBox66.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox66.MaxLength = 5
+        Me.TextBox66.Name = "TextBox66"
+        Me.TextBox66.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox66.TabIndex = 62
+        Me.TextBox66.Text = "+0.0"
+        Me.TextBox66.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown142.DecimalPlaces = 1
+        Me.NumericUpDown142.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown142.Location = New System.Drawing.Point(217, 172)
+        Me.NumericUpDown142.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown142.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown142.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown142.Name = "NumericUpDown142"
+        Me.NumericUpDown142.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown142.TabIndex = 61
+        Me.NumericUpDown142.Tag = ""
+        Me.NumericUpDown142.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown143.DecimalPlaces = 1
+        Me.NumericUpDown143.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown143.Location = New System.Drawing.Point(139, 172)
+        Me.NumericUpDown143.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown143.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown143.Name = "NumericUpDown143"
+        Me.NumericUpDown143.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown143.TabIndex = 60
+        Me.NumericUpDown143.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown143.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        Me.NumericUpDown144.DecimalPlaces = 1
+        Me.NumericUpDown144.Location = New System.Drawing.Point(58, 172)
+        Me.NumericUpDown144.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown144.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown144.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown144.Name = "NumericUpDown144"
+        Me.NumericUpDown144.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown144.TabIndex = 59
+        Me.NumericUpDown144.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown144.Value = New Decimal(New Integer() {6110, 0, 0, 0})
+        Me.Label309.BackColor = System.Drawing.Color.White
+        Me.Label309.Location = New System.Drawing.Point(256, 153)
+        Me.Label309.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label309.Name = "Label309"
+        Me.Label309.Size = New System.Drawing.Size(17, 11)
+        Me.Label309.TabIndex = 58
+        Me.Label309.Text = "dB"
+        Me.Label309.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox67.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox67.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox67.Location = New System.Drawing.Point(219, 153)
+        Me.TextBox67.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox67.MaxLength = 5
+        Me.TextBox67.Name = "TextBox67"
+        Me.TextBox67.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox67.TabIndex = 57
+        Me.TextBox67.Text = "+0.0"
+        Me.TextBox67.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown145.DecimalPlaces = 1
+        Me.NumericUpDown145.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown145.Location = New System.Drawing.Point(217, 151)
+        Me.NumericUpDown145.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown145.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown145.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown145.Name = "NumericUpDown145"
+        Me.NumericUpDown145.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown145.TabIndex = 56
+        Me.NumericUpDown145.Tag = ""
+        Me.NumericUpDown145.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown146.DecimalPlaces = 1
+        Me.NumericUpDown146.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown146.Location = New System.Drawing.Point(139, 151)
+        Me.NumericUpDown146.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown146.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown146.Name = "NumericUpDown146"
+        Me.NumericUpDown146.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown146.TabIndex = 55
+        Me.NumericUpDown146.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown146.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        Me.NumericUpDown147.DecimalPlaces = 1
+        Me.NumericUpDown147.Location = New System.Drawing.Point(58, 151)
+        Me.NumericUpDown147.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown147.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown147.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown147.Name = "NumericUpDown147"
+        Me.NumericUpDown147.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown147.TabIndex = 54
+        Me.NumericUpDown147.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown147.Value = New Decimal(New Integer() {13768, 0, 0, 0})
+        Me.Label310.BackColor = System.Drawing.Color.White
+        Me.Label310.Location = New System.Drawing.Point(256, 132)
+        Me.Label310.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label310.Name = "Label310"
+        Me.Label310.Size = New System.Drawing.Size(17, 11)
+        Me.Label310.TabIndex = 53
+        Me.Label310.Text = "dB"
+        Me.Label310.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NumericUpDown148.DecimalPlaces = 1
+        Me.NumericUpDown148.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown148.Location = New System.Drawing.Point(139, 109)
+        Me.NumericUpDown148.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown148.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown148.Name = "NumericUpDown148"
+        Me.NumericUpDown148.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown148.TabIndex = 45
+        Me.NumericUpDown148.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown148.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.TextBox68.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox68.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox68.Location = New System.Drawing.Point(219, 132)
+        Me.TextBox68.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox68.MaxLength = 5
+        Me.TextBox68.Name = "TextBox68"
+        Me.TextBox68.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox68.TabIndex = 52
+        Me.TextBox68.Text = "+0.0"
+        Me.TextBox68.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Label311.BackColor = System.Drawing.Color.White
+        Me.Label311.Location = New System.Drawing.Point(256, 110)
+        Me.Label311.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label311.Name = "Label311"
+        Me.Label311.Size = New System.Drawing.Size(17, 11)
+        Me.Label311.TabIndex = 48
+        Me.Label311.Text = "dB"
+        Me.Label311.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NumericUpDown149.DecimalPlaces = 1
+        Me.NumericUpDown149.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown149.Location = New System.Drawing.Point(217, 130)
+        Me.NumericUpDown149.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown149.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown149.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown149.Name = "NumericUpDown149"
+        Me.NumericUpDown149.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown149.TabIndex = 51
+        Me.NumericUpDown149.Tag = ""
+        Me.NumericUpDown149.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown150.DecimalPlaces = 1
+        Me.NumericUpDown150.Location = New System.Drawing.Point(58, 109)
+        Me.NumericUpDown150.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown150.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown150.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown150.Name = "NumericUpDown150"
+        Me.NumericUpDown150.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown150.TabIndex = 44
+        Me.NumericUpDown150.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown150.Value = New Decimal(New Integer() {3630, 0, 0, 0})
+        Me.NumericUpDown151.DecimalPlaces = 1
+        Me.NumericUpDown151.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown151.Location = New System.Drawing.Point(139, 130)
+        Me.NumericUpDown151.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown151.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown151.Name = "NumericUpDown151"
+        Me.NumericUpDown151.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown151.TabIndex = 50
+        Me.NumericUpDown151.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown151.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.NumericUpDown152.DecimalPlaces = 1
+        Me.NumericUpDown152.Location = New System.Drawing.Point(58, 130)
+        Me.NumericUpDown152.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown152.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown152.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown152.Name = "NumericUpDown152"
+        Me.NumericUpDown152.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown152.TabIndex = 49
+        Me.NumericUpDown152.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown152.Value = New Decimal(New Integer() {8640, 0, 0, 0})
+        Me.Label312.BackColor = System.Drawing.Color.White
+        Me.Label312.Location = New System.Drawing.Point(256, 90)
+        Me.Label312.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label312.Name = "Label312"
+        Me.Label312.Size = New System.Drawing.Size(17, 11)
+        Me.Label312.TabIndex = 43
+        Me.Label312.Text = "dB"
+        Me.Label312.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox69.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox69.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox69.Location = New System.Drawing.Point(219, 90)
+        Me.TextBox69.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox69.MaxLength = 5
+        Me.TextBox69.Name = "TextBox69"
+        Me.TextBox69.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox69.TabIndex = 42
+        Me.TextBox69.Text = "+0.0"
+        Me.TextBox69.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown153.DecimalPlaces = 1
+        Me.NumericUpDown153.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown153.Location = New System.Drawing.Point(217, 88)
+        Me.NumericUpDown153.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown153.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown153.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown153.Name = "NumericUpDown153"
+        Me.NumericUpDown153.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown153.TabIndex = 41
+        Me.NumericUpDown153.Tag = ""
+        Me.NumericUpDown153.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown154.DecimalPlaces = 1
+        Me.NumericUpDown154.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown154.Location = New System.Drawing.Point(139, 88)
+        Me.NumericUpDown154.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown154.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown154.Name = "NumericUpDown154"
+        Me.NumericUpDown154.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown154.TabIndex = 40
+        Me.NumericUpDown154.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown154.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.NumericUpDown155.DecimalPlaces = 1
+        Me.NumericUpDown155.Location = New System.Drawing.Point(58, 88)
+        Me.NumericUpDown155.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown155.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown155.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown155.Name = "NumericUpDown155"
+        Me.NumericUpDown155.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown155.TabIndex = 39
+        Me.NumericUpDown155.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown155.Value = New Decimal(New Integer() {1530, 0, 0, 0})
+        Me.Label313.BackColor = System.Drawing.Color.White
+        Me.Label313.Location = New System.Drawing.Point(256, 69)
+        Me.Label313.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label313.Name = "Label313"
+        Me.Label313.Size = New System.Drawing.Size(17, 11)
+        Me.Label313.TabIndex = 38
+        Me.Label313.Text = "dB"
+        Me.Label313.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox70.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox70.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox70.Location = New System.Drawing.Point(219, 69)
+        Me.TextBox70.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox70.MaxLength = 5
+        Me.TextBox70.Name = "TextBox70"
+        Me.TextBox70.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox70.TabIndex = 37
+        Me.TextBox70.Text = "+0.0"
+        Me.TextBox70.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown156.DecimalPlaces = 1
+        Me.NumericUpDown156.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown156.Location = New System.Drawing.Point(217, 67)
+        Me.NumericUpDown156.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown156.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown156.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown156.Name = "NumericUpDown156"
+        Me.NumericUpDown156.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown156.TabIndex = 36
+        Me.NumericUpDown156.Tag = ""
+        Me.NumericUpDown156.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown157.DecimalPlaces = 1
+        Me.NumericUpDown157.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown157.Location = New System.Drawing.Point(139, 67)
+        Me.NumericUpDown157.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown157.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown157.Name = "NumericUpDown157"
+        Me.NumericUpDown157.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown157.TabIndex = 35
+        Me.NumericUpDown157.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown157.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.NumericUpDown158.DecimalPlaces = 1
+        Me.NumericUpDown158.Location = New System.Drawing.Point(58, 67)
+        Me.NumericUpDown158.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown158.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown158.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown158.Name = "NumericUpDown158"
+        Me.NumericUpDown158.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown158.TabIndex = 34
+        Me.NumericUpDown158.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown158.Value = New Decimal(New Integer() {642, 0, 0, 0})
+        Me.Label314.BackColor = System.Drawing.Color.White
+        Me.Label314.Location = New System.Drawing.Point(256, 48)
+        Me.Label314.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label314.Name = "Label314"
+        Me.Label314.Size = New System.Drawing.Size(17, 11)
+        Me.Label314.TabIndex = 33
+        Me.Label314.Text = "dB"
+        Me.Label314.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TextBox71.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox71.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox71.Location = New System.Drawing.Point(219, 48)
+        Me.TextBox71.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox71.MaxLength = 5
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox71.TabIndex = 32
+        Me.TextBox71.Text = "+0.0"
+        Me.TextBox71.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown159.DecimalPlaces = 1
+        Me.NumericUpDown159.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown159.Location = New System.Drawing.Point(217, 46)
+        Me.NumericUpDown159.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown159.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown159.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown159.Name = "NumericUpDown159"
+        Me.NumericUpDown159.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown159.TabIndex = 31
+        Me.NumericUpDown159.Tag = ""
+        Me.NumericUpDown159.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown160.DecimalPlaces = 1
+        Me.NumericUpDown160.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown160.Location = New System.Drawing.Point(139, 46)
+        Me.NumericUpDown160.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown160.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown160.Name = "NumericUpDown160"
+        Me.NumericUpDown160.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown160.TabIndex = 30
+        Me.NumericUpDown160.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown160.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.NumericUpDown161.DecimalPlaces = 1
+        Me.NumericUpDown161.Location = New System.Drawing.Point(58, 46)
+        Me.NumericUpDown161.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown161.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown161.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown161.Name = "NumericUpDown161"
+        Me.NumericUpDown161.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown161.TabIndex = 29
+        Me.NumericUpDown161.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown161.Value = New Decimal(New Integer() {270, 0, 0, 0})
+        Me.Label315.BackColor = System.Drawing.Color.White
+        Me.Label315.Location = New System.Drawing.Point(256, 26)
+        Me.Label315.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label315.Name = "Label315"
+        Me.Label315.Size = New System.Drawing.Size(17, 11)
+        Me.Label315.TabIndex = 28
+        Me.Label315.Text = "dB"
+        Me.Label315.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NumericUpDown162.DecimalPlaces = 1
+        Me.NumericUpDown162.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown162.Location = New System.Drawing.Point(139, 4)
+        Me.NumericUpDown162.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown162.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDown162.Name = "NumericUpDown162"
+        Me.NumericUpDown162.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown162.TabIndex = 19
+        Me.NumericUpDown162.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown162.Value = New Decimal(New Integer() {30, 0, 0, 65536})
+        Me.TextBox72.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox72.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TextBox72.Location = New System.Drawing.Point(219, 26)
+        Me.TextBox72.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TextBox72.MaxLength = 5
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.Size = New System.Drawing.Size(37, 14)
+        Me.TextBox72.TabIndex = 27
+        Me.TextBox72.Text = "+0.0"
+        Me.TextBox72.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown163.DecimalPlaces = 1
+        Me.NumericUpDown163.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown163.Location = New System.Drawing.Point(217, 25)
+        Me.NumericUpDown163.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown163.Maximum = New Decimal(New Integer() {18, 0, 0, 0})
+        Me.NumericUpDown163.Minimum = New Decimal(New Integer() {18, 0, 0, -2147483648})
+        Me.NumericUpDown163.Name = "NumericUpDown163"
+        Me.NumericUpDown163.Size = New System.Drawing.Size(75, 21)
+        Me.NumericUpDown163.TabIndex = 26
+        Me.NumericUpDown163.Tag = ""
+        Me.NumericUpDown163.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown164.DecimalPlaces = 1
+        Me.NumericUpDown164.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.NumericUpDown164.Location = New System.Drawing.Point(58, 4)
+        Me.NumericUpDown164.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.NumericUpDown164.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.NumericUpDown164.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown164.Name = "NumericUpDown164"
+        Me.NumericUpDown164.Size = New System.Drawing.Size(78, 21)
+        Me.NumericUpDown164.TabIndex = 16
+        Me.NumericUpDown164.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown164.Value = New Decimal(New Integer() {477, 0, 0, 65536})
+        Me.NumericUpDown165.DecimalPlaces = 1
+        Me.NumericUpDown165.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumericUpDown165.Location = New System.Drawing.Point(139, 25)
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox59 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel69 As System.Windows.Forms.Panel
+    Friend WithEvents Panel68 As System.Windows.Forms.Panel
+    Friend WithEvents Panel54 As System.Windows.Forms.Panel
+    Friend WithEvents Panel90 As System.Windows.Forms.Panel
+    Friend WithEvents Panel89 As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Panel91 As System.Windows.Forms.Panel
+    Friend WithEvents Panel94 As System.Windows.Forms.Panel
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Panel93 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox60 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents BlueToothBt As System.Windows.Forms.Button
+    Friend WithEvents BlueToothMode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Panel99 As System.Windows.Forms.Panel
+    Friend WithEvents Panel98 As System.Windows.Forms.Panel
+    Friend WithEvents Panel97 As System.Windows.Forms.Panel
+    Friend WithEvents Panel100 As System.Windows.Forms.Panel
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Panel101 As System.Windows.Forms.Panel
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Panel102 As System.Windows.Forms.Panel
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Panel103 As System.Windows.Forms.Panel
+    Friend WithEvents Panel104 As System.Windows.Forms.Panel
+    Friend WithEvents Panel105 As System.Windows.Forms.Panel
+    Friend WithEvents Panel106 As System.Windows.Forms.Panel
+    Friend WithEvents Panel107 As System.Windows.Forms.Panel
+    Friend WithEvents Panel108 As System.Windows.Forms.Panel
+    Friend WithEvents Panel115 As System.Windows.Forms.Panel
+    Friend WithEvents Panel109 As System.Windows.Forms.Panel
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Panel110 As System.Windows.Forms.Panel
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Panel111 As System.Windows.Forms.Panel
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+End Class
