@@ -35,7 +35,16 @@ Module CreateCursor
         Dim tmp As IconInfo = New IconInfo
         ' This fills in the mask and colour bitmaps, so that only the hotspot and type need to
         ' change before rebuilding.
-        GetIconInfo(ptr, tmp)
+        Try
+            GetIconInfo(ptr, tmp)
+        Catch ex As EntryPointNotFoundException
+            ' Mono's user32 has no GetIconInfo/CreateIconIndirect: Mono's own cursor maker takes
+            ' the same bitmap and hotspot, on a 32x32 canvas (its X11 cursors need a width that is a
+            ' multiple of 8).
+            Dim img As New Bitmap(32, 32)
+            Graphics.FromImage(img).DrawImage(bmp, 0, 0, bmp.Width, bmp.Height)
+            Return New Cursor(CType(GetType(Cursor).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("DefineCursor", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {img, img, Color.White, Color.White, xHotSpot, yHotSpot}), IntPtr))
+        End Try
         tmp.xHotspot = xHotSpot
         tmp.yHotspot = yHotSpot
         tmp.fIcon = False

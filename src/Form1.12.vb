@@ -262,8 +262,9 @@ Partial Public Class Form1
 
         ' The curve holds Peqz points per pixel of width. Beishu is incremented before use, so
         ' point i gets X = (i+1)/Peqz; with Peqz = 2, point 0 sits at 0.5 and point 1 at 1.0.
-        ' PeqPmain and PeqPmainTemp must hold Peqn+1 points.
+        ' PeqPmain and PeqPmainTemp are sized here to hold Peqn+1 points.
         Peqn = W * Peqz
+        ReDim PeqPmain(Peqn), PeqPmainTemp(Peqn)
 
         Dim Beishu As Single = 0
         For i = 0 To Peqn

@@ -13,7 +13,7 @@ Partial Public Class Form1
         ' One is taken off so the border rectangle drawn with width w and height h, which covers
         ' w+1 by h+1 pixels, stays inside the client area.
         Dim w As Integer = TabPagePeqPictureBox.ClientSize.Width - 1
-        Dim h As Integer = TabPagePeqPictureBox.ClientSize.Height - 1
+        Dim h As Single = TabPagePeqPictureBox.ClientSize.Height - 1
         Dim center As PointF
         center.X = 0
         center.Y = h / 2

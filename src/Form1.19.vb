@@ -31,6 +31,77 @@ Partial Public Class Form1
     Dim CountForTxSaveData As UInt16
     Dim selectIndexDevice As UInt16
     Dim SearchDeviceIdCount As UInt16
+    Dim FontDelayFeet As String
+    Dim FontDelayMetres As String
+    Dim FontDelayMs As String                       '分别选择分别代表什么单位
+    Dim FontDeviceStatusSuccess As String           ''设备连接成功
+    Dim FontOff As String
+    Dim FontOn As String
+    Public FontTongBu As String '同步中。。。
+    Dim GainBt() As Button
+    Private GainMuteBt() As Button
+    Private GainOutPhase() As Button
+    Dim GainPictureBox() As PictureBox
+    Private GainStrData() As String
+    Dim GainVolMaxBt() As Button
+    Dim GainVolMaxNum() As NumericUpDown
+    Friend WithEvents GroupBox61 As GroupBox
+    Friend WithEvents Label183 As Label
+    Friend WithEvents Label184 As Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Dim PictureBoxGainG As Graphics
+    Dim PictureBoxGainImage As Bitmap
+    Dim jiange As Single
+    Dim startMove
+    Dim BtSpeakers() As ToolStripMenuItem
+    Dim Btitle() As Button
+    Dim DelayLabel() As Label
+    Dim DelayTimeMs() As Decimal
+    Dim DelayValue() As NumericUpDown
+    Dim DeviceMcuId As String
+    Dim DeviceName As String
+    Dim DeviceNum As Short
+    Dim DeviceStatusSuccess As String
+    Dim FontDeviceLink As String
+    Dim FontDeviceStatusError As String
+    Dim FrmMy As Form1
+    Dim GroupBoxMain() As GroupBox
+    Dim InputALevelLabel() As Label
+    Dim InputBLevelLabel() As Label
+    Dim InputCLevelLabel() As Label
+    Dim InputDLevelLabel() As Label
+    Dim OutputALevelLabel() As Label
+    Dim OutputBLevelLabel() As Label
+    Dim OutputCLevelLabel() As Label
+    Dim OutputDLevelLabel() As Label
+    Dim PeqBtBypass As Button
+    Dim PeqBtResetAllPeq As Button
+    Dim PeqG
+    Dim PeqbgImage As Bitmap
+    Dim RoutePreBt() As Button
+    Dim RouteVol() As NumericUpDown
+    Dim Rs232RxData As ArrayList
+    Dim Rs232RxStop As Boolean
+    Dim Rs232TxData As ArrayList
+    Dim Rs232_thread As Threading.Thread
+    Dim RxStop As Boolean
+    Dim SendDataOkFlag As Integer
+    Dim VolLevel() As Single
+    Dim W As Integer
+    Dim WiFiCount As Integer
+    Public closeTime As Integer
+    Dim countForMsgFlash As Integer
+    Dim openFileTongBu As Integer
+    Dim sendDataTemp As String
+    Dim setRoutePreMsgBoxMsg As String
+    Dim setRoutePreMsgBoxTitle As String
+    Dim setWiFiMsgBoxMsg As String
+    Dim setWiFiMsgBoxTitle As String
+    Dim softVer As String
+    Dim usbRunStatus As Boolean
+    Dim usbSearchDeviceThread As Threading.Thread
+    Dim usbToMcuCount As Short
+    Dim HID As USBHid
     ''' <summary>
     ''' The new text comes back through the shared reN field after the ReName dialog closes. It is
     ''' saved under the ID minus one, the same key AddDevice reads, so ID 5 is stored as

@@ -26,7 +26,6 @@ Partial Class Form1
     Friend WithEvents MFEditText As System.Windows.Forms.TextBox
     Friend WithEvents ChannelLabel As System.Windows.Forms.Label
     Public WithEvents BtUsbTestData As System.Windows.Forms.Button
-    Friend WithEvents TestMode As System.Windows.Forms.CheckBox
     Public WithEvents BtTestDataToWave As System.Windows.Forms.Button
     Friend WithEvents saveToDeviceToolStripTextBox As System.Windows.Forms.ToolStripMenuItem
 End Class

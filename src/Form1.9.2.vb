@@ -32,10 +32,7 @@ Partial Public Class Form1
     ''' These are distinct delegate types, so a showWdata value cannot be stored in a showStrData
     ''' variable even though their signatures match.
     ''' </summary>
-    Private Delegate Sub showRdata()
     ''' <summary>
     ''' ByRef lets the target method replace the caller's string, not only read it.
     ''' </summary>
-    Private Delegate Sub showWdata(ByRef s As String)
-    Private Delegate Sub showStrData(ByRef s As String)
 End Class

@@ -3,7 +3,7 @@ Public Class Lock
     Public Label1Text0 = "请输入4位密码："
     Public Label1Text1 = "已锁定，请输入密码解锁："
     Public ChangePassWordBtText = "修改密码"
-    Dim AdminPasssWord As String = "LanveVel"
+    Friend AdminPasssWord As String = "LanveVel"
     Public Label2Text = "请输入原密码："
     Public Label3Text = "请输入新密码："
     Private Sub Lock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
