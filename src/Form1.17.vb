@@ -477,7 +477,9 @@ Partial Public Class Form1
         End If
         If showTongBuSw = 1 Then
             showTongBuSw = 0
-            Me.Invoke(New showData(AddressOf OpenTongBu))
+            ' Posted, so that this tick ends before the dialog's modal loop: Mono fires a timer
+            ' again only after its Tick returns, and the next tick closes the dialog.
+            Me.BeginInvoke(New showData(AddressOf OpenTongBu))
         ElseIf showTongBuSw = 2 Then
             showTongBuSw = 0
             Me.Invoke(New showData(AddressOf closeTongBu))

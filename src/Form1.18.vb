@@ -587,7 +587,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub checkModeFile(FileName As String)
-        If My.Computer.FileSystem.FileExists((FileName)) Then
+        If File.Exists(Path.GetFullPath(FileName)) Then
             zDebug("文件" & FileName & "已经存在")
             OpenFileFuc(FileName)
             showTongBuSw = 2

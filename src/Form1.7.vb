@@ -173,7 +173,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub checkFile(FileName As String)
-        If My.Computer.FileSystem.FileExists(FileName) Then
+        ' The full path lets Mono map the backslashes (MONO_IOMAP); a relative one is taken as is.
+        If File.Exists(Path.GetFullPath(FileName)) Then
             zDebug("文件" + FileName + "已经存在")
         Else
             zDebug("文件" + FileName + "不存在，马上创建")

@@ -203,7 +203,7 @@ Partial Public Class Form1
                     Dim fileIndex As Short = 0
                     ' This picks the first unused name: with XPro.dat and XPro0.dat present it
                     ' tries XPro0.dat, then stops at XPro1.dat.
-                    While (My.Computer.FileSystem.FileExists(userDatFileName) = True)
+                    While (File.Exists(Path.GetFullPath(userDatFileName)) = True)
                         userDatFileName = "user\" & DeviceName & fileIndex & ".dat"
                         fileIndex += 1
                     End While
