@@ -62,6 +62,23 @@ Public Class Running
         Return Ui(Function() GetType(Form1).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Form, args))
     End Function
 
+    ' The dialog that the program has open besides its main window (a MsgBox, TongBu, ReName,
+    ' Lock, ...), once it shows; Nothing if none shows in time.
+    Public Shared Function Dialog(Optional seconds As Integer = 10) As Form
+        Dim found As Form = Nothing
+        WaitUntil(Function()
+                      found = Ui(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f IsNot Form AndAlso f.Visible AndAlso f.Modal))
+                      Return found IsNot Nothing
+                  End Function, seconds)
+        Return found
+    End Function
+
+    ' Clicks the button with this text on the open dialog (a MsgBox's "Yes", "No", "OK", ...).
+    Public Shared Sub Answer(text As String)
+        Dim box As Form = Dialog()
+        Ui(Sub() box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick())
+    End Sub
+
     Public Shared Function WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
         Dim deadline = DateTime.Now.AddSeconds(seconds)
         Do
