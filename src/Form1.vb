@@ -170,7 +170,7 @@ Partial Public Class Form1
     Dim testZhuangYong As Integer = 0
     Dim TestMode As Integer = 0 '0:bt,1:usb 2:wifi
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs)
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
         SendData(TestText.Text)
     End Sub
     '保存状态
@@ -288,7 +288,7 @@ Partial Public Class Form1
     End Sub
 
     '打开文件
-    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         zOpenFile.Filter = "dat Documents(*.dat)|*.dat|txt Documents(*.txt)|*.txt|rpc Documents(*.rpc)|*.rpc|RTF Documents(*.rtf)|*.rtf|All Files(*.*)|*.*"
         zOpenFile.ShowDialog()
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class Form1
     End Sub
 
     '保存文件
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         zSaveFile.Filter = "dat Documents(*.dat)|*.dat|txt Documents (*.txt)|*.txt|rpc Documents(*.rpc)|*.rpc|RTF Documents(*.rtf)|*.rtf|Others(*.*)|*.*"
         zSaveFile.FileName = DeviceName & DeviceMcuId
         zSaveFile.ShowDialog()
@@ -607,7 +607,7 @@ Partial Public Class Form1
     End Sub
 
     '关闭软件
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
