@@ -207,11 +207,15 @@ Partial Public Class Form1
     Private Sub StartConnection()
         If mySocket Is Nothing Then
             Try
-                zDebug("正在连接到192.168.4.1:8060......")
+                ' The device's address; a line "WiFiAddress=host:port" in the save file points the
+                ' link elsewhere (e.g. at the device stand-in on this machine).
+                Dim WiFiAddress As String = ReadSaveFile("WiFiAddress")
+                If WiFiAddress = "" Then WiFiAddress = "192.168.4.1:8060"
+                zDebug("正在连接到" & WiFiAddress & "......")
                 mySocket = New System.Net.Sockets.Socket _
                     (AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)      ' 定义套接字类型必须在End Sub之前，不然可能会错
                 mySocket.Connect(New System.Net.IPEndPoint _
-                (System.Net.IPAddress.Parse("192.168.4.1"), 8060))    '定义侦听的端口号8060
+                (System.Net.IPAddress.Parse(Split(WiFiAddress, ":")(0)), Split(WiFiAddress, ":")(1)))    '定义侦听的端口号8060
                 zDebug("WiFi连接成功")
                 Me.Invoke(New showStrData(AddressOf showWiFiDataLabelMsg), FontDeviceStatusSuccess)
                 Dim Msg = New Thread(New ThreadStart(AddressOf WiFiReceived))
@@ -265,8 +269,12 @@ Partial Public Class Form1
             Debug.Write("showRdataTureWiFiSub异常：" + ex.ToString)
         End Try
     End Sub
+    ' The start of a frame that the last chunk ended inside: TCP keeps no frame boundaries.
+    Dim WiFiRxRest() As Byte = {}
     Private Sub showRdataTureWiFi(ByRef buffer() As Byte, ByRef len As Integer)     '使用WiFi接收到返回的数据
         Try
+            buffer = WiFiRxRest.Concat(buffer.Take(len + 1)).ToArray()
+            len = buffer.Length - 1
             Dim data(len) As Byte
             Dim msg As String = ""
             Dim i As Integer
@@ -293,6 +301,7 @@ Partial Public Class Form1
                     End If
                 End If
             Next
+            WiFiRxRest = buffer.Skip(dataEnd).ToArray()
         Catch ex As Exception
             Debug.Write("showRdataTureWiFi异常：" + ex.ToString)
             WiFiClose()
@@ -324,6 +333,7 @@ Partial Public Class Form1
     '第二个线程，用于实时接收数据，此线程里所有操作不能影响主线程
     Private Sub WiFiReceived()
         RxStop = False
+        WiFiRxRest = {}
         While RxStop = False
             Try
                 Dim buffer(4096) As Byte        '4097个字节数组储接收到的数据（字节格式）
@@ -331,7 +341,8 @@ Partial Public Class Form1
                 If len = 0 Then
                     Exit Sub
                 End If
-                Me.Invoke(New showStrWiFiData(AddressOf showRdataTureWiFi), buffer, len)        '用delegate方式实现跨线程调用控件
+                ' The second argument is the last index, not the length, as showRdataTureWiFi reads it.
+                Me.Invoke(New showStrWiFiData(AddressOf showRdataTureWiFi), buffer, len - 1)        '用delegate方式实现跨线程调用控件
                 WiFiCount = 0
             Catch er1 As Exception
                 Debug.Write("WiFiReceived异常：" + er1.ToString)
@@ -439,6 +450,7 @@ Partial Public Class Form1
             SearchBt.Enabled = True
             DeviceID = 0
             Dim newThread As Thread = New Thread(AddressOf StartConnection)                     ' 此线程去连接WiFi
+            newThread.Start()
         Catch ex As Exception
             zDebug("initWiFi异常：" + ex.ToString)
         End Try
