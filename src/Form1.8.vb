@@ -656,7 +656,7 @@ Partial Public Class Form1
 
 #Region "Delay"
     Private Sub initDelay()
-        ' DelayValue(i) is sent as address &H1040 + i, so the array order sets the device address.
+        ' DelayValue(i) is sent as address &H1050 + i, so the array order sets the device address.
         DelayValue(0) = NumericUpDown35
         DelayValue(1) = NumericUpDown36
         DelayValue(2) = NumericUpDown37
@@ -705,9 +705,9 @@ Partial Public Class Form1
                 ' its old value.
                 If DelayChangeFlag = 0 Then
                     DelayTimeMs(i) = getDelayMs(i)    '得到ms
-                    ' For example, i = 4 gives address "1044", followed by the delay in ms as
+                    ' For example, i = 4 gives address "1054", followed by the delay in ms as
                     ' decimal text.
-                    SendData(String.Format("{0:X4}", &H1040 + i) & " 00 01 " & DelayTimeMs(i))
+                    SendData(String.Format("{0:X4}", &H1050 + i) & " 00 01 " & DelayTimeMs(i))
                 End If
                 Exit For
             End If
