@@ -625,8 +625,8 @@ Partial Public Class Form1
         AddHandler PeqEqDataHPFc.GotFocus, AddressOf PeqEqDataFc_GotFocus
         AddHandler PeqEqDataLPFc.GotFocus, AddressOf PeqEqDataFc_GotFocus
 
-        AddHandler PeqEqDataHPFilter.TextChanged, AddressOf PeqEqDataFc_ValueChanged
-        AddHandler PeqEqDataLPFilter.TextChanged, AddressOf PeqEqDataFc_ValueChanged
+        AddHandler PeqEqDataHPFilter.SelectedIndexChanged, AddressOf PeqEqDataFc_ValueChanged
+        AddHandler PeqEqDataLPFilter.SelectedIndexChanged, AddressOf PeqEqDataFc_ValueChanged
 
         AddHandler PeqEqDataHPFilter.GotFocus, AddressOf PeqEqDataFc_GotFocus
         AddHandler PeqEqDataLPFilter.GotFocus, AddressOf PeqEqDataFc_GotFocus
@@ -637,8 +637,8 @@ Partial Public Class Form1
         AddHandler PeqEqDataHPFilter.MouseWheel, AddressOf PeqEqDataFc_MouseWheel
         AddHandler PeqEqDataLPFilter.MouseWheel, AddressOf PeqEqDataFc_MouseWheel
 
-        ' The filter boxes' TextChanged handlers are already wired, so these assignments can run
-        ' PeqEqDataFc_ValueChanged while Peqsw is still 0.
+        ' The filter boxes' SelectedIndexChanged handlers are already wired, so these assignments
+        ' can run PeqEqDataFc_ValueChanged while Peqsw is still 0.
         PeqEqDataHPFilter.Text = PeqEqDataHPFilter.Items(0)
         PeqEqDataLPFilter.Text = PeqEqDataLPFilter.Items(0)
 
