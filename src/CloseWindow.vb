@@ -22,6 +22,7 @@ Public Class CloseWindow
                 Next
             Next
         Next
+        Timer1.Start()
     End Sub
 
     ''' <summary>

@@ -557,6 +557,8 @@ Partial Public Class Form1
             If closeCount = 0 Then
                 usbClose()
                 Rs232Close()
+                ' Application.Exit raises Closing again, and Form1_Closing would cancel it.
+                RemoveHandler Closing, AddressOf Form1_Closing
                 Application.Exit()
             End If
         End If
