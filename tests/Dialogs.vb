@@ -1,0 +1,96 @@
+Imports System.Reflection
+
+' The program's message boxes, file dialogs and sync dialog as these tests drive them.
+Public Module Dialogs
+    ' The text of the message box that opens next (Mono's MessageBoxForm keeps it in msgbox_text).
+    Public Function Message(Optional seconds As Integer = 20) As String
+        Dim box As Form = Nothing
+        Running.WaitUntil(Function()
+                              box = Running.Ui(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm"))
+                              Return box IsNot Nothing
+                          End Function, seconds)
+        If box Is Nothing Then Return Nothing
+        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+    End Function
+
+    ' Posts an action that opens the program's dialogs (a menu click). The result turns True once
+    ' the action has returned (its dialogs, and a sync dialog that a load opens, have closed) and the
+    ' program has handled the sync-dialog close it may have asked for (showTongBuSw back to 0).
+    Public Function Begin(action As Action) As Func(Of Boolean)
+        Dim done As Boolean = False
+        Running.Post(Sub()
+                         action()
+                         done = True
+                     End Sub)
+        Return Function() done AndAlso CInt(Running.Field("showTongBuSw")) = 0
+    End Function
+
+    ' Types a file name into the open file dialog and clicks its Open or Save button, as a user does.
+    ' The click is posted: FileOk runs the program's load or save, which may open a dialog of its own.
+    Public Sub ChooseFile(fileName As String, button As String)
+        Dim box As Form = Running.Dialog(20)
+        Running.Ui(Sub() box.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName)
+        Dim accept As Button = Running.Ui(Function() box.Controls.OfType(Of Button).First(Function(b) b.Text = button))
+        Running.Post(Sub() accept.PerformClick())
+    End Sub
+
+    ' Waits until no dialog is open over the main window, its modal loop has ended (Mono refuses to
+    ' show a dialog again before) and the window takes clicks again (a modal dialog disables it).
+    Public Function NoneOpen(Optional seconds As Integer = 30) As Boolean
+        Return Running.WaitUntil(Function() Running.Ui(Function() Running.Form.Enabled AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) f IsNot Running.Form AndAlso f.Modal)), seconds)
+    End Function
+
+    ' Closes the sync dialog that test mode opens: the stand-in sends no sync for 0610, so it stays
+    ' open (the program may also have closed it already).
+    Public Sub CloseSync()
+        Dim box As Form = Nothing
+        Running.WaitUntil(Function()
+                              box = Running.Ui(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Name = "TongBu"))
+                              Return box IsNot Nothing
+                          End Function, 10)
+        If box IsNot Nothing Then Running.Ui(Sub() box.Close())
+        Assert.True(NoneOpen())
+    End Sub
+
+    ' Waits until the program has selected the stand-in device ("Device Connected") and the sync
+    ' that follows has ended (the stand-in has sent "sync done", no dialog is open). The start
+    ' selects it only when the 060F answer comes back within one 100 ms tick of the search; when it
+    ' did not, the device's button in the device list is clicked, as a user does.
+    Public Sub Connected()
+        Dim connected As Func(Of Boolean) = Function() Running.Ui(Function() Running.Form.LabelMsg.Text) = CStr(Running.Field("DeviceStatusSuccess"))
+        If Not Running.WaitUntil(connected, 30) Then
+            Running.Ui(Sub() Running.Form.BtSystemset.PerformClick())
+            Click(CType(CType(Running.Field("DeviceList"), ArrayList)(0), Button))
+        End If
+        Assert.True(Running.WaitUntil(connected, 60))
+        Assert.True(Running.WaitUntil(Function() Device.Records().Any(Function(r) r.StartsWith("TX usb id=1 addr=0000 cmd=01 n=1 2")), 60))
+        Assert.True(NoneOpen(60))
+    End Sub
+
+    ' Clicks a button as the program's own message loop would: posted, since code run through
+    ' Running.Ui (Invoke) sees other default instances (My.Forms keeps them in the caller's call
+    ' context under Mono), then waits until the click has been handled or has opened a dialog.
+    Public Sub Click(button As Button)
+        Running.Post(Sub() button.PerformClick())
+        Running.Ui(Sub()
+                   End Sub)
+    End Sub
+
+    Public Sub Click(item As ToolStripItem)
+        Running.Post(Sub() item.PerformClick())
+        Running.Ui(Sub()
+                   End Sub)
+    End Sub
+
+    ' The start's step that reads save.save again (checkFile), run in the program's own context.
+    Public Sub CheckSaveFile()
+        Running.Post(Sub() Running.CallPrivate("checkFile", "Resources\save.save"))
+        Running.Ui(Sub()
+                   End Sub)
+    End Sub
+
+    ' A private array of the program's controls, e.g. "GainMuteBt".
+    Public Function Buttons(name As String) As Button()
+        Return CType(Running.Field(name), Button())
+    End Function
+End Module
