@@ -575,6 +575,10 @@ Partial Class Form1
         Me.ReNamePre6.Size = New System.Drawing.Size(87, 22)
         Me.ReNamePre6.Text = "重命名"
         '
+        'TimerV
+        '
+        Me.TimerV.Interval = 10
+        '
         'PowerBt
         '
         Me.PowerBt.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer))

@@ -326,7 +326,9 @@ Partial Public Class Form1
             If (usbToMcuCount = 0) Then
                 usbToMcuCount = usbToMcuRate
                 If usbToMcuData.Count = 0 Then
-                    If My.Application.OpenForms.Item("TongBu") IsNot Nothing Then
+                    ' Asked on the UI thread: under Mono, reading OpenForms here while a dialog
+                    ' opens or closes throws, and this thread has no Catch.
+                    If Invoke(New Func(Of Boolean)(Function() My.Application.OpenForms.Item("TongBu") IsNot Nothing)) Then
                         If openFileTongBu = 1 Then
                             openFileTongBu = 0
                             showTongBuSw = 2
