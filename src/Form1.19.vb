@@ -130,9 +130,10 @@ Partial Public Class Form1
     Private Sub AnalogToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AnalogToolStripMenuItem1.Click
         zDebug("Analog")
         ' Only the transport checked in BtSet is used. With none checked nothing is sent, but
-        ' SourceSelect below still changes.
+        ' SourceSelect below still changes. USB queues it as every other command, so that it does
+        ' not go out while the sender's report is in flight.
         If BtSet(0).Checked Then
-            SendData2(DeviceIdIndex(sIndex) & " 036B 00 01 0")
+            usbToMcuData.Add(DeviceIdIndex(sIndex) & " 036B 00 01 0")
         ElseIf BtSet(1).Checked Then
             SendWiFiData1(DeviceIdIndex(sIndex), "036B 00 01 0")
         ElseIf BtSet(2).Checked Then
@@ -147,7 +148,7 @@ Partial Public Class Form1
     Private Sub DigitalLToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DigitalLToolStripMenuItem1.Click
         zDebug("Digital L")
         If BtSet(0).Checked Then
-            SendData2(DeviceIdIndex(sIndex) & " 036B 00 01 1")
+            usbToMcuData.Add(DeviceIdIndex(sIndex) & " 036B 00 01 1")
         ElseIf BtSet(1).Checked Then
             SendWiFiData1(DeviceIdIndex(sIndex), "036B 00 01 01")
         ElseIf BtSet(2).Checked Then
@@ -161,7 +162,7 @@ Partial Public Class Form1
     Private Sub DigitalRToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DigitalRToolStripMenuItem1.Click
         zDebug("Digital R")
         If BtSet(0).Checked Then
-            SendData2(DeviceIdIndex(sIndex) & " 036B 00 01 2")
+            usbToMcuData.Add(DeviceIdIndex(sIndex) & " 036B 00 01 2")
         ElseIf BtSet(1).Checked Then
             SendWiFiData1(DeviceIdIndex(sIndex), "036B 00 01 2")
         ElseIf BtSet(2).Checked Then

@@ -326,9 +326,10 @@ Partial Public Class Form1
             If (usbToMcuCount = 0) Then
                 usbToMcuCount = usbToMcuRate
                 If usbToMcuData.Count = 0 Then
-                    ' Asked on the UI thread: under Mono, reading OpenForms here while a dialog
-                    ' opens or closes throws, and this thread has no Catch.
-                    If Invoke(New Func(Of Boolean)(Function() My.Application.OpenForms.Item("TongBu") IsNot Nothing)) Then
+                    ' Asked on the UI thread and only while a file's data goes out: under Mono,
+                    ' reading OpenForms here while a dialog opens or closes throws, and this thread
+                    ' has no Catch.
+                    If openFileTongBu = 1 AndAlso CBool(Invoke(New Func(Of Boolean)(Function() My.Application.OpenForms.Item("TongBu") IsNot Nothing))) Then
                         If openFileTongBu = 1 Then
                             openFileTongBu = 0
                             showTongBuSw = 2
@@ -610,8 +611,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Polls HID.transferInProgress until it is 0. 1 moves to 100 (waiting), 2 means a reply is
-    ''' ready, 3 is a timeout, and 4 is an error that closes USB.
+    ''' Polls HID.transferInProgress until it is 0. 1 is waiting, 2 means a reply is ready, 3 is a
+    ''' timeout, and 4 is an error that closes USB.
     ''' </summary>
     Private Sub readFuc()
         Try
@@ -625,7 +626,8 @@ Partial Public Class Form1
 
                 Select Case HID.transferInProgress
                     Case 1
-                        HID.transferInProgress = 100
+                        ' Left as it is: the read's callback may set 2 at any moment, and a value
+                        ' written here would overwrite it, so that the reply is never handled.
                     Case 2
                         HID.transferInProgress = 0
 
