@@ -192,7 +192,8 @@ Public Module Links
     End Sub
 
     ' "set AAAA value [id]": stores the value and pushes it as a cmd-00 report from that unit (the
-    ' connected one by default) on every link in use; USB queues it for its next reply.
+    ' connected one by default) on every link in use; USB queues it for its next reply. A unit the
+    ' program is not connected to keeps it until the program connects to it.
     ' "get AAAA [id]": the stored value, or "none".
     Private Sub ControlClient(c As TcpClient)
         Using c
@@ -215,7 +216,7 @@ Public Module Links
                             answer = If(u.Regs.ContainsKey(a), u.Regs(a).ToString(CultureInfo.InvariantCulture), "none")
                         ElseIf p(0) = "set" Then
                             u.Regs(a) = Single.Parse(p(2), CultureInfo.InvariantCulture)
-                            push = New Frame(u.Id, a, 0, u.Regs(a))
+                            If u.Id = ConnectedId Then push = New Frame(u.Id, a, 0, u.Regs(a))
                             answer = "ok"
                         End If
                     End SyncLock
