@@ -139,8 +139,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SourceSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SourceSelect.SelectedIndexChanged
+        ' USB queues it as every other command: sent at once, it went out while another report was
+        ' in flight, and one of the two replies was lost.
         If BtSet(0).Checked = True Then
-            SendData2(CStr(CUInt(DeviceID)) + " 036B 00 01 " + SourceSelect.SelectedIndex.ToString)
+            usbToMcuData.Add(CStr(CUInt(DeviceID)) + " 036B 00 01 " + SourceSelect.SelectedIndex.ToString)
         ElseIf BtSet(1).Checked = True Then
             SendWiFiData1(DeviceID, "036B 00 01 " + SourceSelect.SelectedIndex.ToString)
         ElseIf BtSet(2).Checked = True Then
