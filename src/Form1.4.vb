@@ -326,8 +326,10 @@ Partial Public Class Form1
             If (usbToMcuCount = 0) Then
                 usbToMcuCount = usbToMcuRate
                 If usbToMcuData.Count = 0 Then
-                    If My.Application.OpenForms.Item("TongBu") IsNot Nothing Then
-                        If openFileTongBu = 1 Then
+                    ' The open-forms list is read from this thread only after a file open: Mono
+                    ' does not guard it, and a dialog opening or closing meanwhile throws here.
+                    If openFileTongBu = 1 Then
+                        If My.Application.OpenForms.Item("TongBu") IsNot Nothing Then
                             openFileTongBu = 0
                             showTongBuSw = 2
                         End If
