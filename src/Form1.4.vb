@@ -610,8 +610,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Polls HID.transferInProgress until it is 0. 1 moves to 100 (waiting), 2 means a reply is
-    ''' ready, 3 is a timeout, and 4 is an error that closes USB.
+    ''' Polls HID.transferInProgress until it is 0. 1 is waiting, 2 means a reply is ready, 3 is a
+    ''' timeout, and 4 is an error that closes USB.
     ''' </summary>
     Private Sub readFuc()
         Try
@@ -625,7 +625,8 @@ Partial Public Class Form1
 
                 Select Case HID.transferInProgress
                     Case 1
-                        HID.transferInProgress = 100
+                        ' Left at 1: the read's callback sets 2 on its own thread, and a write here
+                        ' could overwrite that 2, losing the reply and stopping every later send.
                     Case 2
                         HID.transferInProgress = 0
 
