@@ -17,9 +17,13 @@ Public Class PresetTests
     Public Sub New()
         artBefore = Running.Ui(Function() Art.GetValue(Nothing))
         Running.Ui(Sub() Art.SetValue(Nothing, New NamedArt(Global.ZalnoTro.My.Resources.Resources.ResourceManager)))
-        ' The program selects the last connected device when its search ends; on a slow machine
-        ' the search's last answer (060F) can come after that end, and then the device is chosen
-        ' as a user would, by its button.
+        Connect()
+    End Sub
+
+    ' The program selects the last connected device when its search ends; on a slow machine the
+    ' search's last answer (060F) can come after that end, and then the device is chosen as a user
+    ' would, by its button.
+    Private Shared Sub Connect()
         If Not Running.WaitUntil(AddressOf Connected, 60) Then
             Running.Ui(Sub() CType(CType(Running.Field("DeviceList"), ArrayList)(0), Button).PerformClick())
             Assert.True(Running.WaitUntil(AddressOf Connected, 60))
@@ -86,12 +90,21 @@ Public Class PresetTests
         End Try
     End Sub
 
+    ' Setting, USB off and on again: the menu is greyed while the link is closed.
     <Fact>
-    Public Sub SaveToDeviceSendsTheSlot()
+    Public Sub SaveToDeviceSendsTheSlotAndIsOfferedOnlyWhileConnected()
         Assert.True(Running.Ui(Function() Running.Form.saveToDeviceToolStripTextBox.Enabled))
         Dim mark As Integer = Device.Mark()
         Running.Ui(Sub() Running.Form.saveToMcu8.PerformClick())
         Assert.True(Device.Received(mark, "RX usb id=1 addr=0001 cmd=01 n=1 7", 30))
+        Try
+            Running.Ui(Sub() Running.Form.MenuSetUSB.PerformClick())
+            Assert.False(Running.Ui(Function() Running.Form.saveToDeviceToolStripTextBox.Enabled))
+        Finally
+            Running.Ui(Sub() Running.Form.MenuSetUSB.PerformClick())
+            Connect()
+        End Try
+        Assert.True(Running.Ui(Function() Running.Form.saveToDeviceToolStripTextBox.Enabled))
     End Sub
 
     <Fact>
@@ -121,8 +134,8 @@ Public Class PresetTests
         Assert.True(Synced(mark))
     End Sub
 
-    ' The advanced reset button shows only in test mode (another job); its Click is raised as a
-    ' click on it would.
+    ' The advanced reset button shows only in test mode (another job; turning it on or off waits
+    ' for a sync that the stand-in does not send), so its Click is raised as a click would.
     <Fact>
     Public Sub AdvancedResetAsksSendsItAndSyncs()
         Dim mark As Integer = Device.Mark()
