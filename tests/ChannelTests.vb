@@ -1,51 +1,6 @@
 Imports System.Drawing
 Imports System.Reflection
 
-' Helpers of the channel and system tests: the device link, the user's actions on controls (many
-' channel and matrix controls stay hidden, so the event is raised the way the program joins it)
-' and the stand-in's record of the selected device.
-Friend Module Act
-    ' Waits until the program has selected a device after its start-up search and the sync dialog
-    ' has closed. If the search ended without a selection, the user clicks the first device.
-    Public Sub Connected()
-        Dim ok = Function() Running.Ui(Function() Running.Form.LabelMsg.Text = CStr(Running.Field("DeviceStatusSuccess")) AndAlso
-                     Running.Form.FixDeviceIdBt.Enabled AndAlso CInt(Running.Field("showTongBuSw")) = 0 AndAlso Application.OpenForms("TongBu") Is Nothing)
-        Dim devices = Function() CType(Running.Field("DeviceList"), ArrayList).Cast(Of Button)().ToArray()
-        Running.WaitUntil(Function() CInt(Running.Field("SearchDeviceIdCount")) = 0 AndAlso devices().Length > 0, 60)
-        If Not Running.WaitUntil(ok, 5) AndAlso Not devices().Any(Function(b) Back(b) = Color.LimeGreen) Then
-            Running.Ui(Sub() devices()(0).PerformClick())
-        End If
-        Assert.True(Running.WaitUntil(ok, 60))
-    End Sub
-
-    ' Waits for the frame "addr=AAAA cmd=CC n=N values" from the selected device after mark.
-    Public Function Sent(mark As Integer, frame As String, Optional seconds As Integer = 30) As Boolean
-        Return Device.Received(mark, "RX usb id=" & Running.Field("DeviceID").ToString() & " addr=" & frame, seconds)
-    End Function
-
-    ' The device changes a register itself and tells the program.
-    Public Sub DeviceSets(addr As String, value As String)
-        Assert.Equal("ok", Device.Control("set " & addr & " " & value & " " & Running.Field("DeviceID").ToString()))
-    End Sub
-
-    ' Raises a control's event through its protected On... method, as a user's action does.
-    Public Sub Raise(c As Control, method As String, e As EventArgs)
-        Running.Ui(Sub() GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e}))
-    End Sub
-
-    Public Function Item(Of T)(array As String, i As Integer) As T
-        Return CType(Running.Field(array), T())(i)
-    End Function
-
-    Public Function Text(c As Control) As String
-        Return Running.Ui(Function() c.Text)
-    End Function
-
-    Public Function Back(c As Control) As Color
-        Return Running.Ui(Function() c.BackColor)
-    End Function
-End Module
-
 <Collection("Program")>
 Public Class ChannelTests
 

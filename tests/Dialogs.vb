@@ -52,21 +52,6 @@ Public Module Dialogs
         Assert.True(NoneOpen())
     End Sub
 
-    ' Waits until the program has selected the stand-in device ("Device Connected") and the sync
-    ' that follows has ended (the stand-in has sent "sync done", no dialog is open). The start
-    ' selects it only when the 060F answer comes back within one 100 ms tick of the search; when it
-    ' did not, the device's button in the device list is clicked, as a user does.
-    Public Sub Connected()
-        Dim connected As Func(Of Boolean) = Function() Running.Ui(Function() Running.Form.LabelMsg.Text) = CStr(Running.Field("DeviceStatusSuccess"))
-        If Not Running.WaitUntil(connected, 30) Then
-            Running.Ui(Sub() Running.Form.BtSystemset.PerformClick())
-            Click(CType(CType(Running.Field("DeviceList"), ArrayList)(0), Button))
-        End If
-        Assert.True(Running.WaitUntil(connected, 60))
-        Assert.True(Running.WaitUntil(Function() Device.Records().Any(Function(r) r.StartsWith("TX usb id=1 addr=0000 cmd=01 n=1 2")), 60))
-        Assert.True(NoneOpen(60))
-    End Sub
-
     ' Clicks a button as the program's own message loop would: posted, since code run through
     ' Running.Ui (Invoke) sees other default instances (My.Forms keeps them in the caller's call
     ' context under Mono), then waits until the click has been handled or has opened a dialog.

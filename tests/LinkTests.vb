@@ -14,7 +14,9 @@ Public Class LinkTests
         Dim save As String = Running.SaveFile()
         Dim mark As Integer = Device.Mark()
         Try
-            ' The program opens the last port it lists and searches there at once.
+            ' The search sits on the System Set page. The program opens the last port it lists and
+            ' searches there at once.
+            Running.Post(Sub() Running.Form.BtSystemset.PerformClick())
             Running.Post(Sub() Running.Form.MenuSetRS232.PerformClick())
             Running.WaitUntil(Function() Running.Dialog(0) IsNot Nothing OrElse Running.Ui(Function() Running.Form.SearchBt.Enabled AndAlso Running.Form.portnamebox.Visible))
             If Running.Dialog(0) IsNot Nothing Then Running.Answer("OK")
@@ -58,7 +60,7 @@ Public Class LinkTests
             listener.Stop()
             File.WriteAllText(SaveFilePath, save & "WiFiAddress=127.0.0.1:" & port & Environment.NewLine)
             Running.Post(Sub() Running.Form.MenuSetWiFi.PerformClick())
-            Assert.Equal("WiFi连接失败!请连接WiFi:X8Pro并重试", MessageText(Running.Dialog(30)))
+            Assert.Equal("WiFi连接失败!请连接WiFi:X8Pro并重试", Dialogs.Message(30))
             Running.Answer("OK")
             Assert.True(Running.WaitUntil(Function() Not Running.Ui(Function() Running.Form.MenuSetWiFi.Checked)))
         Finally
@@ -100,7 +102,7 @@ Public Class LinkTests
         Try
             Running.Ui(Sub() Running.Form.WiFiSNText.Text = "1234567")
             Running.Post(Sub() Running.Form.sysWiFiChangeBt.PerformClick())
-            Assert.Equal("Error:WiFi SN Length:8-16", MessageText(Running.Dialog()))
+            Assert.Equal("Error:WiFi SN Length:8-16", Dialogs.Message())
         Finally
             Dim box As Form = Running.Dialog(0)
             If box IsNot Nothing Then Running.Ui(Sub() box.Close())
@@ -137,11 +139,6 @@ Public Class LinkTests
     ' A record after mark on that link and direction, from any unit ID, that holds text.
     Private Shared Function Got(mark As Integer, linkDir As String, text As String, seconds As Integer) As Boolean
         Return Running.WaitUntil(Function() Device.Records().Skip(mark).Any(Function(r) r.StartsWith(linkDir & " id=") AndAlso r.Contains(" " & text)), seconds)
-    End Function
-
-    ' The text of a message box (Mono draws it; the form keeps it in msgbox_text).
-    Private Shared Function MessageText(box As Form) As String
-        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
     End Function
 
     Private Shared Sub BackToUsb(save As String)

@@ -130,7 +130,7 @@ Public Class LockTests
     ' controls show; a second click turns it off again.
     <Fact>
     Public Sub TestModeWordTurnsTestModeOn()
-        Dialogs.Connected()
+        Connected()
         Dim word As String = Running.SaveFile().Split(ControlChars.Lf).First(Function(l) l.StartsWith("testModeSn=")).Substring(11).Trim()
         Running.Ui(Sub() Running.Form.BtSystemset.PerformClick())
         Dim mark As Integer = Device.Mark()

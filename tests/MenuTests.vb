@@ -48,7 +48,7 @@ Public Class MenuTests
     ' Test=On in save.save shows the debug page, whose Send button sends the typed command.
     <Fact>
     Public Sub DebugPageSendsTheTypedCommand()
-        Dialogs.Connected()
+        Connected()
         Dim mark As Integer = Device.Mark()
         Try
             Running.Ui(Sub() Running.Form.WriteSaveFile("Test", "On"))

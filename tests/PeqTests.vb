@@ -263,41 +263,19 @@ Public Class PeqTests
         Running.CallPrivate("Btitle_Click", title, EventArgs.Empty)
     End Sub
 
-    Private Shared Sub Connected()
-        Dim up As Func(Of Boolean) = Function() Running.Ui(Function() Running.Form.LabelMsg.Text = CStr(Running.Field("DeviceStatusSuccess")) AndAlso
-                                                                    Application.OpenForms("TongBu") Is Nothing)
-        If Running.WaitUntil(up, 40) Then Return
-        ' The search steps every 100 ms and may end before the last-ID answer comes in on a busy
-        ' machine; then nothing is selected, and the user picks the device in the list.
-        Dim list As ArrayList = Running.Field("DeviceList")
-        If list.Count > 0 Then Running.CallPrivate("DeviceBt_Click", list(0), EventArgs.Empty)
-        Assert.True(Running.WaitUntil(up, 60))
-    End Sub
-
     ' Where band n's marker is drawn on the PEQ picture.
     Private Shared Function Marker(n As Integer) As PointF
         Return CType(Running.Field("PeqEqP"), PointF())(n)
     End Function
 
-    ' A mouse drag on the PEQ picture: the program reads the pressed button from
-    ' Control.MouseButtons, which Mono's X11 driver keeps in XplatUIX11.MouseState.
+    ' A mouse drag on the PEQ picture.
     Private Shared Sub Drag(button As MouseButtons, from As PointF, [to] As Point)
         Dim box = Running.Form.PictureBox18
-        Dim pressed = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("MouseState", BindingFlags.Static Or BindingFlags.NonPublic)
-        Running.Ui(Sub()
-                       pressed.SetValue(Nothing, button)
-                       Try
-                           Raise(box, "OnMouseDown", New MouseEventArgs(button, 1, CInt(from.X), CInt(from.Y), 0))
-                           Raise(box, "OnMouseMove", New MouseEventArgs(button, 0, [to].X, [to].Y, 0))
-                       Finally
-                           pressed.SetValue(Nothing, MouseButtons.None)
-                       End Try
-                       Raise(box, "OnMouseUp", New MouseEventArgs(button, 1, [to].X, [to].Y, 0))
-                   End Sub)
-    End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, e As MouseEventArgs)
-        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(c, {e})
+        Pressed(button, Sub()
+                            Raise(box, "OnMouseDown", New MouseEventArgs(button, 1, CInt(from.X), CInt(from.Y), 0))
+                            Raise(box, "OnMouseMove", New MouseEventArgs(button, 0, [to].X, [to].Y, 0))
+                        End Sub)
+        Raise(box, "OnMouseUp", New MouseEventArgs(button, 1, [to].X, [to].Y, 0))
     End Sub
 
     ' Typing into a number box: focus, text, Enter (the box parses and clamps its text).

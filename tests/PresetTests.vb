@@ -17,22 +17,8 @@ Public Class PresetTests
     Public Sub New()
         artBefore = Running.Ui(Function() Art.GetValue(Nothing))
         Running.Ui(Sub() Art.SetValue(Nothing, New NamedArt(Global.ZalnoTro.My.Resources.Resources.ResourceManager)))
-        Connect()
+        Connected()
     End Sub
-
-    ' The program selects the last connected device when its search ends; on a slow machine the
-    ' search's last answer (060F) can come after that end, and then the device is chosen as a user
-    ' would, by its button.
-    Private Shared Sub Connect()
-        If Not Running.WaitUntil(AddressOf Connected, 60) Then
-            Running.Ui(Sub() CType(CType(Running.Field("DeviceList"), ArrayList)(0), Button).PerformClick())
-            Assert.True(Running.WaitUntil(AddressOf Connected, 60))
-        End If
-    End Sub
-
-    Private Shared Function Connected() As Boolean
-        Return Running.Ui(Function() Running.Form.LabelMsg.Text = "Device Connected" AndAlso Application.OpenForms("TongBu") Is Nothing)
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Running.Ui(Sub() Art.SetValue(Nothing, artBefore))
@@ -64,12 +50,6 @@ Public Class PresetTests
                                   Running.Ui(Function() Application.OpenForms("TongBu") Is Nothing), 30)
     End Function
 
-    ' The message of the open MsgBox (Mono's message box keeps it in msgbox_text).
-    Private Shared Function Asked() As String
-        Dim box As Form = Running.Dialog()
-        Return Running.Ui(Function() CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
-    End Function
-
     <Fact>
     Public Sub RecallPresetAsksSendsItSyncsAndTurnsItsButtonGreen()
         Dim before As Short = CShort(Running.Field("currentMode"))
@@ -78,7 +58,7 @@ Public Class PresetTests
         Assert.True(Device.Received(mark, "RX usb id=1 addr=0001 cmd=01 n=1 5", 30))
         Try
             Running.Post(Sub() Running.Form.sysSetPre6.PerformClick())
-            Assert.Equal("Set User Pre2？", Asked())
+            Assert.Equal("Set User Pre2？", Dialogs.Message())
             Running.Answer("Yes")
             Assert.True(Device.Received(mark, "RX usb id=1 addr=0368 cmd=00 n=1 5", 30))
             Assert.True(Synced(mark))
@@ -102,7 +82,7 @@ Public Class PresetTests
             Assert.False(Running.Ui(Function() Running.Form.saveToDeviceToolStripTextBox.Enabled))
         Finally
             Running.Ui(Sub() Running.Form.MenuSetUSB.PerformClick())
-            Connect()
+            Connected()
         End Try
         Assert.True(Running.Ui(Function() Running.Form.saveToDeviceToolStripTextBox.Enabled))
     End Sub
@@ -128,7 +108,7 @@ Public Class PresetTests
     Public Sub ResetAsksSendsItAndSyncs()
         Dim mark As Integer = Device.Mark()
         Running.Post(Sub() Running.Form.sysResetBt.PerformClick())
-        Assert.Equal("Reset All?", Asked())
+        Assert.Equal("Reset All?", Dialogs.Message())
         Running.Answer("Yes")
         Assert.True(Device.Received(mark, "RX usb id=1 addr=0002 cmd=01 n=1 1", 30))
         Assert.True(Synced(mark))
@@ -140,7 +120,7 @@ Public Class PresetTests
     Public Sub AdvancedResetAsksSendsItAndSyncs()
         Dim mark As Integer = Device.Mark()
         Running.Post(Sub() GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Running.Form.sysHighResetBt, New Object() {EventArgs.Empty}))
-        Assert.Equal("Reset All?", Asked())
+        Assert.Equal("Reset All?", Dialogs.Message())
         Running.Answer("Yes")
         Assert.True(Device.Received(mark, "RX usb id=1 addr=0002 cmd=01 n=1 2", 30))
         Assert.True(Synced(mark))
@@ -168,7 +148,7 @@ Public Class PresetTests
             Device.Control("set 0602 1")
             Assert.True(Running.WaitUntil(Function() ArtOf(Running.Form.PowerBt) = "PowerGreen", 30))
             Running.Post(Sub() Running.Form.PowerBt.PerformClick())
-            Assert.Equal("Do you need to power off?", Asked())
+            Assert.Equal("Do you need to power off?", Dialogs.Message())
             Running.Answer("Yes")
             Assert.True(Device.Received(mark, "RX usb id=1 addr=0602 cmd=00 n=1 0", 30))
             Device.Control("set 0603 0")

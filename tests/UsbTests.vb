@@ -30,18 +30,9 @@ Public Class UsbTests
         Assert.True(Running.WaitUntil(Function() Running.Ui(Function() Application.OpenForms("TongBu") Is Nothing), 20))
     End Sub
 
-    ' A right click on b as the program sees it: its MouseDown handler reads Control.MouseButtons,
-    ' which Mono keeps in XplatUIX11.MouseState while a button is down.
+    ' A right click on b as the program sees it.
     Private Shared Sub RightClick(b As Control)
-        Dim state = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("MouseState", BindingFlags.Static Or BindingFlags.NonPublic)
-        Running.Ui(Sub()
-                       state.SetValue(Nothing, MouseButtons.Right)
-                       Try
-                           GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
-                       Finally
-                           state.SetValue(Nothing, MouseButtons.None)
-                       End Try
-                   End Sub)
+        Pressed(MouseButtons.Right, Sub() Raise(b, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
     End Sub
 
     ' Right click on the device button, Rename, type the name, OK.
@@ -53,12 +44,6 @@ Public Class UsbTests
         Running.Ui(Sub() box.ButtonOk.PerformClick())
         Assert.True(Running.WaitUntil(Function() Running.Ui(Function() b.Text) = name))
     End Sub
-
-    ' The text of the message box that the program has open.
-    Private Shared Function Message() As String
-        Dim box = Running.Dialog()
-        Return Running.Ui(Function() CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
-    End Function
 
     ' Search Device: IDs 1 to SearchMaxNum are probed (060D), a button appears for each ID the
     ' stand-in answers, and the last ID (060F) is connected again.
@@ -168,13 +153,13 @@ Public Class UsbTests
         Running.Ui(Sub() Running.Form.CurrentDeviceId.Value = id)
         Running.Ui(Sub() Running.Form.FixDeviceIdBt.PerformClick())
         Assert.True(Device.Received(mark, "RX usb id=1 addr=060E cmd=00 n=1 " & id))
-        Assert.Equal(text, Message())
+        Assert.Equal(text, Dialogs.Message())
         Running.Answer("OK")
         If id = 3 Then
             Assert.True(Running.WaitUntil(Function() Running.Ui(Function() d(0).Text) = "3"))
             Running.Ui(Sub() Running.Form.CurrentDeviceId.Value = 1)
             Running.Ui(Sub() Running.Form.FixDeviceIdBt.PerformClick())
-            Assert.Equal("ID修改成功，请重新联机", Message())
+            Assert.Equal("ID修改成功，请重新联机", Dialogs.Message())
             Running.Answer("OK")
             Assert.True(Running.WaitUntil(Function() Running.Ui(Function() d(0).Text) = "1"))
         Else
