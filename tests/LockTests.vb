@@ -22,6 +22,15 @@ Public Class LockTests
         Return box
     End Function
 
+    ' The new password typed twice, then OK.
+    Private Shared Sub NewPassword(box As Lock, first As String, second As String)
+        Running.Ui(Sub()
+                       box.TextSn.Text = first
+                       box.TextSn0.Text = second
+                   End Sub)
+        Dialogs.Click(box.ButtonOk)
+    End Sub
+
     Private Shared Sub Restore()
         Dialogs.NoneOpen()
         Running.Ui(Sub() Running.Form.WriteSaveFile("userSn", "NullNull"))
@@ -34,11 +43,7 @@ Public Class LockTests
     Public Sub LockUnlockAndChangePassword()
         Try
             Dim box As Lock = OpenLock()
-            Running.Ui(Sub()
-                           box.TextSn.Text = "1234"
-                           box.TextSn0.Text = "1234"
-                       End Sub)
-            Dialogs.Click(box.ButtonOk)
+            NewPassword(box, "1234", "1234")
             Assert.True(Running.Ui(Function() box.UnLockBt.Visible AndAlso Not Running.Form.Enabled))
             Assert.Contains("userSn=1234", Running.SaveFile())
             Running.Ui(Sub()
@@ -73,11 +78,7 @@ Public Class LockTests
     Public Sub NewPasswordIsRefused(first As String, second As String, message As String)
         Try
             Dim box As Lock = OpenLock()
-            Running.Ui(Sub()
-                           box.TextSn.Text = first
-                           box.TextSn0.Text = second
-                       End Sub)
-            Dialogs.Click(box.ButtonOk)
+            NewPassword(box, first, second)
             If message Is Nothing Then
                 Assert.Equal(Color.Red, Running.Ui(Function() box.Label1.ForeColor))
             Else
@@ -98,11 +99,7 @@ Public Class LockTests
     Public Sub WrongPasswordsAreRefused()
         Try
             Dim box As Lock = OpenLock()
-            Running.Ui(Sub()
-                           box.TextSn.Text = "1234"
-                           box.TextSn0.Text = "1234"
-                       End Sub)
-            Dialogs.Click(box.ButtonOk)
+            NewPassword(box, "1234", "1234")
             Running.Ui(Sub() box.TextSn.Text = "9999")
             Dialogs.Click(box.UnLockBt)
             Assert.Equal("PassWords Error!", Dialogs.Message())
