@@ -213,11 +213,12 @@ Partial Public Class Form1
                 ' link elsewhere (e.g. at the device stand-in on this machine).
                 Dim WiFiAddress As String = ReadSaveFile("WiFiAddress")
                 If WiFiAddress = "" Then WiFiAddress = "192.168.4.1:8060"
+                Dim hostPort() As String = Split(WiFiAddress, ":")
                 zDebug("正在连接到" & WiFiAddress & "......")
                 mySocket = New System.Net.Sockets.Socket _
                     (AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)      ' 定义套接字类型必须在End Sub之前，不然可能会错
                 mySocket.Connect(New System.Net.IPEndPoint _
-                (System.Net.IPAddress.Parse(Split(WiFiAddress, ":")(0)), Split(WiFiAddress, ":")(1)))    '定义侦听的端口号8060
+                (System.Net.IPAddress.Parse(hostPort(0)), hostPort(1)))    '定义侦听的端口号8060
                 zDebug("WiFi连接成功")
                 Me.Invoke(New showStrData(AddressOf showWiFiDataLabelMsg), FontDeviceStatusSuccess)
                 Dim Msg = New Thread(New ThreadStart(AddressOf WiFiReceived))
