@@ -5,12 +5,12 @@ Imports System.Reflection
 ' controls stay hidden, so the event is raised the way the program joins it) and the stand-in's
 ' record of the selected device.
 Friend Module Act
-    ' Waits until the program has selected a device after its start-up search, the sync has ended
-    ' (the ID change is enabled again) and no dialog is open. The start selects the last device
-    ' only when its 060F answer comes within one tick of the search; when a loaded machine makes
-    ' it miss that, the user clicks the first device.
+    ' Waits until the program has selected a device after its start-up search, no search runs (a
+    ' link that comes back starts one), the sync has ended (the ID change is enabled again) and no
+    ' dialog is open. The start selects the last device only when its 060F answer comes within one
+    ' tick of the search; when a loaded machine makes it miss that, the user clicks the first device.
     Public Sub Connected()
-        Dim ok = Function() Running.Ui(Function() Running.Form.LabelMsg.Text = CStr(Running.Field("DeviceStatusSuccess")) AndAlso
+        Dim ok = Function() Running.Ui(Function() Running.Form.LabelMsg.Text = CStr(Running.Field("DeviceStatusSuccess")) AndAlso CInt(Running.Field("SearchDeviceIdCount")) = 0 AndAlso
                      Running.Form.FixDeviceIdBt.Enabled AndAlso CInt(Running.Field("showTongBuSw")) = 0 AndAlso Application.OpenForms("TongBu") Is Nothing)
         Dim devices = Function() CType(Running.Field("DeviceList"), ArrayList).Cast(Of Button)().ToArray()
         Running.WaitUntil(Function() CInt(Running.Field("SearchDeviceIdCount")) = 0 AndAlso devices().Length > 0, 60)

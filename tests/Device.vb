@@ -19,7 +19,11 @@ Public Module Device
 
     ' Waits for a record after mark that starts with text, e.g. "RX usb id=1 addr=0369 cmd=00 n=1 -3".
     Public Function Received(mark As Integer, text As String, Optional seconds As Integer = 10) As Boolean
-        Return Running.WaitUntil(Function() Records().Skip(mark).Any(Function(r) r.StartsWith(text)), seconds)
+        Return Received(mark, Function(r) r.StartsWith(text), seconds)
+    End Function
+
+    Public Function Received(mark As Integer, match As Func(Of String, Boolean), seconds As Integer) As Boolean
+        Return Running.WaitUntil(Function() Records().Skip(mark).Any(match), seconds)
     End Function
 
     ' One line to the control port ("set AAAA value [id]", "get AAAA [id]") and its answer.

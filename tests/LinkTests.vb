@@ -138,7 +138,7 @@ Public Class LinkTests
 
     ' A record after mark on that link and direction, from any unit ID, that holds text.
     Private Shared Function Got(mark As Integer, linkDir As String, text As String, seconds As Integer) As Boolean
-        Return Running.WaitUntil(Function() Device.Records().Skip(mark).Any(Function(r) r.StartsWith(linkDir & " id=") AndAlso r.Contains(" " & text)), seconds)
+        Return Device.Received(mark, Function(r) r.StartsWith(linkDir & " id=") AndAlso r.Contains(" " & text), seconds)
     End Function
 
     Private Shared Sub BackToUsb(save As String)

@@ -318,6 +318,6 @@ Public Class PeqTests
     End Sub
 
     Private Shared Function Received(mark As Integer, start As String, [end] As String) As Boolean
-        Return Running.WaitUntil(Function() Device.Records().Skip(mark).Any(Function(r) r.StartsWith(start) AndAlso r.EndsWith([end])), 30)
+        Return Device.Received(mark, Function(r) r.StartsWith(start) AndAlso r.EndsWith([end]), 30)
     End Function
 End Class

@@ -7,9 +7,11 @@ Imports System.Reflection
 Public Class UsbTests
 
     ' The device buttons (IDs 1 and 2) once the search is over and ID 1 is connected and in sync.
-    ' The search connects the last ID (060F) only if its answer comes within one tick; where a
-    ' loaded machine makes the start miss it, ID 1 is clicked as a user would (unless auto).
+    ' Unless auto, ID 1 is clicked as a user would where the start missed the last ID (Connected).
+    ' Other tests' edits are taken as saved, so that a device click does not ask to save them first
+    ' (that question would wait for an answer inside SelectDevice's call).
     Private Shared Function Devices(Optional auto As Boolean = False) As Button()
+        Running.Ui(Sub() Running.Form.userChangeDspData = 0)
         Dim state = Function() Running.Ui(Function()
                                               Dim list = CType(Running.Field("DeviceList"), ArrayList)
                                               Return String.Join(" ", Running.Field("SearchDeviceIdCount"), list.Count,
@@ -17,10 +19,9 @@ Public Class UsbTests
                                                                  Running.Form.LabelMsg.Text, Application.OpenForms.Count)
                                           End Function)
         Running.WaitUntil(Function() state().StartsWith("0 2 "), 30)
-        Dim found = Running.Ui(Function() CType(Running.Field("DeviceList"), ArrayList).Cast(Of Button).ToArray())
-        If Not auto AndAlso state().StartsWith("0 2 Highlight") Then SelectDevice(found(0))
+        If Not auto Then Connected()
         Assert.True(Running.WaitUntil(Function() state() = "0 2 LimeGreen Device Connected 1", 30), state())
-        Return found
+        Return Running.Ui(Function() CType(Running.Field("DeviceList"), ArrayList).Cast(Of Button).ToArray())
     End Function
 
     ' A user's click on a device button: the sync dialog opens, then closes on sync done.
