@@ -252,7 +252,9 @@ Partial Public Class Form1
                     ' Reloading searchCount to 10 stops the next search until the count is brought
                     ' back to 0.
                     searchCount = 10
-                    TimerV.Stop()
+                    ' On the UI thread, as every control here: Mono's timer list is not shared
+                    ' safely with another thread, and the UI loop ended on it.
+                    Invoke(New MethodInvoker(AddressOf TimerV.Stop))
                     If HID.FindTheHid() Then
                         ' Controls are changed through Invoke because this runs on a worker
                         ' thread.
@@ -359,8 +361,9 @@ Partial Public Class Form1
             End If
 
         End While
-        ' Reached once the device is no longer detected.
-        TimerV.Stop()
+        ' Reached once the device is no longer detected. On the UI thread, as above, unless the
+        ' window is already gone (the exit closes USB too).
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf TimerV.Stop))
     End Sub
 
     Private Sub OpenMsgBox()
