@@ -268,14 +268,15 @@ Public Class PeqTests
         Return CType(Running.Field("PeqEqP"), PointF())(n)
     End Function
 
-    ' A mouse drag on the PEQ picture.
+    ' A mouse drag on the PEQ picture, in one go on the UI thread: the program drags until the mouse
+    ' goes up, so a move of the real pointer handled in between would move the band too.
     Private Shared Sub Drag(button As MouseButtons, from As PointF, [to] As Point)
         Dim box = Running.Form.PictureBox18
         Pressed(button, Sub()
                             Raise(box, "OnMouseDown", New MouseEventArgs(button, 1, CInt(from.X), CInt(from.Y), 0))
                             Raise(box, "OnMouseMove", New MouseEventArgs(button, 0, [to].X, [to].Y, 0))
+                            Raise(box, "OnMouseUp", New MouseEventArgs(button, 1, [to].X, [to].Y, 0))
                         End Sub)
-        Raise(box, "OnMouseUp", New MouseEventArgs(button, 1, [to].X, [to].Y, 0))
     End Sub
 
     ' Typing into a number box: focus, text, Enter (the box parses and clamps its text).
