@@ -1158,7 +1158,7 @@ Partial Class Form1
         Me.CheckBoxAuoMute.AutoSize = True
         Me.CheckBoxAuoMute.Checked = True
         Me.CheckBoxAuoMute.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxAuoMute.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBoxAuoMute.ForeColor = System.Drawing.Color.White
         Me.CheckBoxAuoMute.Location = New System.Drawing.Point(478, 23)
         Me.CheckBoxAuoMute.Name = "CheckBoxAuoMute"
         Me.CheckBoxAuoMute.Size = New System.Drawing.Size(78, 16)
@@ -1169,7 +1169,7 @@ Partial Class Form1
         'CheckBox46
         '
         Me.CheckBox46.AutoSize = True
-        Me.CheckBox46.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBox46.ForeColor = System.Drawing.Color.White
         Me.CheckBox46.Location = New System.Drawing.Point(356, 56)
         Me.CheckBox46.Name = "CheckBox46"
         Me.CheckBox46.Size = New System.Drawing.Size(60, 16)
@@ -1191,7 +1191,7 @@ Partial Class Form1
         'CheckBoxWhiteNoiseTest
         '
         Me.CheckBoxWhiteNoiseTest.AutoSize = True
-        Me.CheckBoxWhiteNoiseTest.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBoxWhiteNoiseTest.ForeColor = System.Drawing.Color.White
         Me.CheckBoxWhiteNoiseTest.Location = New System.Drawing.Point(7, 15)
         Me.CheckBoxWhiteNoiseTest.Name = "CheckBoxWhiteNoiseTest"
         Me.CheckBoxWhiteNoiseTest.Size = New System.Drawing.Size(120, 16)
@@ -1223,7 +1223,7 @@ Partial Class Form1
         'CheckBox15
         '
         Me.CheckBox15.AutoSize = True
-        Me.CheckBox15.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBox15.ForeColor = System.Drawing.Color.White
         Me.CheckBox15.Location = New System.Drawing.Point(356, 24)
         Me.CheckBox15.Name = "CheckBox15"
         Me.CheckBox15.Size = New System.Drawing.Size(72, 16)
@@ -1234,7 +1234,7 @@ Partial Class Form1
         'CheckBox14
         '
         Me.CheckBox14.AutoSize = True
-        Me.CheckBox14.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBox14.ForeColor = System.Drawing.Color.White
         Me.CheckBox14.Location = New System.Drawing.Point(233, 24)
         Me.CheckBox14.Name = "CheckBox14"
         Me.CheckBox14.Size = New System.Drawing.Size(72, 16)
@@ -1270,7 +1270,7 @@ Partial Class Form1
         Me.CheckBoxAutoPowerOnSw.AutoSize = True
         Me.CheckBoxAutoPowerOnSw.Checked = True
         Me.CheckBoxAutoPowerOnSw.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxAutoPowerOnSw.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBoxAutoPowerOnSw.ForeColor = System.Drawing.Color.White
         Me.CheckBoxAutoPowerOnSw.Location = New System.Drawing.Point(233, 56)
         Me.CheckBoxAutoPowerOnSw.Name = "CheckBoxAutoPowerOnSw"
         Me.CheckBoxAutoPowerOnSw.Size = New System.Drawing.Size(108, 16)
@@ -1340,7 +1340,7 @@ Partial Class Form1
         Me.CheckBoxAutoStandbySw.AutoSize = True
         Me.CheckBoxAutoStandbySw.Checked = True
         Me.CheckBoxAutoStandbySw.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxAutoStandbySw.ForeColor = System.Drawing.Color.Transparent
+        Me.CheckBoxAutoStandbySw.ForeColor = System.Drawing.Color.White
         Me.CheckBoxAutoStandbySw.Location = New System.Drawing.Point(15, 53)
         Me.CheckBoxAutoStandbySw.Name = "CheckBoxAutoStandbySw"
         Me.CheckBoxAutoStandbySw.Size = New System.Drawing.Size(108, 16)
