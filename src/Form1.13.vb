@@ -42,7 +42,7 @@ Partial Public Class Form1
     Dim LimiterAttackTimeValue() As Decimal
     Dim LimiterReleaseValue() As Decimal
 
-    ReadOnly poY As Single
+    Dim poY As Single
 
 #End Region
 
@@ -53,6 +53,10 @@ Partial Public Class Form1
 
 
         Peqsw = 0
+        ' The centre line and the dB scale follow the picture box as shown: AutoScaleMode.Font may
+        ' have scaled it from its designer size (H = 312) after the start.
+        H = TabPagePeqPictureBox.ClientSize.Height - 1
+        poY = H / 2
 
         Dim xi As Single = 0
         ' Runs Peqn+1 times, so PeqPmain needs at least Peqn+1 elements. Points are spaced 1/Peqz

@@ -65,6 +65,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PeqEqDataGain_ValueChanged(sender As Object, e As EventArgs)
+        For n = 0 To UBound(PeqEqP)
+            If sender.GetHashCode = PeqEqDataGain(n).GetHashCode Then PeqEqN = n
+        Next
         LabelStatusShow(sender)
         PeqDrawUpdate()
     End Sub
@@ -74,6 +77,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PeqsetEqTextColor() '设置均衡焦点对应色彩
+        ' A send still waiting in TimerSend (an edit of the band or filter being left) goes out
+        ' now, before the next one's send takes its place.
+        If TimerSend.Enabled AndAlso sendIndex = 1 Then
+            sendCount = 0
+            TimerSend_Tick(TimerSend, EventArgs.Empty)
+        End If
         If PeqEqDataHPFc.Focused Or PeqEqDataHPFilter.Focused Then
             ' Selecting a filter clears every band's highlight.
             PeqEqN = UBound(PeqEqP) + 1

@@ -21,6 +21,24 @@ Friend Module Act
         Assert.True(Dialogs.NoneOpen(60))
     End Sub
 
+    ' The test-mode word that the program keeps in save.save.
+    Public Function TestModeWord() As String
+        Return Running.SaveFile().Split(ControlChars.Lf).First(Function(l) l.StartsWith("testModeSn=")).Substring(11).Trim()
+    End Function
+
+    ' Test Mode on the System page with the word in its box (as a user's second click is), then
+    ' waits until the device's sync has closed the dialog that it opens.
+    Public Sub ToggleTestMode()
+        Dim mark = Device.Mark(), word = TestModeWord()
+        Running.Ui(Sub()
+                       Running.Form.BtSystemset.PerformClick()
+                       Running.Form.TextBoxTestModeSn.Text = word
+                   End Sub)
+        Dialogs.Click(Running.Form.BtTestMode)
+        Assert.True(Dialogs.Synced(mark))
+        Running.Ui(Sub() Running.Form.TextBoxTestModeSn.Text = "")
+    End Sub
+
     ' Runs a mouse action with a button held down as the program sees it: its handlers read
     ' Control.MouseButtons, which Mono's X11 driver keeps in XplatUIX11.MouseState.
     Public Sub Pressed(button As MouseButtons, action As Action)

@@ -40,17 +40,13 @@ Public Module Dialogs
         Return Running.WaitUntil(Function() Running.Ui(Function() Running.Form.Enabled AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) f IsNot Running.Form AndAlso f.Modal)), seconds)
     End Function
 
-    ' Closes the sync dialog that test mode opens: the stand-in sends no sync for 0610, so it stays
-    ' open (the program may also have closed it already).
-    Public Sub CloseSync()
-        Dim box As Form = Nothing
-        Running.WaitUntil(Function()
-                              box = Running.Ui(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Name = "TongBu"))
-                              Return box IsNot Nothing
-                          End Function, 10)
-        If box IsNot Nothing Then Running.Ui(Sub() box.Close())
-        Assert.True(NoneOpen())
-    End Sub
+    ' Waits until the device has answered with sync done (after mark), the program has closed its
+    ' sync dialog on that answer and the window takes input again.
+    Public Function Synced(mark As Integer) As Boolean
+        Return Device.Received(mark, "TX usb id=" & Running.Field("DeviceID").ToString() & " addr=0000 cmd=01 n=1 2", 30) AndAlso
+            Running.WaitUntil(Function() CInt(Running.Field("showTongBuSw")) = 0 AndAlso Running.Ui(Function() Application.OpenForms("TongBu") Is Nothing), 30) AndAlso
+            NoneOpen()
+    End Function
 
     ' Clicks a button as the program's own message loop would: posted, since code run through
     ' Running.Ui (Invoke) sees other default instances (My.Forms keeps them in the caller's call

@@ -123,29 +123,28 @@ Public Class LockTests
         End Try
     End Sub
 
-    ' The test-mode word from save.save turns test mode on: 0610 goes to the device and the advanced
-    ' controls show; a second click turns it off again.
+    ' The test-mode word from save.save turns test mode on: 0610 goes to the device, whose sync
+    ' closes the dialog, and the advanced controls show; a second click turns it off again.
     <Fact>
     Public Sub TestModeWordTurnsTestModeOn()
         Connected()
-        Dim word As String = Running.SaveFile().Split(ControlChars.Lf).First(Function(l) l.StartsWith("testModeSn=")).Substring(11).Trim()
         Running.Ui(Sub() Running.Form.BtSystemset.PerformClick())
         Dim mark As Integer = Device.Mark()
         Try
             Dialogs.Click(Running.Form.BtTestMode)
             Assert.True(Running.Ui(Function() Running.Form.PanelTestModeSn.Visible))
-            Running.Ui(Sub() Running.Form.TextBoxTestModeSn.Text = word)
+            Running.Ui(Sub() Running.Form.TextBoxTestModeSn.Text = TestModeWord())
             Dialogs.Click(Running.Form.BtTestModeSnOK)
             Assert.True(Device.Received(mark, "RX usb id=1 addr=0610 cmd=00 n=1 1", 30))
+            Assert.True(Dialogs.Synced(mark))
             Assert.Equal(Color.LimeGreen, Running.Ui(Function() Running.Form.BtTestMode.BackColor))
             Assert.True(Running.Ui(Function() Running.Form.sysHighResetBt.Visible))
-            Dialogs.CloseSync()
         Finally
             If CInt(Running.Field("TestMode")) = 1 Then
                 mark = Device.Mark()
                 Dialogs.Click(Running.Form.BtTestMode)
                 Assert.True(Device.Received(mark, "RX usb id=1 addr=0610 cmd=00 n=1 0", 30))
-                Dialogs.CloseSync()
+                Assert.True(Dialogs.Synced(mark))
             End If
             Running.Ui(Sub() Running.Form.TextBoxTestModeSn.Text = "")
         End Try

@@ -76,6 +76,58 @@ Public Class PeqTests
         End Try
     End Sub
 
+    ' A gain typed into band 3's box and left with Tab goes out in band 3's frame (&H6C), though
+    ' the next band's box takes the focus (and its send) right after; band 6's up arrow, clicked
+    ' while band 3 is current, sends band 6 (&H7E).
+    <Fact>
+    Public Sub GainLeftWithTabOrArrowReachesTheDevice()
+        Dim f = Running.Form
+        Dim back = Open(f.BtInputA, 0)
+        Dim gain = Value(f.NumericUpDown124), gain6 = Value(f.NumericUpDown133)
+        Try
+            Dim mark = Device.Mark()
+            Running.Ui(Sub()
+                           f.NumericUpDown124.Focus()
+                           f.NumericUpDown124.Text = "4"
+                       End Sub)
+            Running.Ui(Sub() f.SelectNextControl(f.NumericUpDown124, True, True, True, True))
+            Assert.True(Received(mark, "RX usb id=1 addr=006C cmd=00 n=6 ", " 4 0 0"))
+
+            Running.Ui(Sub() f.NumericUpDown124.Focus())
+            mark = Device.Mark()
+            Running.Ui(Sub() f.NumericUpDown133.UpButton())
+            Assert.True(Received(mark, "RX usb id=1 addr=007E cmd=00 n=6 ", String.Format(CultureInfo.InvariantCulture, " {0} 0 0", gain6 + 0.1D)))
+        Finally
+            SetValues(f.NumericUpDown124, gain, f.NumericUpDown133, gain6)
+            Stored(&H6F, gain) : Stored(&H81, gain6)
+            GoBack(back)
+        End Try
+    End Sub
+
+    ' The curve lies on the grid of the picture box as shown (the window's font scaling may have
+    ' made it taller than its designer size): flat on the 0 dB line (half the height), and band 3's
+    ' +6 dB peak at its marker, 6 h/36 above.
+    <Fact>
+    Public Sub CurveLiesOnTheGrid()
+        Dim f = Running.Form
+        Dim back = Open(f.BtInputA, 0)
+        Dim gain = Value(f.NumericUpDown124)
+        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
+        Dim curve = Function() CType(Running.Field("PeqPmain"), PointF()).Select(Function(p) p.Y).ToArray()
+        Try
+            Assert.All(curve(), Sub(y) Assert.Equal(h / 2, CDbl(y), 1.0))
+            Dim mark = Device.Mark()
+            TypeInto(f.NumericUpDown124, "6")
+            Assert.True(Received(mark, "RX usb id=1 addr=006C cmd=00 n=6 ", " 6 0 0"))
+            Assert.Equal(h / 2 - 6 * h / 36, CDbl(curve().Min()), 1.0)
+            Assert.Equal(h / 2 - 6 * h / 36, CDbl(Marker(2).Y), 1.0)
+        Finally
+            SetValues(f.NumericUpDown124, gain)
+            Stored(&H6F, gain)
+            GoBack(back)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PickedTypeAndFlatReachTheDevice()
         Dim f = Running.Form
@@ -100,15 +152,16 @@ Public Class PeqTests
         End Try
     End Sub
 
-    ' The crossover group shows in test mode, which the device reports (0610 = 1). Out HF is
-    ' channel 3: HP at &H5C, LP at &H5E.
+    ' The crossover group shows in test mode. Out HF is channel 3: HP at &H5C, LP at &H5E.
     <Fact>
     Public Sub CrossoverFcAndFilterReachTheDevice()
         Dim f = Running.Form
         Connected()
-        Device.Control("set 0610 1")
-        Assert.True(Running.WaitUntil(Function() Running.Field("TestMode") = 1, 30))
-        Dim back = Open(f.BtInputD, 3)
+        Dim back = Running.Ui(Function() CType(Running.Field("Btitle"), Button()).First(Function(b) b.BackColor = SystemColors.Highlight))
+        ToggleTestMode()
+        Assert.Equal(1, Running.Field("TestMode"))
+        Open(f.BtInputD, 3)
+        Assert.True(Running.Ui(Function() f.GroupBoxHLP.Visible))
         Dim hp = Value(f.NumericUpDown135), lp = Value(f.NumericUpDown134)
         Dim lpType = Running.Ui(Function() f.ComboBox6.SelectedIndex)
         Try
@@ -128,8 +181,7 @@ Public Class PeqTests
             Stored(&H5F, lpType)
             SetValues(f.NumericUpDown134, lp)
             Stored(&H5E, lp)
-            Device.Control("set 0610 0")
-            Running.WaitUntil(Function() Running.Field("TestMode") = 0, 30)
+            If CInt(Running.Field("TestMode")) = 1 Then ToggleTestMode()
             GoBack(back)
         End Try
     End Sub

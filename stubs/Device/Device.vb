@@ -155,6 +155,8 @@ Public Module Device
                         Else
                             q.Enqueue(New Frame(u.Id, 0, 1, 2))
                         End If
+                    ElseIf f.Addr = &H610 Then ' test mode on or off: the unit syncs again
+                        SendAll(u, q)
                     End If
             End Select
         Else
