@@ -157,10 +157,9 @@ Public Class PeqTests
     Public Sub CrossoverFcAndFilterReachTheDevice()
         Dim f = Running.Form
         Connected()
-        Dim back = Running.Ui(Function() CType(Running.Field("Btitle"), Button()).First(Function(b) b.BackColor = SystemColors.Highlight))
         ToggleTestMode()
         Assert.Equal(1, Running.Field("TestMode"))
-        Open(f.BtInputD, 3)
+        Dim back = Open(f.BtInputD, 3)
         Assert.True(Running.Ui(Function() f.GroupBoxHLP.Visible))
         Dim hp = Value(f.NumericUpDown135), lp = Value(f.NumericUpDown134)
         Dim lpType = Running.Ui(Function() f.ComboBox6.SelectedIndex)
