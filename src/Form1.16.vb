@@ -34,16 +34,16 @@ Partial Public Class Form1
             End If
             If p.Y < 0 Then
                 p.Y = 0
-            ElseIf p.Y > 312 Then
-                p.Y = 312
+            ElseIf p.Y > H Then
+                p.Y = H
             End If
             Dim gNumber As String
             ' Only bands carry gain; the high-pass and low-pass points move horizontally only.
             If PeqEqN < UBound(PeqEqP) + 1 Then
-                ' Y 0 to 312 maps linearly to +18 to -18 dB: Y 0 gives +18.0, 156 gives 0.0 and
-                ' 312 gives -18.0. The string is compared and assigned through implicit numeric
-                ' conversion.
-                gNumber = FormatNumber(18 - 36 * p.Y / 312, 1)
+                ' Y 0 to H (the box as shown, 312 at the designer size) maps linearly to +18 to
+                ' -18 dB: Y 0 gives +18.0, H / 2 gives 0.0 and H gives -18.0. The string is
+                ' compared and assigned through implicit numeric conversion.
+                gNumber = FormatNumber(18 - 36 * p.Y / H, 1)
                 If gNumber > PeqEqDataGain(PeqEqN).Maximum Then
                     gNumber = PeqEqDataGain(PeqEqN).Maximum
                 ElseIf gNumber < PeqEqDataGain(PeqEqN).Minimum Then

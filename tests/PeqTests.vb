@@ -13,13 +13,17 @@ Public Class PeqTests
         Dim f = Running.Form
         Dim back = Open(f.BtInputA, 0)
         Dim fc = Value(f.NumericUpDown120), gain = Value(f.NumericUpDown118)
+        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
         Try
             Dim mark = Device.Mark()
-            ' Pixel 456 is 1 kHz; Y 130 of the 312 px scale is +3 dB.
-            Drag(MouseButtons.Left, Marker(4), New Point(456, 130))
+            ' Pixel 456 is 1 kHz; the +3 dB grid line lies h / 36 * 3 above the centre of the box
+            ' as shown.
+            Dim y = CInt(h / 2 - h / 36 * 3)
+            Drag(MouseButtons.Left, Marker(4), New Point(456, y))
             Assert.True(Device.Received(mark, "RX usb id=1 addr=0078 cmd=00 n=6 1 1000 1.5 3 0 0", 30))
             Assert.Equal(1000D, Value(f.NumericUpDown120))
             Assert.Equal(3D, Value(f.NumericUpDown118))
+            Assert.Equal(y, CDbl(Marker(4).Y), 1.0)
             Dim curve As PointF() = Running.Field("PeqPmain")
             Assert.True(curve(456).Y < curve(0).Y - 10)
 
@@ -208,18 +212,20 @@ Public Class PeqTests
     End Sub
 
     ' A left drag past the picture stops at the band's Fc range (channel 3 above 2500 Hz,
-    ' channel 4 below) and at the gain range (-15 to +6 dB). Band 1 of each channel.
+    ' channel 4 below) and at the gain range (-15 to +6 dB). Band 1 of each channel. Y is given in
+    ' heights of the box as shown: 0.5 is its centre line (0 dB).
     <Theory>
-    <InlineData("BtInputA", 0, &H60, -50, -50, 10, 6)>
-    <InlineData("BtInputA", 0, &H60, 2000, 2000, 30000, -15)>
-    <InlineData("BtInputD", 3, &H180, -50, 156, 2500, 0)>
-    <InlineData("BtOutputA", 4, &H1E0, 2000, 156, 2500, 0)>
-    Public Sub LeftDragStopsAtTheBandsRanges(button As String, ch As Integer, addr As Integer, x As Integer, y As Integer, fc As Double, gain As Double)
+    <InlineData("BtInputA", 0, &H60, -50, -0.2, 10, 6)>
+    <InlineData("BtInputA", 0, &H60, 2000, 6, 30000, -15)>
+    <InlineData("BtInputD", 3, &H180, -50, 0.5, 2500, 0)>
+    <InlineData("BtOutputA", 4, &H1E0, 2000, 0.5, 2500, 0)>
+    Public Sub LeftDragStopsAtTheBandsRanges(button As String, ch As Integer, addr As Integer, x As Integer, y As Double, fc As Double, gain As Double)
         Dim f = Running.Form
         Dim back = Open(GetType(Form1).GetProperty(button, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ch)
         Dim oldFc = Value(f.NumericUpDown129), oldGain = Value(f.NumericUpDown132)
+        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
         Try
-            Drag(MouseButtons.Left, Marker(0), New Point(x, y))
+            Drag(MouseButtons.Left, Marker(0), New Point(x, CInt(y * h)))
             Assert.Equal(CDec(fc), Value(f.NumericUpDown129))
             Assert.Equal(CDec(gain), Value(f.NumericUpDown132))
         Finally
