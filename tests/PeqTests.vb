@@ -13,7 +13,7 @@ Public Class PeqTests
         Dim f = Running.Form
         Dim back = Open(f.BtInputA, 0)
         Dim fc = Value(f.NumericUpDown120), gain = Value(f.NumericUpDown118)
-        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
+        Dim h = BoxHeight()
         Try
             Dim mark = Device.Mark()
             ' Pixel 456 is 1 kHz; the +3 dB grid line lies h / 36 * 3 above the centre of the box
@@ -116,7 +116,7 @@ Public Class PeqTests
         Dim f = Running.Form
         Dim back = Open(f.BtInputA, 0)
         Dim gain = Value(f.NumericUpDown124)
-        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
+        Dim h = BoxHeight()
         Dim curve = Function() CType(Running.Field("PeqPmain"), PointF()).Select(Function(p) p.Y).ToArray()
         Try
             Assert.All(curve(), Sub(y) Assert.Equal(h / 2, CDbl(y), 1.0))
@@ -223,7 +223,7 @@ Public Class PeqTests
         Dim f = Running.Form
         Dim back = Open(GetType(Form1).GetProperty(button, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ch)
         Dim oldFc = Value(f.NumericUpDown129), oldGain = Value(f.NumericUpDown132)
-        Dim h As Single = Running.Ui(Function() f.PictureBox18.ClientSize.Height - 1)
+        Dim h = BoxHeight()
         Try
             Drag(MouseButtons.Left, Marker(0), New Point(x, CInt(y * h)))
             Assert.Equal(CDec(fc), Value(f.NumericUpDown129))
@@ -323,6 +323,12 @@ Public Class PeqTests
     ' Where band n's marker is drawn on the PEQ picture.
     Private Shared Function Marker(n As Integer) As PointF
         Return CType(Running.Field("PeqEqP"), PointF())(n)
+    End Function
+
+    ' The PEQ picture's scale height as shown (H in the program), which the font scaling may have
+    ' made taller than its designer 312.
+    Private Shared Function BoxHeight() As Single
+        Return Running.Ui(Function() Running.Form.PictureBox18.ClientSize.Height - 1)
     End Function
 
     ' A mouse drag on the PEQ picture, in one go on the UI thread: the program drags until the mouse
