@@ -100,6 +100,7 @@ Partial Public Class Form1
     Dim softVer As String
     Dim usbRunStatus As Boolean
     Dim usbSearchDeviceThread As Threading.Thread
+    Dim usbSendDataThread As Threading.Thread
     Dim usbToMcuCount As Short
     Dim HID As USBHid
     ''' <summary>

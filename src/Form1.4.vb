@@ -247,7 +247,9 @@ Partial Public Class Form1
     Private Sub usbSearchDevice()
 
         While usbRunStatus = True
-            If (Not HID.myDeviceDetected) Then
+            ' A new search waits until the last sender has seen the link close and ended: one
+            ' sender at a time, and its last step (stopping TimerV) comes before the new start.
+            If (Not HID.myDeviceDetected) AndAlso (usbSendDataThread Is Nothing OrElse Not usbSendDataThread.IsAlive) Then
                 If searchCount = 0 Then
                     ' Reloading searchCount to 10 stops the next search until the count is brought
                     ' back to 0.
@@ -283,7 +285,7 @@ Partial Public Class Form1
         If msg = FontDeviceStatusSuccess Then
             LabelMsg.ForeColor = Color.LimeGreen
             ' usbSendData runs only while HID.myDeviceDetected stays True.
-            Dim usbSendDataThread = New Threading.Thread(AddressOf usbSendData)
+            usbSendDataThread = New Threading.Thread(AddressOf usbSendData)
             usbSendDataThread.Start()
 
             ' Opens the one-packet-in-flight gate so the first queued packet can go out.

@@ -50,7 +50,10 @@ Public Class USBHid
         Try
             MyHid = New Hid
             ' The timer is Shared, so each call to Startup replaces the timer used by every
-            ' instance.
+            ' instance. One that still runs (a read was pending when the link closed) is stopped
+            ' first: OnReadTimeout's Stop would reach only the new one, and it would go on closing
+            ' the new link every 5 seconds.
+            If tmrReadTimeout IsNot Nothing Then tmrReadTimeout.Stop()
             tmrReadTimeout = New System.Timers.Timer(5000)
             AddHandler tmrReadTimeout.Elapsed, New ElapsedEventHandler(AddressOf OnReadTimeout)
             ' With a SynchronizingObject the Elapsed handler runs on that object's thread. If it

@@ -144,9 +144,11 @@ Public Class LinkTests
     Private Shared Sub BackToUsb(save As String)
         If Not Running.Ui(Function() Running.Form.MenuSetUSB.Checked) Then Running.Post(Sub() Running.Form.MenuSetUSB.PerformClick())
         Running.WaitUntil(Function() Running.Ui(Function() Running.Form.MenuSetUSB.Checked))
-        ' A link's receiving thread ends after the switch (WiFiReceived's Catch closes the link once
-        ' more, through the UI thread): let it, or it would close the next test's connection.
-        Threading.Thread.Sleep(2000)
+        ' Until USB has connected and synced again and the window takes clicks. The link left behind
+        ' has ended by then: its receiving thread closes it once more (WiFiReceived's Catch, through
+        ' the UI thread) at the switch, while the USB search waits out its count.
+        Synced()
+        Dialogs.NoneOpen()
         File.WriteAllText(SaveFilePath, save)
     End Sub
 End Class

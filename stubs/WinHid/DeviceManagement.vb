@@ -29,6 +29,9 @@ Public Class DeviceManagement
         Return True
     End Function
 
+    ' USBHid calls this last when it closes the device. On Windows the close has ended a read that
+    ' was pending on the handle; here that takes hanging up the handle's link (HidLink).
     Public Sub StopReceivingDeviceNotifications(ByVal deviceNotificationHandle As IntPtr)
+        HidLink.HangUpLast()
     End Sub
 End Class

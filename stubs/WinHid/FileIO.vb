@@ -1,6 +1,6 @@
 ' Stand-in for the Windows file API wrapper (kernel32 CreateFile) that USBHid calls; kernel32 is not
-' to be had here. Only the members USBHid calls. CreateFile opens the path with a FileStream, so that
-' the handle is one that Mono's FileStream can use, and keeps the path for Hid.
+' to be had here. Only the members USBHid calls. CreateFile opens a device with a FileStream, so that
+' the handle is one that Mono's FileStream can use, and keeps the device's path for Hid.
 Imports System.IO
 Imports System.Runtime.CompilerServices
 Imports Microsoft.Win32.SafeHandles
@@ -16,9 +16,12 @@ Public Class FileIO
 
     Public Shared Function CreateFile(ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As IntPtr, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As Integer) As SafeFileHandle
         Try
-            Dim stream As New FileStream(lpFileName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            ' The handle reads and writes a pseudo-terminal of its own, joined to the device (HidLink).
+            Dim link As New HidLink(lpFileName)
+            Dim stream As New FileStream(link.OwnPath, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
             ' The handle outlives this stream: the caller closes it.
             GC.SuppressFinalize(stream)
+            link.Start()
             paths.Add(stream.SafeFileHandle, lpFileName)
             Return stream.SafeFileHandle
         Catch ex As Exception
