@@ -15,6 +15,14 @@ Module CreateCursor
     Private Function CreateIconIndirect(ByRef pIconInfo As IconInfo) As IntPtr
     End Function
 
+    <DllImport("user32.Dll", SetLastError:=True, ExactSpelling:=True)>
+    Private Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
+    End Function
+
+    <DllImport("gdi32.Dll", SetLastError:=True, ExactSpelling:=True)>
+    Private Function DeleteObject(ByVal hObject As IntPtr) As Boolean
+    End Function
+
     <DllImport("user32", EntryPoint:="LoadCursorFromFileA", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)>
     Function LoadCursorFromFile(ByVal lpFileName As String) As IntPtr
     End Function
@@ -48,8 +56,11 @@ Module CreateCursor
         tmp.xHotspot = xHotSpot
         tmp.yHotspot = yHotSpot
         tmp.fIcon = False
-        ptr = CreateIconIndirect(tmp)
-        Return New Cursor(ptr)
+        Dim hCursor As IntPtr = CreateIconIndirect(tmp)
+        DestroyIcon(ptr)
+        DeleteObject(tmp.hbmMask)
+        DeleteObject(tmp.hbmColor)
+        Return New Cursor(hCursor)
     End Function
     ''' <summary>
     ''' Returns a copy of the current cursor whose handle is replaced by the one loaded from the
@@ -59,6 +70,7 @@ Module CreateCursor
         Dim xx = New Cursor(Cursor.Current.Handle)
         Try
             Dim ptr As IntPtr = LoadCursorFromFile(MouseFilePath)
+            If ptr = IntPtr.Zero Then Throw New System.ComponentModel.Win32Exception(Marshal.GetLastWin32Error())
             ' Cursor offers no public way to adopt a raw handle, so its private handle field is
             ' set by reflection.
             xx.GetType.InvokeMember("handle", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.SetField, Nothing, xx, New Object() {ptr})
