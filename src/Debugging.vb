@@ -18,7 +18,7 @@ Friend NotInheritable Class Debugging
 
         ' System messages end in CR LF, so a return of 30 keeps chars 0 to 27; a zero return
         ' leaves the null buffer unchanged.
-        If nBufferLength > 2 Then sMessage = sMessage.Remove(nBufferLength - 2, 2)
+        If nBufferLength > 2 Then sMessage = sMessage.Substring(0, nBufferLength - 2)
 
         sMessage = vbNewLine & functionName & vbNewLine & "Result = " & sMessage & vbNewLine
         Return sMessage
