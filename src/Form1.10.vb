@@ -445,6 +445,7 @@ Partial Public Class Form1
         GainPictureBox(0).Height = jiange / 2 + jiange * 12 + 10
 
         PictureBoxGainImage = New Bitmap(GainPictureBox(0).Width, GainPictureBox(0).Height)        'create new bitmap in memory
+        If PictureBoxGainG IsNot Nothing Then PictureBoxGainG.Dispose()
         PictureBoxGainG = Graphics.FromImage(PictureBoxGainImage)                                    'define G as graphics of bitmap
         PictureBoxGainG.Clear(Color.Transparent)                                                    'make transparent
         Dim Bsh As SolidBrush = New SolidBrush(Color.White)
@@ -487,7 +488,9 @@ Partial Public Class Form1
         PictureBoxGainG.DrawLine(pa, 20, T + JJ * 12, 30, T + JJ * 12)
 
         ' The vertical bar runs from the +15 tick to 1 px past the -60 tick.
-        PictureBoxGainG.DrawLine(New Pen(Color.White, 3), 33, 5, 33, T + JJ * 12 + 1)
+        Using barPen As New Pen(Color.White, 3)
+            PictureBoxGainG.DrawLine(barPen, 33, 5, 33, T + JJ * 12 + 1)
+        End Using
 
         PictureBoxGainG.DrawLine(pa, 36, 5, 40, 5)
         PictureBoxGainG.DrawLine(pa, 36, T, 40, T)
@@ -509,6 +512,8 @@ Partial Public Class Form1
             GainPictureBox(I).Height = GainPictureBox(0).Height
             GainPictureBox(I).BackgroundImage = PictureBoxGainImage
         Next
+        Bsh.Dispose()
+        aFont.Dispose()
     End Sub
     '绘制picturebox2的坐标及文字(0 -6 ... -54 -60)
     Private Sub drawPictureBoxGain60dB0()
@@ -518,6 +523,7 @@ Partial Public Class Form1
         ' PictureBoxGainImage is overwritten here. Boxes given an earlier bitmap keep it through
         ' their BackgroundImage.
         PictureBoxGainImage = New Bitmap(GainPictureBox(12).Width, GainPictureBox(12).Height)        'create new bitmap in memory
+        If PictureBoxGainG IsNot Nothing Then PictureBoxGainG.Dispose()
         PictureBoxGainG = Graphics.FromImage(PictureBoxGainImage)                                    'define G as graphics of bitmap
         PictureBoxGainG.Clear(Color.Transparent)                                                    'make transparent
         Dim Bsh As SolidBrush = New SolidBrush(Color.White)
@@ -547,7 +553,9 @@ Partial Public Class Form1
         PictureBoxGainG.DrawLine(pa, 20, 5 + JJ * 8, 30, 5 + JJ * 8)
         PictureBoxGainG.DrawLine(pa, 20, 5 + JJ * 9, 30, 5 + JJ * 9)
         PictureBoxGainG.DrawLine(pa, 20, 5 + JJ * 10, 30, 5 + JJ * 10)
-        PictureBoxGainG.DrawLine(New Pen(Color.White, 3), 33, 5, 33, 5 + JJ * 10 + 1)
+        Using barPen As New Pen(Color.White, 3)
+            PictureBoxGainG.DrawLine(barPen, 33, 5, 33, 5 + JJ * 10 + 1)
+        End Using
         PictureBoxGainG.DrawLine(pa, 36, 5, 40, 5)
         PictureBoxGainG.DrawLine(pa, 36, 5 + JJ * 1, 40, 5 + JJ * 1)
         PictureBoxGainG.DrawLine(pa, 36, 5 + JJ * 2, 40, 5 + JJ * 2)
@@ -561,6 +569,8 @@ Partial Public Class Form1
         PictureBoxGainG.DrawLine(pa, 36, 5 + JJ * 10, 40, 5 + JJ * 10)
         GainPictureBox(12).Height = GainPictureBox(12).Height
         GainPictureBox(12).BackgroundImage = PictureBoxGainImage
+        Bsh.Dispose()
+        aFont.Dispose()
     End Sub
 #End Region
 
