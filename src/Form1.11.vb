@@ -10,10 +10,12 @@ Partial Public Class Form1
         GainPictureBox(0).Height = jiange * 11 + 10
 		
 		PictureBoxGainImage = New Bitmap(GainPictureBox(0).Width, GainPictureBox(0).Height)
+		If PictureBoxGainG IsNot Nothing Then PictureBoxGainG.Dispose()
 		PictureBoxGainG = Graphics.FromImage(PictureBoxGainImage)
 		PictureBoxGainG.Clear(Color.Transparent)
 		Dim mySolidBrush As New SolidBrush(Color.White)
-		Dim myFont As Font = New Font(New FontFamily(myFontName), 8, FontStyle.Regular, GraphicsUnit.Point)
+		Dim myFontFamily As New FontFamily(myFontName)
+		Dim myFont As Font = New Font(myFontFamily, 8, FontStyle.Regular, GraphicsUnit.Point)
 		Dim PenWhite As Pen = Pens.White
 		Dim DPY As Single = jiange
 		PictureBoxGainG.DrawString("+6", myFont, mySolidBrush, 6, 0)
@@ -32,10 +34,15 @@ Partial Public Class Form1
 			' Ticks start 5 px down so each lines up with its label.
 			PictureBoxGainG.DrawLine(PenWhite, 20, 5 + DPY * i, 30, 5 + DPY * i)
 		Next 
-        PictureBoxGainG.DrawLine(New Pen(Color.White, 3), 33, 5, 33, 5 + DPY * 11 + 1)
+        Using PenBar As New Pen(Color.White, 3)
+            PictureBoxGainG.DrawLine(PenBar, 33, 5, 33, 5 + DPY * 11 + 1)
+        End Using
 		For i As Integer = 0 To 11
 			PictureBoxGainG.DrawLine(PenWhite, 36, 5 + DPY * i, 40, 5 + DPY * i)
 		Next 
+		myFont.Dispose()
+		myFontFamily.Dispose()
+		mySolidBrush.Dispose()
 		Dim j As Integer
 		' One bitmap serves every box but the last index.
 		For j = 0 To UBound(GainPictureBox) - 1
@@ -51,10 +58,12 @@ Partial Public Class Form1
         GainPictureBox(3).Height = jiange * 11 - 1
 
         PictureBoxGainImage = New Bitmap(GainPictureBox(3).Width, GainPictureBox(3).Height)
+		If PictureBoxGainG IsNot Nothing Then PictureBoxGainG.Dispose()
 		PictureBoxGainG = Graphics.FromImage(PictureBoxGainImage)
 		PictureBoxGainG.Clear(Color.Transparent)
 		Dim mySolidBrush As New SolidBrush(Color.White)
-		Dim myFont As Font = New Font(New FontFamily(myFontName), 8, FontStyle.Regular, GraphicsUnit.Point)
+		Dim myFontFamily As New FontFamily(myFontName)
+		Dim myFont As Font = New Font(myFontFamily, 8, FontStyle.Regular, GraphicsUnit.Point)
 		Dim PenWhite As Pen = Pens.White
 		Dim DPY As Single = jiange
 		PictureBoxGainG.DrawString("+3", myFont, mySolidBrush, 6, 0)
@@ -79,7 +88,9 @@ Partial Public Class Form1
 			PictureBoxGainG.DrawLine(PenWhite, 20, 15 + DPY * i, 30, 15 + DPY * i)
 		Next 
 
-        PictureBoxGainG.DrawLine(New Pen(Color.White, 3), 33, 5, 33, 15 + DPY * 10 + 1)
+        Using PenBar As New Pen(Color.White, 3)
+            PictureBoxGainG.DrawLine(PenBar, 33, 5, 33, 15 + DPY * 10 + 1)
+        End Using
 		For i As Integer = 0 To 0
 			PictureBoxGainG.DrawLine(PenWhite, 36, 5 + DPY * i, 40, 5 + DPY * i)
 		Next 
@@ -87,6 +98,9 @@ Partial Public Class Form1
         For i As Integer = 1 To 10
 			PictureBoxGainG.DrawLine(PenWhite, 36, 15 + DPY * i, 40, 15 + DPY * i)
 		Next 
+		myFont.Dispose()
+		myFontFamily.Dispose()
+		mySolidBrush.Dispose()
 		' This scale is used only by channels 3 and 4.
 		For j = 3 To 4
 			GainPictureBox(j).Height = GainPictureBox(3).Height
@@ -175,7 +189,7 @@ Partial Public Class Form1
     End Sub
 	
 	Private Sub setPbGain()
-		If Trim(GainText(GainNum).Text) = "" Or Trim(GainText(GainNum).Text) = "+." Or Trim(GainText(GainNum).Text) = "-." Or Len(GainText(GainNum).Text) - Len(Replace(GainText(GainNum).Text, ".", "")) > 1 Then
+		If Trim(GainText(GainNum).Text) = "" Or Trim(GainText(GainNum).Text) = "+" Or Trim(GainText(GainNum).Text) = "-" Or Trim(GainText(GainNum).Text) = "+." Or Trim(GainText(GainNum).Text) = "-." Or Len(GainText(GainNum).Text) - Len(Replace(GainText(GainNum).Text, ".", "")) > 1 Then
 			errorShow()
 			Exit Sub
 		End If
@@ -254,14 +268,15 @@ Partial Public Class Form1
 	
 	Private Sub GainText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
 		If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(System.Windows.Forms.Keys.Back) Or e.KeyChar = "." Then
-			If e.KeyChar = "." And InStr(GainText(GainNum).Text, ".") > 0 Then
+			If e.KeyChar = "." And InStr(sender.Text, ".") > 0 Then
+				e.Handled = True
 				Exit Sub
 			End If
 			e.Handled = False
 			Exit Sub
 		End If
         If e.KeyChar = "+" Then
-            If InStr(GainText(GainNum).Text, "+") > 0 Then
+            If InStr(sender.Text, "+") > 0 Then
                 e.Handled = True
                 Exit Sub
             End If
@@ -269,7 +284,8 @@ Partial Public Class Form1
             Exit Sub
         End If
         If e.KeyChar = "-" Then
-            If InStr(GainText(GainNum).Text, "-") > 0 Then
+            If InStr(sender.Text, "-") > 0 Then
+                e.Handled = True
                 Exit Sub
             End If
             e.Handled = False
@@ -313,6 +329,10 @@ Partial Public Class Form1
                 Exit For
             End If
         Next
+        If Not IsNumeric(GainText(GainNum).Text) Then
+            errorShow()
+            Exit Sub
+        End If
         If e.Delta > 0 Then
 			GainText(GainNum).Text = GainText(GainNum).Text + 0.1
 			checkVolMax()
@@ -468,8 +488,9 @@ Partial Public Class Form1
     End Sub
 	
 	Private Sub checkVolMax()
-		If GainVolMaxBt(GainNum).Text = FontOn Then
-			' Applies only while the limit button shows FontOn. The text is compared as a number.
+		If GainVolMaxBt(GainNum).Text = FontOn AndAlso IsNumeric(GainText(GainNum).Text) Then
+			' Applies only while the limit button shows FontOn. The text is compared as a number;
+			' text that is no number is left to setPbGain, which refuses it.
 			If GainText(GainNum).Text > GainVolMaxNum(GainNum).Value Then
 				GainText(GainNum).Text = GainVolMaxNum(GainNum).Value
 			End If
