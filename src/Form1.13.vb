@@ -298,14 +298,14 @@ Partial Public Class Form1
         PeqEqDataQ(PeqEqN).Value = daQ
         PeqEqPingZhiCheck(PeqEqN).Checked = daPingZhi
 
+        PeqEqDataGain(PeqEqN).Value = daGain
+
         ' A checked PingZhi box computes the curve point with gain 0.
         If (PeqEqPingZhiCheck(PeqEqN).Checked = True) Then
             PeqsetEqPxyTemp(PeqEqN, PeqEqDataFc(PeqEqN).Value, PeqEqDataQ(PeqEqN).Value, 0, PeqEqType(PeqEqN).SelectedIndex)
         Else
             PeqsetEqPxyTemp(PeqEqN, PeqEqDataFc(PeqEqN).Value, PeqEqDataQ(PeqEqN).Value, PeqEqDataGain(PeqEqN).Value, PeqEqType(PeqEqN).SelectedIndex)
         End If
-
-        PeqEqDataGain(PeqEqN).Value = daGain
 
         Peqsw = 1
         Peqdraw(PeqEqN, PeqEqDataFc(PeqEqN).Value, PeqEqDataQ(PeqEqN).Value, PeqEqDataGain(PeqEqN).Value, PeqEqType(PeqEqN).SelectedIndex, False)
