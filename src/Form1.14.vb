@@ -32,6 +32,10 @@ Partial Public Class Form1
         PeqG.FillRectangle(brush2, New RectangleF(0, h / 4 + 1, w, h / 4))
         PeqG.FillRectangle(brush3, New RectangleF(0, h / 2 + 1, w, h / 4))
         PeqG.FillRectangle(brush4, New RectangleF(0, h / 4 * 3 + 1, w, h / 4))
+        brush1.Dispose()
+        brush2.Dispose()
+        brush3.Dispose()
+        brush4.Dispose()
 
         Dim pen1 As Pen = New Pen(Color.FromArgb(128, 128, 128, 128))
         ' Horizontal lines are h/12 apart, five on each side of the center line. The curves use
@@ -94,11 +98,14 @@ Partial Public Class Form1
         PeqG.DrawLine(Pens.Gray, center.X + 228 + 228 + 228 + 69, center.Y + h / 2 - 9, center.X + 228 + 228 + 228 + 69, center.Y + h / 2 - 1)
 
 
+        pen1.Dispose()
         PeqG.DrawRectangle(Pens.Gray, center.X, center.Y - h / 2, w, h)
         ' The bypass button colour is set on every redraw, so it follows Peqbypass without a
         ' separate update.
         If Peqbypass = 1 Then
-            PeqG.DrawString("Bypassed", New Font(New FontFamily(Common.myFontName), 20, FontStyle.Bold), New SolidBrush(Color.LightGray), w - 155, 0)
+            Dim font2 As New Font(New FontFamily(Common.myFontName), 20, FontStyle.Bold)
+            PeqG.DrawString("Bypassed", font2, Brushes.LightGray, w - 155, 0)
+            font2.Dispose()
             PeqBtBypass.BackColor = Color.LimeGreen
         Else
             PeqBtBypass.BackColor = System.Drawing.SystemColors.Highlight
@@ -229,12 +236,14 @@ Partial Public Class Form1
                 If FillCurve Then
                     PeqG.FillClosedCurve(bgGB, pF)
                 End If
+                bgGB.Dispose()
             End If
             ' 绘制曲线轮廓线
             Dim line As Pen = New Pen(Color.FromArgb(255, 99, 154, 244), 3)
             ' The outline uses pF2, which holds the PeqPmain values, while the fill uses pF for
             ' this band alone.
             PeqG.DrawLines(line, pF2)
+            line.Dispose()
         Else
             If daType = 0 Then ' Peaking
                 PeqdataFc = setDataFc(daFc)
@@ -260,8 +269,10 @@ Partial Public Class Form1
                     ' The gain is scaled at h/36 per unit, so with h = 360 a gain of 6 peaks 60 px
                     ' above center.
                     pF(i).Y = mathY2(x, h / 36 * PeqdataGain, PeqdataFc, PeqdataQ)
-                    pF(k).X = pF(i).X
-                    pF(k).Y = center.Y
+                    If k > Peqn Then
+                        pF(k).X = pF(i).X
+                        pF(k).Y = center.Y
+                    End If
                     k -= 1
                 Next
                 Dim pF2(Peqn) As PointF
@@ -279,10 +290,12 @@ Partial Public Class Form1
                     If FillCurve Then
                         PeqG.FillClosedCurve(bgGB, pF)
                     End If
+                    bgGB.Dispose()
                 End If
                 ' 边线颜色
                 Dim line As Pen = New Pen(Color.FromArgb(255, 99, 154, 244), 3)
                 PeqG.DrawLines(line, pF2)
+                line.Dispose()
             ElseIf daType = 1 Then ' Low shelf
                 PeqdataFc = CInt(setDataFc(daFc))
                 PeqdataQ = setDataLowShelfQ(daQ)
@@ -337,10 +350,12 @@ Partial Public Class Form1
                     If FillCurve Then
                         PeqG.FillClosedCurve(bgGB, pF)
                     End If
+                    bgGB.Dispose()
                 End If
                 ' 边线颜色
                 Dim line As Pen = New Pen(Color.FromArgb(255, 99, 154, 244), 3)
                 PeqG.DrawLines(line, pF2)
+                line.Dispose()
             ElseIf daType = 2 Then ' High shelf
                 PeqdataFc = CInt(setDataFc(daFc))
                 ' The high shelf uses the same Q mapping as the low shelf.
@@ -392,10 +407,12 @@ Partial Public Class Form1
                     If FillCurve Then
                         PeqG.FillClosedCurve(bgGB, pF)
                     End If
+                    bgGB.Dispose()
                 End If
                 ' 边线颜色
                 Dim line As Pen = New Pen(Color.FromArgb(255, 99, 154, 244), 3)
                 PeqG.DrawLines(line, pF2)
+                line.Dispose()
             End If
             ' When the flat check is on and PeqEqPingZhi is 1, the marker keeps its last position.
             ' Otherwise it follows the real gain, even if the curve was drawn flat. PeqdataGain
@@ -416,7 +433,7 @@ Partial Public Class Form1
         For n As Integer = 0 To UBound(PeqEqP)
             If PeqEqCheckBox(n).Checked Then
                 If n = eqNum And Not (PeqEqMouseDownLR = 0) Then  ' 此频道内有鼠标点下
-                    PeqG.FillRectangle(New SolidBrush(Color.Yellow), PeqEqP(eqNum).X - dd, PeqEqP(eqNum).Y - dd, 10, 10)
+                    PeqG.FillRectangle(Brushes.Yellow, PeqEqP(eqNum).X - dd, PeqEqP(eqNum).Y - dd, 10, 10)
                 Else
                     PeqG.DrawRectangle(Pens.Yellow, PeqEqP(n).X - dd, PeqEqP(n).Y - dd, 10, 10)   ' 节点标记
                 End If
@@ -430,9 +447,9 @@ Partial Public Class Form1
                 ' Two-digit numbers (10 and up) move 3 px further left to stay centred on the
                 ' marker.
                 If n < 9 Then
-                    PeqG.DrawString(n + 1, font1, New SolidBrush(Color.White), PeqEqP(n).X - r, PeqEqP(n).Y - dr)
+                    PeqG.DrawString(n + 1, font1, Brushes.White, PeqEqP(n).X - r, PeqEqP(n).Y - dr)
                 Else
-                    PeqG.DrawString(n + 1, font1, New SolidBrush(Color.White), PeqEqP(n).X - r - 3, PeqEqP(n).Y - dr)
+                    PeqG.DrawString(n + 1, font1, Brushes.White, PeqEqP(n).X - r - 3, PeqEqP(n).Y - dr)
                 End If
             End If
         Next
@@ -441,7 +458,7 @@ Partial Public Class Form1
         If eqNum < UBound(PeqEqP) Then
             If Not (PeqEqMouseDownLR = 0) Then
                 If PeqEqCheckBox(eqNum).Checked Then
-                    PeqG.FillRectangle(New SolidBrush(Color.Yellow), PeqEqP(eqNum).X - dd, PeqEqP(eqNum).Y - dd, 10, 10)  ' 自己
+                    PeqG.FillRectangle(Brushes.Yellow, PeqEqP(eqNum).X - dd, PeqEqP(eqNum).Y - dd, 10, 10)  ' 自己
                 End If
             End If
         End If
@@ -450,19 +467,20 @@ Partial Public Class Form1
         Else
             ' Hi Lo 通滤波器 标点
             If eqNum = UBound(PeqEqP) + 1 And Not (PeqEqMouseDownLR = 0) Then
-                PeqG.FillRectangle(New SolidBrush(Color.Yellow), PeqHpP.X - dd, PeqHpP.Y - dd, 10, 10)
+                PeqG.FillRectangle(Brushes.Yellow, PeqHpP.X - dd, PeqHpP.Y - dd, 10, 10)
             Else
                 PeqG.DrawRectangle(Pens.Yellow, PeqHpP.X - dd, PeqHpP.Y - dd, 10, 10)
             End If
-            PeqG.DrawString("HP", font1, New SolidBrush(Color.White), PeqHpP.X - 9, PeqHpP.Y + 8)
+            PeqG.DrawString("HP", font1, Brushes.White, PeqHpP.X - 9, PeqHpP.Y + 8)
 
             If eqNum = UBound(PeqEqP) + 2 And Not (PeqEqMouseDownLR = 0) Then
-                PeqG.FillRectangle(New SolidBrush(Color.Yellow), PeqLpP.X - dd, PeqLpP.Y - dd, 10, 10)
+                PeqG.FillRectangle(Brushes.Yellow, PeqLpP.X - dd, PeqLpP.Y - dd, 10, 10)
             Else
                 PeqG.DrawRectangle(Pens.Yellow, PeqLpP.X - dd, PeqLpP.Y - dd, 10, 10)
             End If
-            PeqG.DrawString("LP", font1, New SolidBrush(Color.White), PeqLpP.X - 9, PeqLpP.Y + 8)
+            PeqG.DrawString("LP", font1, Brushes.White, PeqLpP.X - 9, PeqLpP.Y + 8)
         End If
+        font1.Dispose()
 
         ' While selectPeqChInitFlag is set, the image is only updated in PeqG; the picture box is
         ' not refreshed.
