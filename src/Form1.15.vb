@@ -258,10 +258,10 @@ Partial Public Class Form1
                     ' reaches the top edge. With ymax = 359, a gain of 6 sits about 60 px above
                     ' centre.
                     PeqP(n).Y = mathY2(PeqPx, ymax / 36 * daGain, daFc, daQ)
+                    PeqPmainTemp(n).Y = PeqP(n).Y
                     PeqP(PeqPx2).X = PeqP(n).X
                     PeqP(PeqPx2).Y = startPt.Y
                     PeqPx2 -= 1
-                    PeqPmainTemp(n).Y = PeqP(n).Y
                 Next
             ElseIf daType = 1 Then
                 PeqdataFc = CInt(setDataFc(daFc))
