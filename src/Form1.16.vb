@@ -190,10 +190,10 @@ Partial Public Class Form1
         Debug.WriteLine(s)
     End Sub
     ''' <summary>
-    ''' With a = 0.25, newValue 1 and OldValue 4, the result is 1 + 4 * 0.75 = 4.
+    ''' With a = 0.25, newValue 1 and OldValue 4, the result is 0.25 * 1 + 4 * 0.75 = 3.25.
     ''' </summary>
     Public Function firstLFilter(ByVal newValue As Single, ByVal a As Single, ByVal OldValue As Single) As Single
-        firstLFilter = newValue + OldValue * (1.0F - a)
+        firstLFilter = a * newValue + OldValue * (1.0F - a)
     End Function
     Private Function mathY2(ByVal x As Single, ByVal a As Single, ByVal b As Single, ByVal c As Single) As Single
         Dim y As Single
