@@ -188,7 +188,7 @@ Partial Public Class Form1
     '主动关闭WiFi关闭按扭，被动
     Private Sub WiFiClose()
         Try
-            SendData("0000 01 01 3")
+            SendWiFiData("0000 01 01 3")
             Me.Invoke(New showStrData(AddressOf showWiFiDataLabelMsg), FontDeviceStatusSearch)
             Me.Invoke(New showData(AddressOf closeTongBu))
             Me.Invoke(New showData(AddressOf MenuSetWiFiData))

@@ -140,12 +140,14 @@ Partial Public Class Form1
         st1 = 1
         SerialPort1.StopBits = st1
         SerialPort1.Parity = Parity.None
+        ' A part frame left from the last time the port was open would be joined to the first reply.
+        rs232PendingRx = New Byte() {}
     End Sub
 
     Private Sub Rs232Close()
         Try
             Rs232ConnectStatus = 0
-            Rs232TxData.Add("0000 01 01 3")
+            Rs232SendData("0000 01 01 3")
             PortConnect = False
             If SerialPort1.IsOpen Then
                 countForSerialPort = 20
@@ -182,15 +184,25 @@ Partial Public Class Form1
                 portnamebox.SelectedIndex = portnamebox.Items.Count - 1
                 SearchDeviceFuc()
             End If
-            ' The receiver thread starts even when no port was found. IsBackground lets the
-            ' process exit without stopping it first.
-            Rs232_thread = New Threading.Thread(AddressOf Rs232Received) '接收
-            Rs232_thread.IsBackground = True
-            Rs232_thread.Start()
+            ' The receiver thread starts even when no port was found.
+            StartRs232Receiver()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Starts the receiver thread unless it runs: an exception in its loop ends it, and the next
+    ''' search or connect starts it again. IsBackground lets the process exit without stopping it
+    ''' first.
+    ''' </summary>
+    Private Sub StartRs232Receiver()
+        If Rs232_thread Is Nothing OrElse Rs232_thread.IsAlive = False Then
+            Rs232_thread = New Threading.Thread(AddressOf Rs232Received) '接收
+            Rs232_thread.IsBackground = True
+            Rs232_thread.Start()
+        End If
     End Sub
 
     Private Sub Connect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Connect.Click
@@ -198,23 +210,23 @@ Partial Public Class Form1
             Rs232PollingSendSw = 0
             ' The button text holds the state: "连接" means disconnected.
             If Connect.Text = "连接" Then
+                DeviceID = ComboBoxDeviceId.Text
+                CurrentDeviceId.Value = DeviceID
+                ' This throws when no device ID is selected, before the port is opened.
+                DeviceList(ComboBoxDeviceId.SelectedIndex).Checked = True
                 If SerialPort1.IsOpen = False Then
                     Serial_Port_Init()
                     SerialPort1.Open()
                 End If
+                StartRs232Receiver()
                 PortConnect = True
                 Connect.Text = "断开"
                 LabelMsg.ForeColor = Color.LimeGreen
-                DeviceID = ComboBoxDeviceId.Text
-                CurrentDeviceId.Value = DeviceID
-                ' This throws when no device ID is selected. By then the port is already open and
-                ' PortConnect is True.
-                DeviceList(ComboBoxDeviceId.SelectedIndex).Checked = True
                 ' The connect frame is written at once, not queued.
                 Rs232SendData("0000 01 01 1")
 
             Else
-                Rs232TxData.Add("0000 01 01 3")
+                Rs232SendData("0000 01 01 3")
                 countForSerialPort = 20
                 Rs232ConnectStatus = 0
                 PortConnect = False
@@ -249,14 +261,14 @@ Partial Public Class Form1
                         ' other device whose link button in the current group is LimeGreen. It is
                         ' removed once, after all copies are written.
                         If Rs232TxData.Count = 0 Then
-                            Rs232SendData("0000 01 01 0")
+                            Me.Invoke(New MethodInvoker(Sub() Rs232SendData("0000 01 01 0")))
                         Else
-                            Rs232SendData0(DeviceID, Rs232TxData(0))
+                            Me.Invoke(New MethodInvoker(Sub() Rs232SendData0(DeviceID, Rs232TxData(0))))
                             If DeviceList.Count > 1 Then
                                 For ii = 0 To DeviceList.Count - 1
                                     If (DeviceListBtLianTiaoAll(CurrentConnectIndex)(ii).BackColor = Color.LimeGreen) Then
                                         If (DeviceIdIndex(ii) <> DeviceID) Then
-                                            Rs232SendData0(DeviceIdIndex(ii), Rs232TxData(0))
+                                            Me.Invoke(New MethodInvoker(Sub() Rs232SendData0(DeviceIdIndex(ii), Rs232TxData(0))))
                                         End If
                                     End If
                                 Next
@@ -278,7 +290,11 @@ Partial Public Class Form1
                 zDebug("Rs232Received异常：" & ex.ToString())
                 ' Rs232Close sets Rs232RxStop, so any exception ends this loop, and the port is
                 ' then closed below on this thread.
-                Rs232Close()
+                Try
+                    Me.Invoke(New MethodInvoker(AddressOf Rs232Close))
+                Catch
+                    Rs232RxStop = True
+                End Try
             End Try
         End While
         zDebug("Rs232Received Close")
@@ -331,6 +347,8 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private rs232PendingRx() As Byte = New Byte() {}
+
     Private Sub showRdataTureRs232(ByRef buffer() As Byte, ByRef len As Integer)
         ' This is a 66-byte scratch frame. A reply frame longer than that throws, and the catch
         ' abandons the rest of the chunk.
@@ -343,12 +361,20 @@ Partial Public Class Form1
 
         kk = 0
         Try
+            If rs232PendingRx.Length > 0 Then
+                Dim joined(rs232PendingRx.Length + len) As Byte
+                rs232PendingRx.CopyTo(joined, 0)
+                Array.Copy(buffer, 0, joined, rs232PendingRx.Length, len + 1)
+                buffer = joined
+                len = UBound(joined)
+                rs232PendingRx = New Byte() {}
+            End If
             ' Each reply frame starts with the sender's ID byte and ends with CR LF. Only frames
             ' from DeviceID are decoded, or every frame when DeviceID is 0.
             temp(0) = buffer(0)
             temp1 = "0: " & String.Format("{0:X2} ", buffer(0)) & vbCrLf
-            ' temp is rebuilt on every call, so a frame split across two chunks is lost, and the
-            ' first byte of the next chunk is read as an ID.
+            ' Bytes after the last CR LF are kept and put in front of the next chunk, so a frame
+            ' split across two chunks is decoded whole.
             For i = 1 To len
                 temp1 = temp1 & i & ": " & String.Format("{0:X2} ", buffer(i)) & vbCrLf
                 If (buffer(i) = &HA) And (buffer(i - 1)) = &HD Then
@@ -369,6 +395,10 @@ Partial Public Class Form1
                     temp(i - kk) = buffer(i)
                 End If
             Next
+            If kk <= len Then
+                rs232PendingRx = New Byte(len - kk) {}
+                Array.Copy(buffer, kk, rs232PendingRx, 0, len - kk + 1)
+            End If
             If AlwaysSendCheckBox.Checked = False Then
                 Test.Text = Test.Text & temp1 & vbCrLf
             End If

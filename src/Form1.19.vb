@@ -500,6 +500,7 @@ Partial Public Class Form1
                 SerialPort1.Open()
                 zDebug("打开串口")
                 PortConnect = True
+                StartRs232Receiver()
             End If
             CurrentConnectIndex = 0
             userChangeDspData = 0

@@ -251,7 +251,7 @@ Partial Public Class Form1
                         saveToDeviceToolStripTextBox.Enabled = False
                         If (PortConnect = True) Then
                             Try
-                                Rs232TxData.Add("0000 01 01 3")
+                                Rs232SendData("0000 01 01 3")
                                 PortConnect = False
                                 If SerialPort1.IsOpen() Then
                                     Me.Connect.Text = "连接"
