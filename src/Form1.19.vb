@@ -326,6 +326,7 @@ Partial Public Class Form1
                         ' TimerAll counts CountForTxSaveData down from 10 and then calls
                         ' selectDeviceBt(selectIndexDevice), so the switch happens ten ticks
                         ' later.
+                        userChangeDspData = 0
                         CountForTxSaveData = 10
                     Else
                         selectDeviceBt(i)
@@ -506,12 +507,21 @@ Partial Public Class Form1
             userChangeDspData = 0
 
             PanelDevice.Controls.Clear()
+            For Each c As Control In DeviceList
+                c.Dispose()
+            Next
+            For Each c As Control In DeviceListBtLianTiao
+                c.Dispose()
+            Next
             DeviceList.Clear()
             DeviceListBtLianTiao.Clear()
             ' Rows are emptied rather than replaced. Slots that AddDevice never filled are Nothing
             ' and are skipped. This assumes at least 255 slots.
             For i As Integer = 0 To 254
                 If DeviceListBtLianTiaoAll(i) IsNot Nothing Then
+                    For Each c As Control In DeviceListBtLianTiaoAll(i)
+                        c.Dispose()
+                    Next
                     DeviceListBtLianTiaoAll(i).Clear()
                 End If
             Next
