@@ -9,11 +9,11 @@ Partial Public Class Form1
     Dim H As Integer
 
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (
-        ByVal hWnd As Long,
+        ByVal hWnd As IntPtr,
         ByVal lpOperation As String,
         ByVal lpFile As String,
         ByVal lpParameters As String,
-        ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+        ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
 
 
 
@@ -28,6 +28,8 @@ Partial Public Class Form1
 
     Dim sendIndex As Short
     Dim sendCount As Short
+    Dim sendChN As Short
+    Dim sendEqN As Short
 
     'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -328,7 +330,7 @@ Partial Public Class Form1
     Private Sub ReadmeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReadmeToolStripMenuItem.Click
         ' The return value is ignored. The PDF is looked up next to the executable, not in the
         ' current directory, which the log lines below show separately.
-        Call ShellExecute(1, "Open", Application.StartupPath & "\Readme.pdf", "", "", 1)
+        Call ShellExecute(New IntPtr(1), "Open", Application.StartupPath & "\Readme.pdf", "", "", 1)
         zDebug("打开Readme.pdf路径:" & Application.StartupPath)
         zDebug("打开Readme.pdf路径:" & Application.ExecutablePath)
 
@@ -337,12 +339,19 @@ Partial Public Class Form1
 
     Private Sub TimerSendStart(n As Short)
         If FormOn = 1 Then
+            If TimerSend.Enabled AndAlso sendIndex = 1 AndAlso Not selectPeqChInitFlag AndAlso (n <> 1 OrElse sendEqN <> PeqEqN OrElse sendChN <> PeqChN) Then
+                TimerSend.Stop()
+                userChangeDspData += 1
+                sendOutEqData(sendChN, sendEqN)
+            End If
             sendIndex = n
             ' Stores the edit for the current channel now, before the delayed send. While channel
             ' data is being loaded into the controls, this returns before the timer starts, so
             ' nothing is stored or sent.
             If sendIndex = 1 Then
                 If selectPeqChInitFlag Then Return
+                sendChN = PeqChN
+                sendEqN = PeqEqN
                 ' PeqEqN indexes bands 0 to UBound(PeqEqP). The next index after the bands means
                 ' high-pass, and anything beyond it means low-pass.
                 If PeqEqN < UBound(PeqEqP) + 1 Then
@@ -365,7 +374,8 @@ Partial Public Class Form1
             End If
 
             ' Debounce. Each call resets the count, so the send happens on the third tick after
-            ' the last change. Rapid edits collapse into one send, and the last sendIndex wins.
+            ' the last change. Rapid edits to the same band collapse into one send; a pending band
+            ' send goes out first when a different item is edited.
             sendCount = 2
             TimerSend.Start()
         End If
