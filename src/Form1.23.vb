@@ -36,7 +36,7 @@ Partial Public Class Form1
             ' or 2, so no text here may hold an "=" of its own. Creating the writer empties any
             ' existing file first.
             Using stream As StreamWriter = New StreamWriter(FileName)
-                stream.WriteLine("FontLanvevelName = SWAN DSP Audio System Control Software = SWAN DSP Audio System Control Software = SWAN 数字音频DSP调音软件")
+                stream.WriteLine("FontLanvevelName = SWAN DSP Audio System Control Software = SWAN 数字音频DSP调音软件")
 
                 '菜单
                 stream.WriteLine("FileToolStripMenuItem.Text = File(&F) = 文件(&F)")
