@@ -77,6 +77,10 @@ Partial Public Class Form1
             InG(Index).FillRectangle(lgb2, New RectangleF(0.0F, V / 4 + 1, H, V / 4))
             InG(Index).FillRectangle(lgb3, New RectangleF(0.0F, V / 2 + 1, H, V / 4))
             InG(Index).FillRectangle(lgb4, New RectangleF(0.0F, V / 4 * 3 + 1, H, V / 4))
+            lgb1.Dispose()
+            lgb2.Dispose()
+            lgb3.Dispose()
+            lgb4.Dispose()
 
             Dim penred As Pen
             penred = New Pen(Color.FromArgb(128, 128, 128, 128))
@@ -141,12 +145,13 @@ Partial Public Class Form1
             InG(Index).DrawLine(penred, iniP.X + 228 + 228 + 228 + 69, CInt(iniP.Y - V / 2), iniP.X + 228 + 228 + 228 + 69, CInt(iniP.Y + V / 2)) '20   110
             InG(Index).DrawLine(Pens.Gray, iniP.X + 228 + 228 + 228 + 69, CInt(iniP.Y + V / 2 - 9), iniP.X + 228 + 228 + 228 + 69, CInt(iniP.Y + V / 2 - 1)) '20   10
 
+            penred.Dispose()
             InG(Index).DrawRectangle(Pens.Gray, iniP.X, CInt(iniP.Y - V / 2), H, V)
 
             ' Inbypass value 1 means bypassed. The label and the green button colour are both
             ' driven from this one flag.
             If Inbypass(Index) = 1 Then
-                InG(Index).DrawString("Bypassed", FontYaHei, New SolidBrush(Color.LightGray), H - 155, 0)
+                InG(Index).DrawString("Bypassed", FontYaHei, Brushes.LightGray, H - 155, 0)
 
 
                 InBtBypass(Index).BackColor = Color.LimeGreen
@@ -172,13 +177,13 @@ Partial Public Class Form1
             Dim iP() As PointF
             Dim minP As Single
             Dim maxP As Single
-            ' iP holds 2·Inn + 1 points. The lower indices trace the curve left to right. The
+            ' iP holds 2·Inn + 2 points. The lower indices trace the curve left to right. The
             ' upper indices return along the zero-gain line in reverse, so the array closes into
             ' one shape for FillClosedCurve.
-            ReDim iP(Inn(Index) * 2)
+            ReDim iP(Inn(Index) * 2 + 1)
 
             minP = 0
-            maxP = Inn(Index) * 2
+            maxP = Inn(Index) * 2 + 1
 
             Dim i1 As Integer
 
@@ -220,12 +225,14 @@ Partial Public Class Form1
                 Dim lgb As New Drawing2D.LinearGradientBrush(New PointF(IndataFc(Index), iniP.Y - V / 36 * IndataGain(Index)), New PointF(IndataFc(Index), iniP.Y), Color.FromArgb(200, 99, 154, 244), Color.FromArgb(32, 99, 154, 244))
 
                 InG(Index).FillClosedCurve(lgb, iP)
+                lgb.Dispose()
 
             End If
 
             ' The curve is drawn after the fill so it stays on top.
             Dim pen As New Pen(Color.FromArgb(255, 99, 154, 244), 3)
             InG(Index).DrawCurve(pen, Pmain)
+            pen.Dispose()
 
             ' When the band is flattened and InEqPingZhi is 1, the marker keeps its last position.
             ' Otherwise it is placed at the real daGain, even if the curve was flattened.
@@ -261,7 +268,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("1", f, New SolidBrush(Color.White), InEqP(Index, 0).X - hd, InEqP(Index, 0).Y - vh)
+                InG(Index).DrawString("1", f, Brushes.White, InEqP(Index, 0).X - hd, InEqP(Index, 0).Y - vh)
             End If
             If InEqCheckBox(Index, 1).Checked Then
                 InG(Index).DrawRectangle(Pens.Red, InEqP(Index, 1).X - qd, InEqP(Index, 1).Y - qd, 10, 10)
@@ -272,7 +279,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("2", f, New SolidBrush(Color.White), InEqP(Index, 1).X - hd, InEqP(Index, 1).Y - vh)
+                InG(Index).DrawString("2", f, Brushes.White, InEqP(Index, 1).X - hd, InEqP(Index, 1).Y - vh)
             End If
             If InEqCheckBox(Index, 2).Checked Then
                 InG(Index).DrawRectangle(Pens.LightBlue, InEqP(Index, 2).X - qd, InEqP(Index, 2).Y - qd, 10, 10)
@@ -283,7 +290,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("3", f, New SolidBrush(Color.White), InEqP(Index, 2).X - hd, InEqP(Index, 2).Y - vh)
+                InG(Index).DrawString("3", f, Brushes.White, InEqP(Index, 2).X - hd, InEqP(Index, 2).Y - vh)
             End If
             If InEqCheckBox(Index, 3).Checked Then
                 InG(Index).DrawRectangle(Pens.Green, InEqP(Index, 3).X - qd, InEqP(Index, 3).Y - qd, 10, 10)
@@ -294,7 +301,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("4", f, New SolidBrush(Color.White), InEqP(Index, 3).X - hd, InEqP(Index, 3).Y - vh)
+                InG(Index).DrawString("4", f, Brushes.White, InEqP(Index, 3).X - hd, InEqP(Index, 3).Y - vh)
             End If
             If InEqCheckBox(Index, 4).Checked Then
                 InG(Index).DrawRectangle(Pens.PowderBlue, InEqP(Index, 4).X - qd, InEqP(Index, 4).Y - qd, 10, 10)
@@ -305,7 +312,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("5", f, New SolidBrush(Color.White), InEqP(Index, 4).X - hd, InEqP(Index, 4).Y - vh)
+                InG(Index).DrawString("5", f, Brushes.White, InEqP(Index, 4).X - hd, InEqP(Index, 4).Y - vh)
             End If
             If InEqCheckBox(Index, 5).Checked Then
                 InG(Index).DrawRectangle(Pens.DarkOrange, InEqP(Index, 5).X - qd, InEqP(Index, 5).Y - qd, 10, 10)
@@ -316,7 +323,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("6", f, New SolidBrush(Color.White), InEqP(Index, 5).X - hd, InEqP(Index, 5).Y - vh)
+                InG(Index).DrawString("6", f, Brushes.White, InEqP(Index, 5).X - hd, InEqP(Index, 5).Y - vh)
             End If
             If InEqCheckBox(Index, 6).Checked Then
                 InG(Index).DrawRectangle(Pens.LightCyan, InEqP(Index, 6).X - qd, InEqP(Index, 6).Y - qd, 10, 10)
@@ -327,7 +334,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("7", f, New SolidBrush(Color.White), InEqP(Index, 6).X - hd, InEqP(Index, 6).Y - vh)
+                InG(Index).DrawString("7", f, Brushes.White, InEqP(Index, 6).X - hd, InEqP(Index, 6).Y - vh)
             End If
             If InEqCheckBox(Index, 7).Checked Then
                 InG(Index).DrawRectangle(Pens.LightYellow, InEqP(Index, 7).X - qd, InEqP(Index, 7).Y - qd, 10, 10)
@@ -338,7 +345,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("8", f, New SolidBrush(Color.White), InEqP(Index, 7).X - hd, InEqP(Index, 7).Y - vh)
+                InG(Index).DrawString("8", f, Brushes.White, InEqP(Index, 7).X - hd, InEqP(Index, 7).Y - vh)
             End If
             If InEqCheckBox(Index, 8).Checked Then
                 ' Bands 9 and 10 use circles instead of squares, so they stay distinct from bands
@@ -351,7 +358,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("9", f, New SolidBrush(Color.White), InEqP(Index, 8).X - hd, InEqP(Index, 8).Y - vh)
+                InG(Index).DrawString("9", f, Brushes.White, InEqP(Index, 8).X - hd, InEqP(Index, 8).Y - vh)
             End If
             If InEqCheckBox(Index, 9).Checked Then
                 InG(Index).DrawEllipse(Pens.Red, InEqP(Index, 9).X - qd, InEqP(Index, 9).Y - qd, 10, 10)
@@ -362,7 +369,7 @@ Partial Public Class Form1
                     vh = -8
                 End If
 
-                InG(Index).DrawString("10", f, New SolidBrush(Color.White), InEqP(Index, 9).X - 10, InEqP(Index, 9).Y - vh)
+                InG(Index).DrawString("10", f, Brushes.White, InEqP(Index, 9).X - 10, InEqP(Index, 9).Y - vh)
             End If
 
             ' While InEqMouseDownLR is nonzero, the edited band's marker is filled solid in its
@@ -371,46 +378,46 @@ Partial Public Class Form1
                 Select Case eqNum
                     Case 0
                         If InEqCheckBox(Index, 0).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.Yellow), InEqP(Index, eqNum).X - qd, InEqP(Index, eqNum).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.Yellow, InEqP(Index, eqNum).X - qd, InEqP(Index, eqNum).Y - qd, 10, 10)
                         End If
 
                     Case 1
                         If InEqCheckBox(Index, 1).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.Red), InEqP(Index, 1).X - qd, InEqP(Index, 1).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.Red, InEqP(Index, 1).X - qd, InEqP(Index, 1).Y - qd, 10, 10)
                         End If
                     Case 2
                         If InEqCheckBox(Index, 2).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.LightBlue), InEqP(Index, 2).X - qd, InEqP(Index, 2).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.LightBlue, InEqP(Index, 2).X - qd, InEqP(Index, 2).Y - qd, 10, 10)
                         End If
                     Case 3
                         If InEqCheckBox(Index, 3).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.Green), InEqP(Index, 3).X - qd, InEqP(Index, 3).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.Green, InEqP(Index, 3).X - qd, InEqP(Index, 3).Y - qd, 10, 10)
                         End If
                     Case 4
                         If InEqCheckBox(Index, 4).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.PowderBlue), InEqP(Index, 4).X - qd, InEqP(Index, 4).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.PowderBlue, InEqP(Index, 4).X - qd, InEqP(Index, 4).Y - qd, 10, 10)
                         End If
                     Case 5
                         If InEqCheckBox(Index, 5).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.DarkOrange), InEqP(Index, 5).X - qd, InEqP(Index, 5).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.DarkOrange, InEqP(Index, 5).X - qd, InEqP(Index, 5).Y - qd, 10, 10)
                         End If
                     Case 6
                         If InEqCheckBox(Index, 6).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.LightCyan), InEqP(Index, 6).X - qd, InEqP(Index, 6).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.LightCyan, InEqP(Index, 6).X - qd, InEqP(Index, 6).Y - qd, 10, 10)
                         End If
                     Case 7
                         If InEqCheckBox(Index, 7).Checked Then
-                            InG(Index).FillRectangle(New SolidBrush(Color.LightYellow), InEqP(Index, 7).X - qd, InEqP(Index, 7).Y - qd, 10, 10)
+                            InG(Index).FillRectangle(Brushes.LightYellow, InEqP(Index, 7).X - qd, InEqP(Index, 7).Y - qd, 10, 10)
                         End If
 
                     Case 8
                         If InEqCheckBox(Index, 8).Checked Then
-                            InG(Index).FillEllipse(New SolidBrush(Color.Yellow), InEqP(Index, 8).X - qd, InEqP(Index, 8).Y - qd, 10, 10)
+                            InG(Index).FillEllipse(Brushes.Yellow, InEqP(Index, 8).X - qd, InEqP(Index, 8).Y - qd, 10, 10)
                         End If
 
                     Case 9
                         If InEqCheckBox(Index, 9).Checked Then
-                            InG(Index).FillEllipse(New SolidBrush(Color.Red), InEqP(Index, 9).X - qd, InEqP(Index, 9).Y - qd, 10, 10)
+                            InG(Index).FillEllipse(Brushes.Red, InEqP(Index, 9).X - qd, InEqP(Index, 9).Y - qd, 10, 10)
                         End If
 
 
