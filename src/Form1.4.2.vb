@@ -289,6 +289,8 @@ Partial Public Class Form1
         Next i
     End Sub
     Private Sub drawPictureBoxGain0dB()
+        Dim oldImage As Bitmap = PictureBoxGainImage
+        If PictureBoxGainG IsNot Nothing Then PictureBoxGainG.Dispose()
         PictureBoxGainImage = New Bitmap(PictureBoxGain.Width, PictureBoxGain.Height)
         PictureBoxGainG = Graphics.FromImage(PictureBoxGainImage)
         PictureBoxGainG.Clear(Color.Transparent)
@@ -315,7 +317,9 @@ Partial Public Class Form1
         PictureBoxGainG.DrawLine(p, 20, 5 + j * 5.0F, 30, 5 + j * 5.0F)
         PictureBoxGainG.DrawLine(p, 20, 5 + j * 6.0F, 30, 5 + j * 6.0F)
         PictureBoxGainG.DrawLine(p, 20, 5 + j * 6.0F + 20, 30, 5 + j * 6.0F + 20)
-        PictureBoxGainG.DrawLine(New Pen(New SolidBrush(Color.White), 3), 33, 5, 33, 5 + j * 6.0F + 20 + 1)
+        Using thickPen As New Pen(Color.White, 3)
+            PictureBoxGainG.DrawLine(thickPen, 33, 5, 33, 5 + j * 6.0F + 20 + 1)
+        End Using
         PictureBoxGainG.DrawLine(p, 36, 5, 40, 5)
         PictureBoxGainG.DrawLine(p, 36, 5 + j * 1.0F, 40, 5 + j * 1.0F)
         PictureBoxGainG.DrawLine(p, 36, 5 + j * 2.0F, 40, 5 + j * 2.0F)
@@ -324,9 +328,11 @@ Partial Public Class Form1
         PictureBoxGainG.DrawLine(p, 36, 5 + j * 5.0F, 40, 5 + j * 5.0F)
         PictureBoxGainG.DrawLine(p, 36, 5 + j * 6.0F, 40, 5 + j * 6.0F)
         PictureBoxGainG.DrawLine(p, 36, 5 + j * 6.0F + 20, 40, 5 + j * 6.0F + 20)
+        b.Dispose()
         For i = 0 To 11
             GainPictureBox(i).BackgroundImage = PictureBoxGainImage
         Next i
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     ''' <summary>
     ''' Fixed coordinates at 5 px per dB: +6 dB at Y 5, 0 dB at Y 35 and -40 dB at Y 235. It is
