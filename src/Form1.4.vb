@@ -323,7 +323,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Sends one packet at a time. A packet goes only when usbToMcuCount is 0 and SendDataOkFlag is
-    ''' 1. The flag goes back to 1 only in showRdataTure, after a reply has been handled.
+    ''' 1. The flag goes back to 1 in showRdataTure after a reply has been handled, and also after
+    ''' a read timeout or a failed send.
     ''' </summary>
     Private Sub usbSendData()
         While HID.myDeviceDetected = True
@@ -610,6 +611,7 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             zDebug("SendData2异常：" & ex.ToString)
+            SendDataOkFlag = 1
             zDebug("data=" & data)
         End Try
 
@@ -636,18 +638,17 @@ Partial Public Class Form1
                     Case 2
                         HID.transferInProgress = 0
 
-                        ' The reply is handled on the UI thread. Only this path reopens
+                        ' The reply is handled on the UI thread, which then reopens
                         ' SendDataOkFlag.
                         Invoke(New showRdata(AddressOf showRdataTure))
                     Case 3
                         HID.transferInProgress = 0
                         zDebug("读取超时")
+                        SendDataOkFlag = 1
                     Case 4
                         HID.transferInProgress = 0
                         zDebug("异常")
-                        LabelMsg.Text = FontDeviceStatusError
-                        MenuSetUSB.Checked = False
-                        usbClose()
+                        Invoke(New showData(AddressOf usbErrorClose))
                         showTongBuSw = 2
                         Invoke(New showData(AddressOf OpenMsgBox))
 
@@ -657,6 +658,12 @@ Partial Public Class Form1
             zDebug("readFuc异常：" & ex.ToString)
         End Try
 
+    End Sub
+
+    Private Sub usbErrorClose()
+        LabelMsg.Text = FontDeviceStatusError
+        MenuSetUSB.Checked = False
+        usbClose()
     End Sub
 
     Private Sub showRdataTure()

@@ -113,7 +113,8 @@ Partial Public Class Form1
         countForMsgFlash = 0
         usbToMcuCount = 0
         usbToMcuRate = 1
-        usbToMcuData = New ArrayList()
+        ' The queues are filled on the UI thread and emptied by the sender threads.
+        usbToMcuData = ArrayList.Synchronized(New ArrayList())
         SendDataOkFlag = 0
         sendDataTemp = ""
         DeviceNum = 15
@@ -145,8 +146,8 @@ Partial Public Class Form1
         showTongBuSw = 0
         PortConnect = False
         countForSerialPort = 0
-        Rs232TxData = New ArrayList()
-        Rs232RxData = New ArrayList()
+        Rs232TxData = ArrayList.Synchronized(New ArrayList())
+        Rs232RxData = ArrayList.Synchronized(New ArrayList())
         Rs232ConnectStatus = 0
         Rs232PollingSendSw = 0
         BtSpeakers = New ToolStripMenuItem(22) {}
