@@ -217,6 +217,10 @@ Partial Public Class Form1
         g.FillRectangle(BgBrush1, New RectangleF(0, h / 4 + 1, w, h / 4))
         g.FillRectangle(BgBrush2, New RectangleF(0, h / 2 + 1, w, h / 4))
         g.FillRectangle(BgBrush3, New RectangleF(0, h / 4 * 3 + 1, w, h / 4))
+        BgBrush0.Dispose()
+        BgBrush1.Dispose()
+        BgBrush2.Dispose()
+        BgBrush3.Dispose()
 
         '网格划窗分5份 
 
@@ -353,6 +357,7 @@ Partial Public Class Form1
                 ' kkk is always 0..3 in this loop, so one of the four colours below always
                 ' replaces this pen.
                 OutPallPen = New Pen(Color.FromArgb(180, 173, 216, 230), 2)
+                OutPallPen.Dispose()
 
                 Select Case kkk
                     Case 0
@@ -367,14 +372,19 @@ Partial Public Class Form1
 
                 ' DrawLines needs at least two points, so Outn(kkk) must be 1 or more.
                 g.DrawLines(OutPallPen, OutPall)
+                OutPallPen.Dispose()
 
             End If
         Next
 
         '**********-------END 2010.03.03  --------------******* 
         g.Dispose()
+        pen.Dispose()
         '只能用new创建 
+        Dim oldImage As Image = Me.TabPageOutAllPictureBox.Image
         Me.TabPageOutAllPictureBox.Image = New Bitmap(b, TabPageOutAllPictureBox.Width, TabPageOutAllPictureBox.Height)
+        b.Dispose()
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     'pictrue box mouse down  mouse hover mouse leave
