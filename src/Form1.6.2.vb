@@ -117,6 +117,7 @@ Partial Public Class Form1
                     GainNum = 11
                     If GainText(GainNum).Text > sender.Value Then
                         GainText(GainNum).Text = sender.Value
+                        TimerSendStart(p)
                     End If
                     setPbGain()
                 End If
