@@ -88,7 +88,7 @@ Partial Public Class Form1
             Using sr As New System.IO.StreamReader(path)
 
                 While sr.EndOfStream <> True
-                    Dim array() As String = Split(sr.ReadLine, "=")
+                    Dim array() As String = Split(sr.ReadLine, "=", 2)
                     ' A line without "=" throws here. The catch then ends the load, keeping only
                     ' the lines applied before it.
                     Select Case Trim(array(0))

@@ -209,7 +209,7 @@ Partial Public Class Form1
             End Using
             Using objWriter As New System.IO.StreamWriter("Resources\save.save")
                 For j As Integer = 0 To i - 1
-                    Dim w() As String = Split(f(j), "=")
+                    Dim w() As String = Split(f(j), "=", 2)
                     If Trim(w(0)) = addr Then
                         If addr = "Language" Or addr = "Test" Or addr = "userSn" Or addr = "testModeSn" Then
                             f(j) = w(0) + "=" + data
@@ -239,7 +239,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Returns the trimmed text between the first and second "=" of the first matching line.
+    ''' Returns the trimmed text after the first "=" of the first matching line.
     ''' Returns "" if the key is absent or the file cannot be read.
     ''' </summary>
     Public Function ReadSaveFile(addr As String) As String
@@ -247,7 +247,7 @@ Partial Public Class Form1
         Try
             Using objReader As New StreamReader("Resources\save.save")
                 While Not objReader.EndOfStream
-                    Dim w() As String = Split(objReader.ReadLine(), "=")
+                    Dim w() As String = Split(objReader.ReadLine(), "=", 2)
                     If Trim(w(0)) = addr Then
                         docChn = Trim(w(1))
                         Exit While
