@@ -133,6 +133,10 @@ Partial Public Class Form1
             DelayGraphics.DrawLine(Pen4, 0, 280, 150, 280)
         End If
 
+        Pen1.Dispose()
+        Pen2.Dispose()
+        Pen3.Dispose()
+        Pen4.Dispose()
         DelayGraphics.Dispose()                        '釋放資源
     End Sub
 
