@@ -331,6 +331,7 @@ Partial Public Class Form1
                 showTongBuSw = 2
             End If
         Catch ex As Exception
+            FileClose(1)
             zDebug("zOpenFile_FileOk异常：" & ex.ToString)
         End Try
     End Sub
@@ -431,8 +432,11 @@ Partial Public Class Form1
 
     Private Sub saveMain(ByVal FileName As String)
         FileOpen(1, FileName, OpenMode.Output)
-        zPrintFile()
-        FileClose(1)
+        Try
+            zPrintFile()
+        Finally
+            FileClose(1)
+        End Try
     End Sub
     ''' <summary>
     ''' This writes to file number 1, which the caller must already have opened.
@@ -469,6 +473,7 @@ Partial Public Class Form1
             data += " " & RouteVol(index - &H800).Value.ToString
             tempInt += 1
             If (tempInt = 8) Then
+                PrintLine(1, String.Format("{0:X4}", index - 7) & data)
                 data = " ="
                 tempInt = 0
             End If
@@ -487,6 +492,7 @@ Partial Public Class Form1
             End If
             tempInt += 1
             If (tempInt = 8) Then
+                PrintLine(1, String.Format("{0:X4}", index - 7) & data)
                 data = " ="
                 tempInt = 0
             End If
