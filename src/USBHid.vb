@@ -34,7 +34,7 @@ Public Class USBHid
     Private MyDebugging As New Debugging
     Private MyDeviceManagement As New DeviceManagement
     Private MyHid As New Hid
-    Private Shared tmrReadTimeout As System.Timers.Timer
+    Private tmrReadTimeout As System.Timers.Timer
     ''' <summary>
     ''' Byte 0 holds the report ID, and the data is valid once transferInProgress is 2.
     ''' </summary>
@@ -49,10 +49,9 @@ Public Class USBHid
     Sub Startup()
         Try
             MyHid = New Hid
-            ' The timer is Shared, so each call to Startup replaces the timer used by every
-            ' instance. One that still runs (a read was pending when the link closed) is stopped
-            ' first: OnReadTimeout's Stop would reach only the new one, and it would go on closing
-            ' the new link every 5 seconds.
+            ' Each instance has its own timer, and each call to Startup replaces it. One that still
+            ' runs (a read was pending when the link closed) is stopped first: OnReadTimeout's Stop
+            ' would reach only the new one, and it would go on closing the new link every 5 seconds.
             If tmrReadTimeout IsNot Nothing Then tmrReadTimeout.Stop()
             tmrReadTimeout = New System.Timers.Timer(5000)
             AddHandler tmrReadTimeout.Elapsed, New ElapsedEventHandler(AddressOf OnReadTimeout)
@@ -231,8 +230,8 @@ Public Class USBHid
                     (hidHandle)
 
                 ' The handle is reopened with read/write access and the stream is created only
-                ' when notification registration succeeded. Otherwise hidHandle stays as the
-                ' query-only handle and fileStreamdevicedata is not created.
+                ' when notification registration succeeded. Otherwise the query-only handle is
+                ' closed and FindTheHid returns False.
                 If (deviceFound) Then
 
                     'GET HID USAGE AND USAGE PAGE CODES    
@@ -292,12 +291,18 @@ Public Class USBHid
                         End If
                         If (MyHid.Capabilities.OutputReportByteLength > 0) Then
                             Array.Resize(outputReportBuffer, MyHid.Capabilities.OutputReportByteLength)
+                            If (MyHid.Capabilities.InputReportByteLength = 0) Then
+                                fileStreamdevicedata = New FileStream(hidHandle, FileAccess.ReadWrite, outputReportBuffer.Length, False)
+                            End If
 
                         End If
                         MyHid.FlushQueue(hidHandle)
 
                     End If
 
+                Else
+                    hidHandle.Close()
+                    myDeviceDetected = False
                 End If
             Else
                 ' The device wasn't detected.
@@ -406,8 +411,8 @@ Public Class USBHid
             ' even if it was resized or replaced while the read was pending.
             inputReportBuffer = CType(ar.AsyncState, Byte())
             ' EndRead throws if the read failed or the stream was closed meanwhile, for example by
-            ' a timeout. The catch below then sets transferInProgress to 4, and the timer is only
-            ' stopped on success.
+            ' a timeout. The catch below then stops the timer and sets transferInProgress to 4
+            ' unless the timeout has already set it to 3.
             Me.fileStreamdevicedata.EndRead(ar)
             tmrReadTimeout.Stop() '读报告读到后关闭超时计时器
             transferInProgress = 2
@@ -418,7 +423,10 @@ Public Class USBHid
                 Debug.WriteLine("The attempt to read an Input report has failed.Read完成但有失败ar.IsCompleted")
             End If
         Catch ex As Exception
-            transferInProgress = 4
+            tmrReadTimeout.Stop()
+            If transferInProgress <> 3 Then
+                transferInProgress = 4
+            End If
             Debug.WriteLine("GetInputReportData 产生异常：" & ex.ToString)
         End Try
 
