@@ -202,7 +202,8 @@ Module Vmeter
     ''' here must be reset above as well as enabled below.
     ''' </summary>
     Private Sub setShowTabPageInput()   '设置TabPage 显示隐藏
-        Form1.TabPageInputB.Enabled = False '主面板
+        Form1.TabPageInputA.Enabled = False '主面板
+        Form1.TabPageInputB.Enabled = False
         Form1.TabPageInputAB.Enabled = False
         Form1.InputAToolStripMenuItem.Enabled = False '菜单
         Form1.InputBToolStripMenuItem.Enabled = False
