@@ -15,7 +15,7 @@ Public Class WinLib
     End Sub
     'First Order Low-Pass Filter
     Public Function firstLFilter(newValue As Single, ByVal a As Single, OldValue As Single) As Single
-        Return newValue + OldValue * (1 - a)
+        Return a * newValue + OldValue * (1 - a)
     End Function
     Public Function mathY2(x As Single, a As Single, b As Single, c As Single) As Single
         Return mathYGauss(x, a, b, c)
