@@ -20,6 +20,16 @@ Public Class ChannelTests
             DeviceSets("1023", "-30")
             Assert.True(Running.WaitUntil(Function() Text(box) = "-30.0"))
             Assert.True(Running.Ui(Function() knob.Top) > y)
+            ' A lone sign is no gain: Enter and the wheel refuse it and put the last gain back.
+            For Each press As Action In {Sub() Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter)),
+                                         Sub() Raise(box, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 120))}
+                Running.Ui(Sub() box.Text = "-")
+                Dim refused = Dialogs.Begin(press)
+                Assert.Equal("Error Data：-", Dialogs.Message())
+                Running.Answer("OK")
+                Assert.True(Running.WaitUntil(refused))
+                Assert.Equal("-30.0", Text(box))
+            Next
         Finally
             mark = Device.Mark()
             Running.Ui(Sub() box.Text = before)

@@ -195,8 +195,17 @@ Public Class PeqTests
         Dim f = Running.Form
         Dim back = Open(f.BtInputD, 3)
         Dim thr = Value(f.NumericUpDown50), att = Value(f.NumericUpDown51), rel = Value(f.NumericUpDown52)
+        Dim gain = Value(f.NumericUpDown124)
         Try
+            ' Band 3's gain, still waiting to be sent when a limiter value changes, goes out too.
             Dim mark = Device.Mark()
+            Running.Ui(Sub()
+                           f.NumericUpDown124.UpButton()
+                           f.NumericUpDown51.UpButton()
+                       End Sub)
+            Assert.True(Received(mark, "RX usb id=1 addr=018C cmd=00 n=6 ", ""))
+            Assert.True(Received(mark, "RX usb id=1 addr=004D cmd=00 n=3 ", ""))
+            mark = Device.Mark()
             TypeInto(f.NumericUpDown50, "-10")
             TypeInto(f.NumericUpDown51, "5")
             TypeInto(f.NumericUpDown52, "50")
@@ -205,8 +214,8 @@ Public Class PeqTests
             Device.Control("set 004F 100")
             Assert.True(Running.WaitUntil(Function() Value(f.NumericUpDown52) = 100D, 30))
         Finally
-            SetValues(f.NumericUpDown50, thr, f.NumericUpDown51, att, f.NumericUpDown52, rel)
-            Stored(&H4D, thr) : Stored(&H4E, att) : Stored(&H4F, rel)
+            SetValues(f.NumericUpDown124, gain, f.NumericUpDown50, thr, f.NumericUpDown51, att, f.NumericUpDown52, rel)
+            Stored(&H18F, gain) : Stored(&H4D, thr) : Stored(&H4E, att) : Stored(&H4F, rel)
             GoBack(back)
         End Try
     End Sub

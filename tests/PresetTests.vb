@@ -37,6 +37,15 @@ Public Class PresetTests
         End Function
     End Class
 
+    ' Renames the seventh preset from its menu, as a user does.
+    Private Shared Sub RenameSeventh(name As String)
+        Running.Post(Sub() Running.Form.sysSetPre7.ContextMenuStrip.Items(0).PerformClick())
+        Dim box As ReName = CType(Running.Dialog(), ReName)
+        Running.Ui(Sub() box.TextName.Text = name)
+        Running.Answer("OK")
+        Assert.True(Running.WaitUntil(Function() Running.Ui(Function() Running.Form.sysSetPre7.Text = name)))
+    End Sub
+
     Private Shared Function ArtOf(c As Control) As String
         Return Running.Ui(Function() CStr(c.BackgroundImage.Tag))
     End Function
@@ -91,13 +100,15 @@ Public Class PresetTests
     Public Sub RenamePresetChangesItsCaptionsAndKeepsTheNameInTheLanguagesHalf()
         Dim before As String = Running.SaveFile()
         Try
-            Running.Post(Sub() Running.Form.sysSetPre7.ContextMenuStrip.Items(0).PerformClick())
-            Dim box As ReName = CType(Running.Dialog(), ReName)
-            Running.Ui(Sub() box.TextName.Text = "Stage")
-            Running.Answer("OK")
-            Assert.True(Running.WaitUntil(Function() Running.Ui(Function() Running.Form.sysSetPre7.Text = "Stage")))
+            ' A name with "=" is read back whole at the next start, and renamed again without
+            ' losing the file's other lines.
+            RenameSeventh("Live=1")
+            Dialogs.CheckSaveFile()
+            Assert.Equal("Live=1", Running.Ui(Function() Running.Form.sysSetPre7.Text))
+            RenameSeventh("Stage")
             Assert.Equal("Stage", Running.Ui(Function() Running.Form.saveToMcu7.Text))
             Assert.Contains("sysSetPre7.Text=Stage/用户预设3", Running.SaveFile().Split(New Char() {ControlChars.Cr, ControlChars.Lf}))
+            Assert.Equal(before.Split(ControlChars.Lf).Length, Running.SaveFile().Split(ControlChars.Lf).Length)
         Finally
             File.WriteAllText(Path.Combine(Running.Folder, "Resources", "save.save"), before)
             Running.CallPrivate("checkFile", "Resources\save.save")
