@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Globalization
 Imports System.Reflection
 
-' PEQ, crossover and limiter (issue 5): the user's edits on the PEQ page reach the device stand-in
+' PEQ, crossover and limiter: the user's edits on the PEQ page reach the device stand-in
 ' (USB), and values that the device sends show on the window; then the rules these jobs rest on.
 <Collection("Program")>
 Public Class PeqTests

@@ -3,7 +3,7 @@ Imports System.Globalization
 Imports System.Reflection
 Imports System.Resources
 
-' Presets and device-wide commands (issue 6): recall, save to a device slot, rename, reset, advanced
+' Presets and device-wide commands: recall, save to a device slot, rename, reset, advanced
 ' reset and power, through the program's own handlers, with the device stand-in as the host.
 <Collection("Program")>
 Public Class PresetTests
