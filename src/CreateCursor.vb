@@ -31,7 +31,7 @@ Module CreateCursor
     Function SetSystemCursor(ByVal hCursor As IntPtr, ByVal id As Integer) As Boolean
     End Function
     <DllImport("user32", EntryPoint:="SystemParametersInfoA", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)>
-    Public Function SystemParametersInfo(ByVal uiAction As Integer, ByVal uiParam As Integer, ByVal pvParam As IntPtr, ByVal fWinLni As Integer) As Boolean
+    Public Function SystemParametersInfo(ByVal uiAction As Integer, ByVal uiParam As Integer, ByVal pvParam As IntPtr, ByVal fWinIni As Integer) As Boolean
     End Function
 
     ''' <summary>
@@ -89,8 +89,8 @@ Module CreateCursor
         ' Reloads the system cursors from the user's settings, which undoes SetWindowsCursor. The
         ' change notice is broadcast to other windows.
         Dim uiAction As Integer = 87 'SPI_SETCURSORS
-        Dim uiParam As Integer = 2 'SPIF_SENDCHANGE
-        SystemParametersInfo(uiAction, 0, IntPtr.Zero, uiParam)
+        Dim fWinIni As Integer = 2 'SPIF_SENDCHANGE
+        SystemParametersInfo(uiAction, 0, IntPtr.Zero, fWinIni)
     End Sub
     ''' <summary>
     ''' The field order and types must match the Win32 ICONINFO layout. A Boolean marshals as a

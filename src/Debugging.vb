@@ -2,7 +2,7 @@ Friend NotInheritable Class Debugging
     Public Const FORMAT_MESSAGE_FROM_SYSTEM As Short = &H1000
     
     ' Declare a Win32 API function
-    Public Declare Auto Function FormatMessage Lib "kernel32.dll" (ByVal dwFlags As Integer, ByRef lpSource As System.Int64, ByVal dwMessageId As Integer, ByVal dwLanguageZId As Integer, ByVal lpBuffer As String, ByVal nSize As Integer, ByVal Arguments As Integer) As Integer
+    Public Declare Auto Function FormatMessage Lib "kernel32.dll" (ByVal dwFlags As Integer, ByRef lpSource As System.Int64, ByVal dwMessageId As Integer, ByVal dwLanguageId As Integer, ByVal lpBuffer As String, ByVal nSize As Integer, ByVal Arguments As Integer) As Integer
  
     '// Return a string corresponding to the win32 API function result
     Friend Function ResultOfAPICall(ByRef functionName As String) As String
