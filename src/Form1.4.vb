@@ -223,7 +223,7 @@ Partial Public Class Form1
             HID.FrmMyHandle = Handle
             HID.MeISynchronizeInvoke = Me
 
-            HID.VenderID = "0483"
+            HID.VendorID = "0483"
             HID.ProductID = "5750"
 
             HID.Startup()

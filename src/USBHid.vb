@@ -9,7 +9,7 @@ Imports System.Threading
 Imports System.Timers
 ''' <summary>
 ''' Finds a HID by vendor and product ID, holds one FileStream for reads and writes, and closes
-''' everything on a read timeout or error. Set MeISynchronizeInvoke, FrmMyHandle, VenderID and
+''' everything on a read timeout or error. Set MeISynchronizeInvoke, FrmMyHandle, VendorID and
 ''' ProductID, then call Startup before any transfer.
 ''' </summary>
 Public Class USBHid
@@ -45,7 +45,7 @@ Public Class USBHid
     ''' </summary>
     Public FrmMyHandle As IntPtr
     Public MeISynchronizeInvoke As ISynchronizeInvoke
-    Public VenderID, ProductID As String
+    Public VendorID, ProductID As String
     Sub Startup()
         Try
             MyHid = New Hid
@@ -98,7 +98,7 @@ Public Class USBHid
             Dim MyVendorIdValue, MyProductIdValue As Integer
             ' IDs are bare hex digits with no "0x" prefix, e.g. "04D8" parses to 1240. A prefix,
             ' an empty value or Nothing throws, and the catch below then returns False.
-            MyVendorIdValue = Integer.Parse(VenderID, System.Globalization.NumberStyles.AllowHexSpecifier)
+            MyVendorIdValue = Integer.Parse(VendorID, System.Globalization.NumberStyles.AllowHexSpecifier)
             MyProductIdValue = Integer.Parse(ProductID, System.Globalization.NumberStyles.AllowHexSpecifier)
 
             ' ***
