@@ -316,8 +316,8 @@ Partial Public Class Form1
                         ' default answer.
                         Dim style = 292
                         Dim title = "Save?"
-                        Dim reponse = MsgBox(strmsg, style, title)
-                        If reponse = vbYes Then    ' User chose Yes.
+                        Dim response = MsgBox(strmsg, style, title)
+                        If response = vbYes Then    ' User chose Yes.
                             SendData("0613 0 1 2")
                         Else    ' User chose No.
                             SendData("0613 0 1 1")
@@ -549,8 +549,8 @@ Partial Public Class Form1
 
             Dim style = 292
             Dim title = "Save?"
-            Dim reponse = MsgBox(strmsg, style, title)
-            If reponse = vbYes Then    ' User chose Yes.
+            Dim response = MsgBox(strmsg, style, title)
+            If response = vbYes Then    ' User chose Yes.
                 SendData("0613 0 1 2")
             Else    ' User chose No.
                 SendData("0613 0 1 1")
