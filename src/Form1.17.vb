@@ -370,7 +370,7 @@ Partial Public Class Form1
             Dim dataLen As Int16 = System.Convert.ToByte(outArr(2), 16)     ' 数据长度
             Dim tr(5 + dataLen * 4) As Byte         ' 字节数 声明一个长为数据长度的缓存数组
             For i = 0 To UBound(tr) - 1 Step 1
-                tr(i) = System.Convert.ToByte(0)      ' 将缓冲数组的每一个单元均赋值0
+                tr(i) = 0      ' 将缓冲数组的每一个单元均赋值0
             Next
             tr(0) = System.Convert.ToByte(Mid(outArr(0), 1, 2), 16)     ' 将输入的16进制字符串转为16进制数放入第一个字缓冲
             tr(1) = System.Convert.ToByte(Mid(outArr(0), 3, 2), 16)
@@ -416,7 +416,7 @@ Partial Public Class Form1
             Dim dataLen As Int16 = System.Convert.ToByte(outArr(2), 16)     ' 数据长度
             Dim tr(5 + dataLen * 4) As Byte         ' 字节数 声明一个长为数据长度的缓存数组
             For i = 0 To UBound(tr) - 1 Step 1
-                tr(i) = System.Convert.ToByte(0)      ' 将缓冲数组的每一个单元均赋值0
+                tr(i) = 0      ' 将缓冲数组的每一个单元均赋值0
             Next
             tr(0) = System.Convert.ToByte(Mid(outArr(0), 1, 2), 16)     ' 将输入的16进制字符串转为16进制数放入第一个字缓冲
             tr(1) = System.Convert.ToByte(Mid(outArr(0), 3, 2), 16)

@@ -53,10 +53,10 @@ Partial Public Class Form1
             Next
 
             If WiFiSNText.Text.Length < 9 Then
-                SendData((CStr("0410 0 ") & WiFiSNText.Text.Length & Temp1))
+                SendData("0410 0 " & WiFiSNText.Text.Length & Temp1)
             Else
-                SendData((CStr("0410 0 8") & Temp1))
-                SendData((CStr("0418 0 ") & WiFiSNText.Text.Length - 8 & Temp2))
+                SendData("0410 0 8" & Temp1)
+                SendData("0418 0 " & WiFiSNText.Text.Length - 8 & Temp2)
             End If
 
         Else
@@ -461,7 +461,7 @@ Partial Public Class Form1
             ' 01 1" gives 00 00 01 01 00 00 80 3F 0D 0A.
             Dim data2(5 + datalen * 4) As Byte
             For i = 0 To UBound(data2) - 1
-                data2(i) = Convert.ToByte(0)
+                data2(i) = 0
             Next
             data2(0) = Convert.ToByte(Mid(str(0), 1, 2), 16)
             data2(1) = Convert.ToByte(Mid(str(0), 3, 2), 16)
@@ -516,7 +516,7 @@ Partial Public Class Form1
             datalen = Convert.ToByte(str(2), 16)
             Dim data2(5 + datalen * 4) As Byte
             For i = 0 To UBound(data2) - 1
-                data2(i) = Convert.ToByte(0)
+                data2(i) = 0
             Next
             data2(0) = Convert.ToByte(Mid(str(0), 1, 2), 16)
             data2(1) = Convert.ToByte(Mid(str(0), 3, 2), 16)
@@ -652,9 +652,9 @@ Partial Public Class Form1
     Private Sub CheckBoxWhiteNoiseTest_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxWhiteNoiseTest.CheckedChanged
         Dim NumericUpDownWhiteNoiseTestSw As String
         If CheckBoxWhiteNoiseTest.Checked = True Then
-            NumericUpDownWhiteNoiseTestSw = CStr(1)
+            NumericUpDownWhiteNoiseTestSw = "1"
         Else
-            NumericUpDownWhiteNoiseTestSw = CStr(0)
+            NumericUpDownWhiteNoiseTestSw = "0"
         End If
         ' Level and on/off travel together in one 0606 frame, so both handlers send both values.
         ' This handler has no FormOn check.
@@ -665,9 +665,9 @@ Partial Public Class Form1
         If FormOn = 1 Then
             Dim NumericUpDownWhiteNoiseTestSw As String
             If CheckBoxWhiteNoiseTest.Checked = True Then
-                NumericUpDownWhiteNoiseTestSw = CStr(1)
+                NumericUpDownWhiteNoiseTestSw = "1"
             Else
-                NumericUpDownWhiteNoiseTestSw = CStr(0)
+                NumericUpDownWhiteNoiseTestSw = "0"
             End If
 
             SendData("0606 00 02 " & CStr(WhiteNoiseTestValue.Value) & " " & NumericUpDownWhiteNoiseTestSw)
@@ -680,9 +680,9 @@ Partial Public Class Form1
         End If
         Dim AuoMuteString As String
         If CheckBoxAuoMute.Checked = True Then
-            AuoMuteString = CStr(1)
+            AuoMuteString = "1"
         Else
-            AuoMuteString = CStr(0)
+            AuoMuteString = "0"
         End If
         SendData("0608 00 01 " & AuoMuteString)
     End Sub
@@ -698,9 +698,9 @@ Partial Public Class Form1
         End If
         Dim AutoStandbySw As String
         If CheckBoxAutoStandbySw.Checked = True Then
-            AutoStandbySw = CStr(1)
+            AutoStandbySw = "1"
         Else
-            AutoStandbySw = CStr(0)
+            AutoStandbySw = "0"
         End If
         SendData("060A 00 01 " & AutoStandbySw)
     End Sub

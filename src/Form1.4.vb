@@ -480,7 +480,7 @@ Partial Public Class Form1
                 ' Byte 0 stays 0. The top byte is not cleared here, but the shift below overwrites
                 ' it.
                 For k As Integer = 0 To UBound(HID.outputReportBuffer) - 1
-                    HID.outputReportBuffer(k) = Convert.ToByte(0)
+                    HID.outputReportBuffer(k) = 0
                 Next
 
                 ' The 4-hex-digit address is split high byte first. For example, "012A" gives 0x01
@@ -567,7 +567,7 @@ Partial Public Class Form1
                 Dim temp8() As Byte
 
                 For k As Integer = 0 To UBound(HID.outputReportBuffer) - 1
-                    HID.outputReportBuffer(k) = Convert.ToByte(0)
+                    HID.outputReportBuffer(k) = 0
                 Next
 
                 ' The ID is parsed in base 10, so it must be 0 to 255.
