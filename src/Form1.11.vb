@@ -184,7 +184,7 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub errorShow()
-        MsgBox("Error Data：" & GainText(GainNum).Text, 48, "Warning Messages ")
+        MsgBox("Error Data：" & GainText(GainNum).Text, MsgBoxStyle.Exclamation, "Warning Messages ")
         GainText(GainNum).Text = GainStrData(GainNum)
     End Sub
 	

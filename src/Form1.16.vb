@@ -110,8 +110,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PeqBtResetAllPeq_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' 292 is YesNo (4) + Question (32) + DefaultButton2 (256), so Enter answers No.
-        Dim Ret = MsgBox(BtResetAllPeqMsgBoxMsg, 292, BtResetAllPeqMsgBoxTitle)
+        ' No is the default button, so Enter answers No.
+        Dim Ret = MsgBox(BtResetAllPeqMsgBoxMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, BtResetAllPeqMsgBoxTitle)
         If Ret = MsgBoxResult.Yes Then
             PeqResetAllPeq()
             TimerSendStart(2)

@@ -14,8 +14,7 @@ Partial Public Class Form1
 #Region "Win python connect"
     Private Sub setWiFiNameSn()
         Dim msgboxNum As Integer
-        ' 4 + 32 + 256 means Yes/No buttons, a question icon, and No as the default.
-        msgboxNum = MsgBox(setWiFiMsgBoxMsg, 4 + 32 + 256, setWiFiMsgBoxTitle)
+        msgboxNum = MsgBox(setWiFiMsgBoxMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, setWiFiMsgBoxTitle)
 
         If msgboxNum = MsgBoxResult.Yes Then
             Dim Temp1 As String = ""
@@ -606,7 +605,7 @@ Partial Public Class Form1
     End Sub
     Private Sub setSpeakersNum(ByVal n As String)
         Dim msgboxNum As Integer
-        msgboxNum = MsgBox(setPreMsgBoxMsg & n & "？", 4 + 32 + 256, setPreMsgBoxTitle)
+        msgboxNum = MsgBox(setPreMsgBoxMsg & n & "？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, setPreMsgBoxTitle)
 
         If msgboxNum = MsgBoxResult.Yes Then
             zDebug("直接打开文件" & "Resources\" & n & ".speaker" & "同步")

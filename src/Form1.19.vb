@@ -312,9 +312,8 @@ Partial Public Class Form1
                             strmsg = "Do you want to save the data?"
                         End If
 
-                        ' 292 is YesNo (4) + Question (32) + DefaultButton2 (256), so No is the
-                        ' default answer.
-                        Dim style = 292
+                        ' No is the default answer.
+                        Dim style = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                         Dim title = "Save?"
                         Dim response = MsgBox(strmsg, style, title)
                         If response = vbYes Then    ' User chose Yes.
@@ -547,7 +546,7 @@ Partial Public Class Form1
                 strmsg = "Do you want to save the data?"
             End If
 
-            Dim style = 292
+            Dim style = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
             Dim title = "Save?"
             Dim response = MsgBox(strmsg, style, title)
             If response = vbYes Then    ' User chose Yes.

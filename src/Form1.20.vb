@@ -189,9 +189,8 @@ Partial Public Class Form1
     Private Sub setHReset()
         Dim res As Object
 
-        ' 292 = Yes/No (4) + question icon (32) + second button default (256), so No is the
-        ' default.
-        res = MsgBox(setResetMsgBoxMsg, 292, setResetMsgBoxTitle)
+        ' No is the default.
+        res = MsgBox(setResetMsgBoxMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, setResetMsgBoxTitle)
         If res = vbYes Then
             '删除旧的默认标记
             For i As Integer = 0 To UBound(LinkBt, 1)

@@ -503,9 +503,8 @@ Partial Public Class Form1
     End Function
 
     Private Sub RoutePreBt_Click(sender As Object, e As EventArgs)
-        ' 308 is YesNo (4) plus Exclamation (48) plus DefaultButton2 (256), so No is the default.
-        ' Only Yes applies the preset.
-        Dim answer As Object = MsgBox(setRoutePreMsgBoxMsg, 308, setRoutePreMsgBoxTitle)
+        ' No is the default. Only Yes applies the preset.
+        Dim answer As Object = MsgBox(setRoutePreMsgBoxMsg, MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2, setRoutePreMsgBoxTitle)
         If answer = vbYes Then RouteSetPre(sender)
     End Sub
 
