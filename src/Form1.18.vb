@@ -649,27 +649,27 @@ Partial Public Class Form1
         End Try
     End Sub
     Private Sub CheckBoxWhiteNoiseTest_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxWhiteNoiseTest.CheckedChanged
-        Dim NumericUpDownWhiteNoiseTestSw As String
+        Dim whiteNoiseOn As String
         If CheckBoxWhiteNoiseTest.Checked = True Then
-            NumericUpDownWhiteNoiseTestSw = "1"
+            whiteNoiseOn = "1"
         Else
-            NumericUpDownWhiteNoiseTestSw = "0"
+            whiteNoiseOn = "0"
         End If
         ' Level and on/off travel together in one 0606 frame, so both handlers send both values.
         ' This handler has no FormOn check.
-        SendData("0606 00 02 " & CStr(WhiteNoiseTestValue.Value) & " " & NumericUpDownWhiteNoiseTestSw)
+        SendData("0606 00 02 " & CStr(WhiteNoiseTestValue.Value) & " " & whiteNoiseOn)
     End Sub
 
-    Private Sub NumericUpDownWhiteNoiseTest_ValueChanged(sender As Object, e As EventArgs) Handles WhiteNoiseTestValue.ValueChanged
+    Private Sub WhiteNoiseTestValue_ValueChanged(sender As Object, e As EventArgs) Handles WhiteNoiseTestValue.ValueChanged
         If FormOn = 1 Then
-            Dim NumericUpDownWhiteNoiseTestSw As String
+            Dim whiteNoiseOn As String
             If CheckBoxWhiteNoiseTest.Checked = True Then
-                NumericUpDownWhiteNoiseTestSw = "1"
+                whiteNoiseOn = "1"
             Else
-                NumericUpDownWhiteNoiseTestSw = "0"
+                whiteNoiseOn = "0"
             End If
 
-            SendData("0606 00 02 " & CStr(WhiteNoiseTestValue.Value) & " " & NumericUpDownWhiteNoiseTestSw)
+            SendData("0606 00 02 " & CStr(WhiteNoiseTestValue.Value) & " " & whiteNoiseOn)
         End If
     End Sub
 
