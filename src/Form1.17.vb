@@ -196,7 +196,7 @@ Partial Public Class Form1
             If mySocket Is Nothing Then
                 Exit Sub
             End If
-            RxStop = True
+            WiFiRxStop = True
             mySocket.Close()
             zDebug("WiFiClose断开Socket!")
             mySocket = Nothing
@@ -335,9 +335,9 @@ Partial Public Class Form1
     End Sub
     '第二个线程，用于实时接收数据，此线程里所有操作不能影响主线程
     Private Sub WiFiReceived()
-        RxStop = False
+        WiFiRxStop = False
         WiFiRxRest = {}
-        While RxStop = False
+        While WiFiRxStop = False
             Try
                 Dim buffer(4096) As Byte        '4097个字节数组储接收到的数据（字节格式）
                 Dim len As Integer = mySocket.Receive(buffer)  ' Receive 用于从绑定的 Socket 中接收数据,没有时，会停在这里等

@@ -84,7 +84,7 @@ Partial Public Class Form1
     Dim Rs232RxStop As Boolean
     Dim Rs232TxData As ArrayList
     Dim Rs232_thread As Threading.Thread
-    Dim RxStop As Boolean
+    Dim WiFiRxStop As Boolean
     Dim SendDataOkFlag As Integer
     Dim VolLevel() As Single
     Dim W As Integer

@@ -431,7 +431,7 @@ Partial Public Class Form1
         End If
 
         If mySocket IsNot Nothing Then
-            If RxStop = False Then
+            If WiFiRxStop = False Then
                 ' Network and serial payloads are queued without a device ID.
                 Rs232TxData.Add(s)
                 System.Threading.Thread.Sleep(50)
