@@ -23,14 +23,12 @@ Partial Public Class Form1
                 Case &H615
                     ' Any text that CByte cannot convert, or a value above 255, throws and is only
                     ' logged.
-                    Dim s21 As Byte = CByte(s)
-                    DeviceMcuId = String.Format("{0:X2}", s21)
+                    DeviceMcuId = String.Format("{0:X2}", CByte(s))
                 ' The MCU ID is built from 12 replies, &H615..&H620, two hex digits each, giving
                 ' 24 characters. &H615 restarts the string, so the replies must arrive in address
                 ' order. It is shown only when &H620 arrives. CByte throws on values above 255.
                 Case &H616 To &H620
-                    Dim s21 As Byte = CByte(s)
-                    DeviceMcuId = DeviceMcuId + String.Format("{0:X2}", s21)
+                    DeviceMcuId = DeviceMcuId + String.Format("{0:X2}", CByte(s))
                     If (addr = &H620) Then
                         DeviceMcuIdSn.Text = "SN:" + DeviceMcuId '显示ID号
                         zDebug("MCU ID=" + DeviceMcuId)

@@ -129,15 +129,15 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub SendDataForGainMuteBt(ByVal num As Short, ByVal s As Short)
-		Dim Vol As String
+		Dim addr As String
 		If num = 12 Then
 			SendData("036A" & " 00 01 " & s)
 		Else
 			' 4144 is 0x1030, so channel 2 becomes address "1032". Channel 12 uses its own fixed
 			' address instead.
 			Dim value As Integer = num + 4144
-            Vol = String.Format("{0:X4}", value)
-            SendData(Vol & " 00 01 " & s)
+            addr = String.Format("{0:X4}", value)
+            SendData(addr & " 00 01 " & s)
         End If
 	End Sub
 	
@@ -160,11 +160,11 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub SendDataForGainOutPhase(ByVal num As Short, ByVal s As Short)
-		Dim Vol As String
+		Dim addr As String
 		' 4160 is 0x1040, so channel 1 becomes "1041". Every channel follows this formula.
 		Dim value As Integer = num + 4160
-        Vol = String.Format("{0:X4}", value)
-        SendData(Vol & " 00 01 " & s)
+        addr = String.Format("{0:X4}", value)
+        SendData(addr & " 00 01 " & s)
     End Sub
 	
 	''' <summary>
@@ -253,8 +253,7 @@ Partial Public Class Form1
 				d = "+" & maxP.ToString & ".0"
 			End If
         End If
-        Dim ddd As Single = getGainPy2(GainPictureBox(GainNum).Location.Y, GainPictureBox(GainNum).ClientSize.Height, maxP, d, maxID)
-		p.Y = ddd
+        p.Y = getGainPy2(GainPictureBox(GainNum).Location.Y, GainPictureBox(GainNum).ClientSize.Height, maxP, d, maxID)
 		GainBt(GainNum).Location = p
 		If d >= 0 Then
 			GainText(GainNum).Text = FormatNumber(d, 1)

@@ -333,8 +333,7 @@ Partial Public Class Form1
 
     Public Function setDataLowShelfQ(ByVal daQ As Single) As Single
         ' Linear: daQ 0.26 gives 0.01 and daQ 1.0 gives 0.026.
-        Dim dfactor As Single = (daQ - 0.26) * 0.016 / 0.74 + 0.01
-        Return dfactor
+        Return (daQ - 0.26) * 0.016 / 0.74 + 0.01
     End Function
 
 
