@@ -339,9 +339,8 @@ Partial Public Class Form1
     Private Sub TimerSendStart(n As Short)
         If FormOn = 1 Then
             If TimerSend.Enabled AndAlso sendIndex = 1 AndAlso Not selectPeqChInitFlag AndAlso (n <> 1 OrElse sendEqN <> PeqEqN OrElse sendChN <> PeqChN) Then
-                TimerSend.Stop()
-                userChangeDspData += 1
-                sendOutEqData(sendChN, sendEqN)
+                sendCount = 0
+                TimerSend_Tick(TimerSend, EventArgs.Empty)
             End If
             sendIndex = n
             ' Stores the edit for the current channel now, before the delayed send. While channel
@@ -402,7 +401,9 @@ Partial Public Class Form1
                     ' not show its value.
                     userChangeDspData += 1
                     zDebug("userChangeDspData=18")
-                    sendOutEqData(PeqChN, PeqEqN)
+                    ' The band and channel stored with the edit, though the current ones may have
+                    ' changed since.
+                    sendOutEqData(sendChN, sendEqN)
                 Case 2
                     userChangeDspData += 1
                     zDebug("userChangeDspData=19")

@@ -77,12 +77,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PeqsetEqTextColor() '设置均衡焦点对应色彩
-        ' A send still waiting in TimerSend (an edit of the band or filter being left) goes out
-        ' now, before the next one's send takes its place.
-        If TimerSend.Enabled AndAlso sendIndex = 1 Then
-            sendCount = 0
-            TimerSend_Tick(TimerSend, EventArgs.Empty)
-        End If
         If PeqEqDataHPFc.Focused Or PeqEqDataHPFilter.Focused Then
             ' Selecting a filter clears every band's highlight.
             PeqEqN = UBound(PeqEqP) + 1
